@@ -1,0 +1,514 @@
+Imports System.Data.Oledb
+Imports Microsoft.Win32
+Imports System.Math
+Imports System.IO
+Imports System.Data.SqlClient
+Imports System.Threading.Thread
+Imports System.Drawing.Printing
+Imports System.Text.Encoding
+Imports System.Drawing.Drawing2D
+Imports Word = Microsoft.Office.Interop.Word
+Imports System.Data.OracleClient
+
+Partial Public Class Form1
+
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Report_HTML_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        DataGrid1.Visible = False
+        Dim selec_col, selec_toprow, xvar, xcadena2, Where_main1, where3, xlibre As String
+        Dim where4, Longitud, archi, vsearch, where1, where2, formatted, where5, xopcion_txt As String
+        Dim NewBitmapImage As System.Drawing.Bitmap
+        Dim myPath10 As String
+        Dim pos1, XLeft, pos2, pos3, Where_totaliza As Integer
+        Dim ivec9() As Byte
+        ' xOpcion is saved so it can be put back if the report file cannot be created.
+        xopcion_txt = xOpcion
+        xOpcion = "Principal"
+        ' AllCells sizing makes Column.Width follow the content, and those widths are copied into
+        ' the HTML. Sizing is set back to None on every exit.
+        DataGrid1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        ' PerformStep stops at Maximum, so a grid with many columns simply fills the bar.
+        ProgressBar1.Maximum = 150
+        pdirectory = My.Computer.FileSystem.CurrentDirectory
+
+        archi = pdirectory + "\INFORMES\" + RTrim(pNamefile) + "_Reporte.html"
+
+        ' If the previous report cannot be deleted, for example because it is still open, a new
+        ' name with a time-of-day suffix and a .htm extension is used instead.
+        If File.Exists(archi) = True Then
+            Try
+                File.Delete(archi)
+            Catch ex As Exception
+                archi = pdirectory + "\INFORMES\" + RTrim(pNamefile) + "_Reporte" + TimeOfDay.ToBinary.ToString + ".htm"
+            End Try
+        End If
+        Textobarrainferior.Text = msg_espere
+        ProgressBar1.Visible = True
+        Application.DoEvents()
+        ProgressBar1.Value = 10
+        DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithAutoHeaderText
+        ' With no cell or a single cell selected, in full-row mode, or when exporting is not
+        ' allowed, the whole grid is exported.
+        If DataGrid1.SelectedCells.Count = 1 Or DataGrid1.SelectedCells.Count = 0 Or DataGrid1.SelectionMode = DataGridViewSelectionMode.FullRowSelect Or pExporta = False Then
+            DataGrid1.SelectAll()
+        End If
+        ' tiposelect 1 writes every column and 2 writes only the selected columns. If neither case
+        ' applies, tiposelect keeps whatever value it held before.
+        If DataGrid1.AreAllCellsSelected(True) = True Then
+            tiposelect = 1
+        ElseIf DataGrid1.SelectedColumns.Count > 0 Then
+            tiposelect = 2
+        End If
+        ProgressBar1.PerformStep()
+        ' If the file cannot be created, xOpcion and the column sizing are restored before
+        ' leaving.
+        Dim Stream3 As Stream
+        Try
+            Stream3 = File.Create(archi)
+        Catch Ex As Exception
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            xOpcion = xopcion_txt
+            DataGrid1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+            Exit Sub
+        End Try
+
+        ' Encoding.UTF8 writes a byte-order mark. Because the page declares no charset, the mark
+        ' is what tells the browser the encoding.
+        Dim sw1 As New StreamWriter(Stream3, UTF8)      'Define sw as a StreamWriter
+        Dim XTota As Integer
+        XTota = 0
+        pCiclo = 0
+        Dim jpos, iposq As Integer
+        iposq = 0
+        jpos = 0
+        ' The image test reads the value type of row 0 only, so each column is classified by its
+        ' first row.
+        While pCiclo < DataGrid1.ColumnCount
+            If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" And
+            DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper = "SYSTEM.BYTE[]" Then
+                iposq = 1
+            End If
+            If DataGrid1.Columns(pCiclo).Selected = True Or tiposelect = 1 Then
+                XTota = XTota + DataGrid1.Columns(pCiclo).Width + 10
+            End If
+            pCiclo = pCiclo + 1
+        End While
+        ' The layout depends on the total width. Over 1000 px the table is left-aligned at its
+        ' real width with no border. Otherwise it is centred at a fixed 900 px with border and
+        ' cellspacing 1. For example, five 150 px columns give 5 × (150 + 10) = 800, which becomes
+        ' 900 centred; eight give 1280, which is left-aligned.
+        If XTota > 1000 Then
+            Longitud = XTota.ToString
+            xvar = "Left"
+            Form3.Boton_Centrar_Html.Enabled = True
+            iposq = 0
+        Else
+            Form3.Boton_Centrar_Html.Enabled = False
+            XTota = 900
+            Longitud = XTota.ToString
+            xvar = "Center"
+            iposq = 1
+
+        End If
+
+        If Pidioma = "EN" Then
+            selec_toprow = "Report "
+            where3 = "Parameters: "
+
+        ElseIf Pidioma = "ES" Then
+            selec_toprow = "Informe "
+            where3 = "Parametros: "
+        Else
+            selec_toprow = "Report "
+            where3 = "Parameters: "
+        End If
+        With sw1
+            .WriteLine("</head>")
+            .WriteLine("<body leftmargin='3' rightmargin='3' topmargin='8'>")
+            .WriteLine("<p><table border='0' cellspacing='0'cellpadding='3' align='" & xvar & "' height='10' width='" & Longitud & "'>")
+            .WriteLine("<tbody><tr>")
+            .WriteLine("<td bgcolor='#00699B' height='40' valign='center'>")
+            ' User data such as the tab title, pWhere, headers and cell values is HTML-encoded, so
+            ' characters like < or & in the data cannot break the markup.
+            .WriteLine("<p>&nbsp; <font size='4'>&nbsp;<font color='#ffffff' face='Arial'><strong>" & selec_toprow & System.Net.WebUtility.HtmlEncode(TabPage1.Text) & "</strong></font></font> </p></td></tr><strong></tbody></table>")
+        End With
+        If xvar = "Center" Then
+            sw1.WriteLine("</td></tr></tbody></table><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'>")
+        Else
+            sw1.WriteLine("</td></tr></tbody></table><BR clear='" & xvar & "'><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'><p></p>")
+        End If
+
+        If xvar.ToUpper = "CENTER" Then
+            sw1.WriteLine("<table border='0' cellspacing='0' cellpadding='2' width='" & Longitud & "' bgcolor=''")
+            sw1.WriteLine("align=center>")
+            formatted = "<tr> <td <p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='left'>&nbsp;" & where3 & System.Net.WebUtility.HtmlEncode(pWhere) & "</p></td></tr></table>"
+            sw1.WriteLine(formatted)
+        Else
+            formatted = "<p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='" & xvar & "'>&nbsp;&nbsp;&nbsp;&nbsp; " & where3 & System.Net.WebUtility.HtmlEncode(pWhere) & "</p>"
+            sw1.WriteLine(formatted)
+        End If
+        With sw1
+            .WriteLine("<p>")
+            .WriteLine("<table border='" & iposq.ToString & "' cellspacing='" & iposq.ToString & "' cellpadding='2' width='" & Longitud & "' bgcolor='#F0F7D2'")
+            .WriteLine("align='" & xvar & "'>")
+            .WriteLine("  <tr>  ")
+        End With
+        jpos = 0
+        pCiclo = 0
+        While pCiclo < DataGrid1.ColumnCount
+            If DataGrid1.Columns(pCiclo).Selected = True Or tiposelect = 1 Then
+                ' Image columns whose values are not byte arrays get no header cell. The row loop
+                ' skips the same cells, because neither of its branches matches them, so headers
+                ' and data columns stay aligned.
+                If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" And
+                DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper <> "SYSTEM.BYTE[]" Then
+                Else
+                    With sw1
+                        .WriteLine("<td width='" & (DataGrid1.Columns(pCiclo).Width + 10).ToString & "' height='30' align='middle'><p align='left'><span")
+                        .WriteLine("style = 'TEXT-ALIGN: left; FONT-FAMILY: arial; FONT-SIZE: 13px; FONT-WEIGHT: bold'")
+                        .WriteLine(">" & System.Net.WebUtility.HtmlEncode(DataGrid1.Columns(pCiclo).HeaderText) & "</span></p></td>")
+                    End With
+                End If
+            End If
+            pCiclo = pCiclo + 1
+            ProgressBar1.PerformStep()
+        End While
+        With sw1
+            .WriteLine("</tr>")
+        End With
+        jpos = 0
+        pCiclo = 0
+        vsearch = Trim(pNamefile).ToUpper
+        ' One loop walks every cell row by row: pCiclo runs across the columns, and when it passes
+        ' the last one it wraps to 0, the row is closed and jpos moves to the next row. The loop
+        ' ends when jpos reaches Rows.Count.
+        While jpos < DataGrid1.Rows.Count
+            If DataGrid1.Columns(pCiclo).Selected = True Or tiposelect = 1 Then
+                If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" And
+                    DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper = "SYSTEM.BYTE[]" Then
+                    Dim oDrv As Object 'var for original data
+                    oDrv = DataGrid1.Item(pCiclo, jpos).Value  'conversion of data
+                    Try
+                        If oDrv IsNot DBNull.Value Then
+                            ivec9 = CType(oDrv, Byte())
+                        End If
+                        ' An upper bound of 0 means one byte or less, which is not treated as an
+                        ' image, so a blank cell is written instead.
+                        If ivec9.GetUpperBound(0) > 0 Then
+                            Dim ms As New System.IO.MemoryStream(ivec9)
+                            NewBitmapImage = Image.FromStream(ms)
+                            ' The file name is the upper-cased report name plus the row index, for
+                            ' example CLIENTES3.jpeg for row 3. The page refers to it as
+                            ' ..\Images\, which resolves from the INFORMES folder to the sibling
+                            ' Images folder.
+                            myPath10 = pdirectory + "\Images\" + vsearch + jpos.ToString + ".jpeg"
+                            NewBitmapImage.Save(myPath10, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            sw1.WriteLine("<td bgcolor='#ffffff'")
+                            sw1.WriteLine(" height='2' valign='top' align='left'><p align='ABSMIDDLE'><img")
+                            sw1.WriteLine("style='WIDTH: 150px; HEIGHT: 160px'border=1 hspace=0 ")
+                            sw1.WriteLine("src='..\Images\" + vsearch + jpos.ToString + ".jpeg'<img")
+                            sw1.WriteLine("</font></p></td>")
+                        Else
+                            NewBitmapImage = Nothing
+                            sw1.WriteLine("<td bgcolor='#ffffff'")
+                            sw1.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
+                            sw1.WriteLine("face=Arial>  </font></p></td>")
+                        End If
+                    Catch ex As Exception
+                        NewBitmapImage = Nothing
+                        sw1.WriteLine("<td bgcolor='#ffffff'")
+                        sw1.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
+                        sw1.WriteLine("face=Arial>  </font></p></td>")
+                    End Try
+                End If
+                If DataGrid1.Columns(pCiclo).CellType.Name <> "DataGridViewImageCell" Then
+                    If DataGrid1.Columns(pCiclo).Selected = True Or tiposelect = 1 Then
+                        With sw1
+                            .WriteLine("<td width='" & DataGrid1.Columns(pCiclo).Width.ToString & "'" & "bgcolor='#ffffff'")
+                            ' LSet pads or cuts the type name to 10 characters. "SYSTEM.INT"
+                            ' covers Int16, Int32 and Int64, and the other prefixes cover Decimal,
+                            ' Double and Single. Only these numeric cells take the table alignment
+                            ' held in xvar.
+                            If LSet(DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper, 10) = "SYSTEM.INT" Or
+                                LSet(DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper, 10) = "SYSTEM.DEC" Or
+                                LSet(DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper, 10) = "SYSTEM.DOU" Or
+                                LSet(DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper, 10) = "SYSTEM.SIN" Then
+                                .WriteLine(" height='2' valign='top' align='" & xvar & "'><p align='rihgt'><span")
+                            Else
+                                .WriteLine(" height='2' valign='top' align='left'><p align='left'><span")
+                            End If
+                            .WriteLine("style = 'TEXT-ALIGN: left; FONT-FAMILY: arial; FONT-SIZE: 13px; FONT-WEIGHT: normal'")
+                            .WriteLine(">")
+                        End With
+                        Try
+                            ' Blank values are written as " - " so the cell is not left empty. The
+                            ' GoTo skips writing the value a second time.
+                            If Len(Trim(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString)) = 0 Then
+                                sw1.WriteLine(" - ")
+                                GoTo salte2
+                            End If
+                            sw1.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
+                        Catch ex As Exception
+                            sw1.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
+                        End Try
+salte2:
+                        sw1.WriteLine("</span></p></td>")
+                    End If
+
+                End If
+            End If
+            pCiclo = pCiclo + 1
+            If pCiclo >= DataGrid1.Columns.Count Then
+                pCiclo = 0
+                sw1.WriteLine("</tr>")
+                sw1.WriteLine("  <tr>  ")
+                jpos = jpos + 1
+            End If
+        End While
+        With sw1
+            .WriteLine("</tr></table></p></p><BR>")
+            .WriteLine("</body>")
+        End With
+
+        sw1.Close()
+        pinforme = archi
+        xcadena2 = archi
+        ' When pError is set, the viewer is not opened and the flag is cleared for the next run.
+        If pError = 0 Then
+            Dim uri As New Uri(xcadena2)
+            Form3.WebBrowser1.Url = uri
+            Application.DoEvents()
+            ' Above 84 rows the page count is estimated at 65 rows per page. For example, 200 rows
+            ' give 200 / 65 ≈ 3.08, shown as 3.
+            If DataGrid1.RowCount > 84 Then
+                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & xcadena2 & "   No. de páginas aproximadas " & Math.Round(DataGrid1.RowCount / 65, 0).ToString
+            Else
+                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & xcadena2 & "   No. de páginas 1"
+            End If
+            Form3.Combobox_report_web.Text = uri.ToString
+            Form3.Combobox_report_web.ToolTipText = Form3.Combobox_report_web.Text
+            ProgressBar1.Visible = False
+            Form3.Show()
+            Form3.WindowState = FormWindowState.Maximized
+            Form3.WebBrowser1.Width = Form3.Width - 30
+            Form3.WebBrowser1.Height = Form3.Height - 90
+        Else
+            pError = 0
+        End If
+        ' Restores the working directory captured at the start.
+        My.Computer.FileSystem.CurrentDirectory = pdirectory
+        DataGrid1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        Textobarrainferior.Text = " "
+    End Sub
+
+
+    Private Sub Report_PDF_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If pExporta = False Then
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            Exit Sub
+        End If
+    End Sub
+    Private Sub Report_texto_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If pExporta = False Then
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            Exit Sub
+        End If
+        DataGrid1.Visible = False
+        ProgressBar1.Maximum = 150
+        pdirectory = My.Computer.FileSystem.CurrentDirectory
+        Dim xarchi As String
+        xarchi = pdirectory + "\INFORMES\" + RTrim(pNamefile) + "_Reporte.txt"
+        If File.Exists(xarchi) = True Then
+            Try
+                File.Delete(xarchi)
+            Catch ex As Exception
+                xarchi = pdirectory + "\INFORMES\" + RTrim(pNamefile) + "_Reporte" + TimeOfDay.ToBinary.ToString + ".txt"
+            End Try
+        End If
+        Dim Opcionselect As Integer
+        Textobarrainferior.Text = msg_espere
+        ProgressBar1.Visible = True
+        Application.DoEvents()
+        ProgressBar1.Value = 10
+        DataGrid1.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        DataGrid1.AlternatingRowsDefaultCellStyle.Alignment = DataGridViewContentAlignment.TopLeft
+        DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithAutoHeaderText
+        ' And binds tighter than Or, so the full-row test applies only when the selected-cell
+        ' count equals the column count.
+        If DataGrid1.SelectedCells.Count = 1 Or DataGrid1.SelectedCells.Count = 0 Or DataGrid1.SelectedCells.Count = DataGrid1.ColumnCount And DataGrid1.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then
+            DataGrid1.SelectAll()
+        End If
+        If DataGrid1.AreAllCellsSelected(True) = True Then
+            Opcionselect = 1
+        ElseIf DataGrid1.SelectedColumns.Count > 0 Then
+            Opcionselect = 2
+        End If
+        ' The grid is copied through the clipboard with its header text, which replaces whatever
+        ' the user had on the clipboard. The tab-separated text is then read back.
+        Clipboard.SetDataObject(DataGrid1.GetClipboardContent, True)
+        ProgressBar1.Value = 20
+        Dim Stream3 As Stream
+        Try
+            Stream3 = File.Create(xarchi)
+        Catch Ex As Exception
+            MsgBox(msg_erroropenexcel, MsgBoxStyle.Information, "Info DBM4")
+            DataGrid1.Visible = True
+            DataGrid1.Focus()
+            Exit Sub
+        End Try
+        ' Encoding.Unicode is UTF-16 little-endian with a byte-order mark.
+        Dim sw1 As New StreamWriter(Stream3, Unicode)      'Define sw as a StreamWriter
+        Dim chain As String
+        chain = Clipboard.GetText(TextDataFormat.Text)
+        ProgressBar1.Value = 30
+        ' Setting NewLine to the whole text makes the single WriteLine() write that text exactly
+        ' once.
+        sw1.NewLine = chain
+        sw1.WriteLine()
+        sw1.Close()
+        ProgressBar1.Value = 140
+        System.Windows.Forms.Application.DoEvents()
+        DataGrid1.ClearSelection()
+        Dim Proces1 As Process
+        Proces1 = New Diagnostics.Process()
+        ' Starting the process on the file name opens the file with the program associated with
+        ' .txt.
+        Proces1.StartInfo.FileName = xarchi
+        Textobarrainferior.Text = " "
+        Try
+            Proces1.Start()
+            Textobarrainferior.Text = msg_opergood
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Proces1.Dispose()
+        End Try
+        DataGrid1.Visible = True
+        DataGrid1.Focus()
+        ProgressBar1.Visible = False
+        Proces1.Dispose()
+        System.Windows.Forms.Application.DoEvents()
+        Textobarrainferior.Text = " "
+    End Sub
+
+
+    Private Sub Save_Report_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The main part of the split button only opens its drop-down, so the export format is
+        ' always chosen from the menu.
+        Save_Report.ShowDropDown()
+    End Sub
+    Private Sub QReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The query report is open to access levels 1 and 2. Setup and options are limited to
+        ' level 1.
+        If xAcceso > 2 Then
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            Exit Sub
+        End If
+        Treev1.CollapseAll()
+        Treev1.SelectedNode = Treev1.Nodes(0).Nodes(0)
+        ' If a table is open, it is closed and the record, font and export buttons are disabled
+        ' before the other window opens, so they cannot act on a hidden grid.
+        If TabControl1.Visible = True Then
+            If TabControl1.Left > 0 Then
+                Treev1.Enabled = True
+                Panel1.Visible = True
+            End If
+            pNoveces = 0
+            TabControl1.Visible = False
+            TabControlMulti.Visible = False
+            Textobarrainferior.Text = " "
+            BotonAbrir.Enabled = True
+            BotonBuscar.Enabled = True
+            BotonModificar.Enabled = False
+            Botondelete.Enabled = False
+            Botonanterior.Enabled = False
+            Botonprimero.Enabled = False
+            Botonultimo.Enabled = False
+            Botonsiguiente.Enabled = False
+            Agrandar_Area.Enabled = False
+            GridCentrar.Enabled = False
+            Letramas.Enabled = False
+            Letramenos.Enabled = False
+            Save_Report.Enabled = False
+            BotonNuevo.Enabled = False
+            Botondescartar.Enabled = False
+            Fuentes.Enabled = False
+            Treev1.Enabled = True
+            pWindow = 0   ' no se han abierto ventanas
+        End If
+        FormQReport.Show()
+
+    End Sub
+    Private Sub VisorWebDocumentosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim xcadena2 As String
+        ' Opens the viewer on a blank page, leaving the user to type an address or open a saved
+        ' report.
+        xcadena2 = "about:blank"
+        ProgressBar1.Visible = False
+        Dim uri As New Uri(xcadena2)
+        Form3.WebBrowser1.Url = uri
+        Application.DoEvents()
+        Form3.Texto_Barra_info_Form3.Text = "Escriba una direccion Web o utilice el icono Abrir para buscar un informe"
+        Form3.Combobox_report_web.Focus()
+        Form3.Show()
+        Form3.WindowState = FormWindowState.Maximized
+        Form3.WebBrowser1.Width = Form3.Width - 30
+        Form3.WebBrowser1.Height = Form3.Height - 90
+    End Sub
+    Private Sub OptionsToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If xAcceso <> 1 Then
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            Exit Sub
+        End If
+    End Sub
+    Private Sub QWizard_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If xAcceso <> 1 Then
+            MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+            Exit Sub
+        End If
+        Treev1.CollapseAll()
+        Treev1.SelectedNode = Treev1.Nodes(0).Nodes(0)
+        If TabControl1.Visible = True Then
+            If TabControl1.Left > 0 Then
+                Treev1.Enabled = True
+                Panel1.Visible = True
+            End If
+            pNoveces = 0
+            TabControl1.Visible = False
+            TabControlMulti.Visible = False
+            Textobarrainferior.Text = " "
+            BotonAbrir.Enabled = True
+            BotonBuscar.Enabled = True
+            BotonModificar.Enabled = False
+            Botondelete.Enabled = False
+            Botonanterior.Enabled = False
+            Botonprimero.Enabled = False
+            Botonultimo.Enabled = False
+            Botonsiguiente.Enabled = False
+            Agrandar_Area.Enabled = False
+            GridCentrar.Enabled = False
+            Letramas.Enabled = False
+            Letramenos.Enabled = False
+            Save_Report.Enabled = False
+            BotonNuevo.Enabled = False
+            Botondescartar.Enabled = False
+            Fuentes.Enabled = False
+            Treev1.Enabled = True
+            pWindow = 0   ' no se han abierto ventanas
+        End If
+        FormSetup.Opacity = 1
+        FormSetup.Visible = True
+        FormSetup.Show()
+    End Sub
+    Private Sub ImagenUser_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        pCiclo = 1
+        ' Clears the previous credentials before the login window is shown again.
+        LoginForm1.Username.Text = ""
+        LoginForm1.Password.Text = ""
+        LoginForm1.Show()
+        LoginForm1.Username.Focus()
+    End Sub
+    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+End Class

@@ -1,0 +1,559 @@
+Imports MySql.Data.MySqlClient
+Imports VB = Microsoft.VisualBasic
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports Advantage.Data.Provider
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Drawing
+Imports Oracle.DataAccess.Client
+
+Partial Public Class Form1
+   Inherits System.Windows.Forms.Form
+
+   Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' With a table open, the button closes it and returns the toolbar to its initial state.
+       ' Otherwise it calls Salida.
+       If TabControl1.Visible Then
+          ' The tree and panel are re-enabled only when TabControl1 is not at the left edge.
+          If TabControl1.Left > 0 Then
+             Treev1.Enabled = True
+             Panel1.Visible = True
+          End If
+          pNoveces = 0
+          TabControl1.Visible = False
+          TabControlMulti.Visible = False
+          Textobarrainferior.Text = " "
+          BotonAbrir.Enabled = True
+          BotonBuscar.Enabled = True
+          BotonModificar.Enabled = False
+          Botondelete.Enabled = False
+          Botonanterior.Enabled = False
+          Botonprimero.Enabled = False
+          Botonultimo.Enabled = False
+          Botonsiguiente.Enabled = False
+          Agrandar_Area.Enabled = False
+          GridCentrar.Enabled = False
+          Letramas.Enabled = False
+          Letramenos.Enabled = False
+          Save_Report.Enabled = False
+          BotonNuevo.Enabled = False
+          Botondescartar.Enabled = False
+          Fuentes.Enabled = False
+          Treev1.Enabled = True
+          pWindow = 0
+       Else
+          Salida()
+       End If
+   End Sub
+
+   Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Extra controls exist only after the form view was built. Both this path and the grid path
+       ' end with the grid hidden and the first tab selected.
+       If TabPage1.Controls.Count > 2 Then
+          If TabPage1.Controls.Count > 3 Then
+             Dim pxxx As Integer
+             Dim plop As Integer
+
+             pxxx = 2
+             plop = TabPage1.Controls.Count
+             ' Disposing a control removes it from TabPage1.Controls, so the index only moves on
+             ' past DataGrid1. Controls at positions 0 and 1 are always kept.
+             While pxxx < TabPage1.Controls.Count
+                If TabPage1.Controls(pxxx).Name.ToUpper <> "DATAGRID1" Then
+                   TabPage1.Controls(pxxx).Dispose()
+                Else
+                   pxxx = pxxx + 1
+                End If
+             End While
+          End If
+          DataGrid1.ScrollBars = ScrollBars.Both
+       End If
+       DataGrid1.Visible = False
+       Colores.Enabled = True
+       TabControl1.SelectedIndex = 0
+   End Sub
+
+   Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Treev1.CollapseAll()
+   End Sub
+
+   Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Treev1.ExpandAll()
+   End Sub
+
+   Public Sub New()
+       InitializeComponent()
+   End Sub
+
+   Private Sub Colores_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' AndAlso keeps the dialog from opening unless its branch applies. DataGrid1.Visible does
+       ' not change between the two tests, so one click shows exactly one dialog: tab page colour
+       ' in form view, alternating row colour in grid view.
+       If DataGrid1.Visible = False AndAlso ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+          pcolortab = ColorDialog1.Color.ToArgb
+          TabPage1.BackColor = Color.FromArgb(pcolortab)
+       End If
+       If DataGrid1.Visible AndAlso ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+          pcoloraltergrid = ColorDialog1.Color.ToArgb
+          DataGrid1.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(pcoloraltergrid)
+       End If
+   End Sub
+
+   Private Sub Letramas_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Dim cnt As Integer
+
+       ' Grid size grows one point per click up to 16. Headers use one point more, so 15 becomes
+       ' 16 for cells and 17 for headers.
+       If DataGrid1.Visible And pletragrid < 16 Then
+          pletragrid = pletragrid + 1
+          Dim fuenteColumnas As New Font(pletragrids, pletragrid, FontStyle.Regular)
+          DataGrid1.RowsDefaultCellStyle.Font = fuenteColumnas
+          DataGrid1.AlternatingRowsDefaultCellStyle.Font = fuenteColumnas
+
+          Dim fuenteCabezera As New Font(pletragrids, pletragrid + 1, FontStyle.Regular)
+          DataGrid1.ColumnHeadersDefaultCellStyle.Font = fuenteCabezera
+          DataGrid1.AutoResizeColumnHeadersHeight(-1)
+       End If
+
+       ' More than four controls on TabPage1 means the form view holds field controls. The field
+       ' font stops growing at 17.
+       If DataGrid1.Visible = False And TabPage1.Controls.Count > 4 And pletracampo < 17 Then
+          pletracampo = pletracampo + 1
+          Dim fuente As New Font(pletratab, pletracampo)
+          TabPage1.Font = fuente
+          ' Starting at index 3 skips the first three controls of the page. Each picture grows by
+          ' 100 and moves up 20 per click, and only while it is under 450 pixels high.
+          For cnt = 3 To TabPage1.Controls.Count - 1
+             If TabPage1.Controls(cnt).GetType.ToString = "System.Windows.Forms.PictureBox" Then
+                   If TabPage1.Controls(cnt).Height < 450 Then
+                      TabPage1.Controls(cnt).Height = TabPage1.Controls(cnt).Height + 100
+                      TabPage1.Controls(cnt).Width = TabPage1.Controls(cnt).Width + 100
+                      TabPage1.Controls(cnt).Top = TabPage1.Controls(cnt).Location.Y - 20
+                      TabPage1.Controls(cnt).ResumeLayout()
+                   End If
+                End If
+          Next cnt
+       End If
+   End Sub
+
+   Private Sub Letramenos_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Dim cnt As Integer
+
+       ' Grid size shrinks one point per click down to 8. Unlike Letramas, headers get the same
+       ' size as the cells here.
+       If DataGrid1.Visible And pletragrid > 8 Then
+          pletragrid = pletragrid - 1
+          Dim fuenteColumnas As New Font(pletragrids, pletragrid, FontStyle.Regular)
+          DataGrid1.ColumnHeadersDefaultCellStyle.Font = fuenteColumnas
+          DataGrid1.RowsDefaultCellStyle.Font = fuenteColumnas
+          DataGrid1.AlternatingRowsDefaultCellStyle.Font = fuenteColumnas
+          DataGrid1.AutoResizeColumnHeadersHeight(-1)
+       End If
+
+       If DataGrid1.Visible = False And TabPage1.Controls.Count > 4 And pletracampo > 8 Then
+          pletracampo = pletracampo - 1
+          Dim fuente As New Font(pletratab, pletracampo)
+          TabPage1.Font = fuente
+          For cnt = 3 To TabPage1.Controls.Count - 1
+             If TabPage1.Controls(cnt).GetType.ToString = "System.Windows.Forms.PictureBox" Then
+                   ' Each picture shrinks by 50 per click, and its Top is taken from the control
+                   ' just before it.
+                   TabPage1.Controls(cnt).Height = TabPage1.Controls(cnt).Height - 50
+                   TabPage1.Controls(cnt).Width = TabPage1.Controls(cnt).Width - 50
+                   TabPage1.Controls(cnt).Top = TabPage1.Controls(cnt - 1).Location.Y - 20
+                   TabPage1.Controls(cnt).ResumeLayout()
+                End If
+          Next cnt
+       End If
+   End Sub
+
+   Private Sub colores1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       If ColorDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+          BackColor = ColorDialog1.Color
+          pcolordesk = ColorDialog1.Color.ToArgb
+       End If
+   End Sub
+
+   Private Sub Fuentes_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       If FontDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+          If (DataGrid1.Visible = False) And (TabPage1.Controls.Count > 4) Then
+                ' The chosen size is stored before the confirmation. Re-reading TabPage1.Font.Size
+                ' afterwards puts back the old size if the user declines.
+                pletracampo = FontDialog1.Font.Size
+                If pletracampo > 16 Then
+                   If MessageBox.Show(msg_confirmoper, "Info DBM4 ", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                      TabPage1.Font = FontDialog1.Font
+                   Else
+                      Textobarrainferior.Text = msg_opercan
+                   End If
+                Else
+                   TabPage1.Font = FontDialog1.Font
+                End If
+                pletracampo = TabPage1.Font.Size
+                ptsizetab = FontDialog1.Font.Size
+                pletratab = FontDialog1.Font.Name
+             End If
+          If DataGrid1.Visible Then
+             pletragrid = pletragrid - 1
+             DataGrid1.ColumnHeadersDefaultCellStyle.Font = FontDialog1.Font
+             DataGrid1.RowsDefaultCellStyle.Font = FontDialog1.Font
+             DataGrid1.AlternatingRowsDefaultCellStyle.Font = FontDialog1.Font
+             pletragrid = FontDialog1.Font.Size
+             pletragrids = Trim(FontDialog1.Font.Name)
+          End If
+       End If
+   End Sub
+
+   Private Sub Botondelete_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Deletion is refused unless pDEL allows it, and always refused for Excel sources.
+       If (pDEL = False) Then
+          MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+       Else
+          If Trim(pTipoConnect).ToUpper = "EXCEL" Then
+                MsgBox(msg_notdelexcel, MsgBoxStyle.Information, "Info DBM4")
+                Exit Sub
+             End If
+          If DataGrid1.Visible = True Then
+                BotonModificar.Enabled = False
+             End If
+          If DataGrid1.SelectedRows.Count > 0 Then
+                If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                   ' Undo is enabled before deleting, so RejectChanges can bring back rows marked
+                   ' deleted here.
+                   DeshacerCambios.Enabled = True
+                   If DataGrid1.SelectedRows.Count > 1 Then
+                      Dim LRTER As Integer = DataGrid1.SelectedRows.Count
+                      xOpcion = "D"
+                      Try
+                         ' DataRowView.Delete only marks each row as deleted in the table. An
+                         ' exception stops the loop, and rows already marked stay marked.
+                         For Each rowx As DataGridViewRow In DataGrid1.SelectedRows
+                            Dim row As DataRowView = DirectCast(rowx.DataBoundItem, DataRowView)
+                            row.Delete()
+                         Next
+                         Textobarrainferior.Text = msg_opergood
+                         Botonaceptar.Enabled = True
+                      Catch exs As Exception
+                         MsgBox(msg_errordel & vbCr & vbCr & exs.Message, MsgBoxStyle.Information, "Info DBM4")
+                      End Try
+                      Application.DoEvents()
+                      Exit Sub
+                   ElseIf DataGrid1.SelectedRows.Count = 1 Then
+                      Try
+                         xOpcion = "D"
+                         BSrc.RemoveCurrent()
+                         Textobarrainferior.Text = DataGrid1.SelectedRows.Count.ToString & " Registro eliminado..."
+                         Botonaceptar.Enabled = True
+                      Catch exs As Exception
+                         MsgBox(msg_errordel & vbCr & vbCr & exs.Message, MsgBoxStyle.Information, "Info DBM4")
+                      End Try
+                   End If
+                Else
+                   ' Declining the confirmation clears the pending operation and disables undo.
+                   xOpcion = " "
+                   DeshacerCambios.Enabled = False
+                   Textobarrainferior.Text = msg_opercan
+                End If
+             Else
+                MsgBox(msg_selecfila, MsgBoxStyle.Information, "Info DBM4")
+                Exit Sub
+             End If
+       End If
+   End Sub
+
+   Private Sub GridCentrar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' DataGridView throws if ColumnHeaderSelect is set while any column is Automatic-sortable.
+       ' So the sort modes are cleared before the switch, and on the way back FullRowSelect is set
+       ' before Automatic is restored.
+       If DataGrid1.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then
+          pCiclo = 0
+          While pCiclo <= DataGrid1.Columns.Count - 1
+             DataGrid1.Columns(pCiclo).SortMode = DataGridViewColumnSortMode.NotSortable
+             pCiclo = pCiclo + 1
+          End While
+          DataGrid1.SelectionMode = DataGridViewSelectionMode.ColumnHeaderSelect
+          GridCentrar.ToolTipText = "Modo Seleccion 1 o más Columnas"
+       Else
+          DataGrid1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+          pCiclo = 0
+          While pCiclo <= DataGrid1.Columns.Count - 1
+             DataGrid1.Columns(pCiclo).SortMode = DataGridViewColumnSortMode.Automatic
+             pCiclo = pCiclo + 1
+          End While
+          GridCentrar.ToolTipText = "Columnas en modo Sort"
+       End If
+   End Sub
+
+   Private Sub opcopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Header text is included in the copy. If another process holds the clipboard,
+       ' SetDataObject raises ExternalException and the copy is dropped with no message.
+       DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
+
+       ' Attempt to add all the current selected cells' values to the clipboard
+       If DataGrid1.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+          ' Attempt to add all the current selected cells' values to the clipboard
+          Try
+             Clipboard.SetDataObject(DataGrid1.GetClipboardContent())
+          Catch exc As System.Runtime.InteropServices.ExternalException
+          End Try
+       End If
+   End Sub
+   Private Sub CopiarSoloDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Set the ClipBoardCopyMode property.
+       DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+
+       ' Attempt to add all the current selected cells' values to the clipboard
+       If DataGrid1.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+          Try
+             Clipboard.SetDataObject(DataGrid1.GetClipboardContent())
+          Catch exc As System.Runtime.InteropServices.ExternalException
+          End Try
+       End If
+   End Sub
+
+   Private Sub DataGrid1_Sorted(ByVal sender As Object, ByVal e As System.EventArgs)
+       ' The status text shows the header of the column just sorted.
+       pCols = Me.DataGrid1.SortedColumn.Index
+       Textobarrainferior.Text = msg_sortby & "  " & RTrim(DataGrid1.Columns(pCols).HeaderText).ToUpper
+   End Sub
+
+   Private Sub EliminarRegistrosSeleccionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       'Opcion cuando se selecciona ROWS en vez de filas
+       If DataGrid1.SelectedRows.Count > 1 Then
+          If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+             Dim LRTER As Integer = DataGrid1.SelectedRows.Count
+             Try
+                For Each rowx As DataGridViewRow In DataGrid1.SelectedRows
+                   Dim row As DataRowView = DirectCast(rowx.DataBoundItem, DataRowView)
+                   row.Delete()
+                Next
+                Textobarrainferior.Text = msg_opergood
+                Botonaceptar.Enabled = True
+             Catch exs As Exception
+                MsgBox(msg_errordel & vbCr & vbCr & exs.Message, MsgBoxStyle.Information, "Info DBM4")
+             End Try
+             Application.DoEvents()
+             ' Here undo is enabled after the deletion, even when the confirmation led to a failed
+             ' delete.
+             DeshacerCambios.Enabled = True
+          Else
+             Textobarrainferior.Text = msg_opercan
+          End If
+       Else
+          Textobarrainferior.Text = msg_selecfila
+       End If
+   End Sub
+
+   Private Sub SeleccionarTodosLosRegistros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       DataGrid1.SelectAll()
+   End Sub
+
+   Private Sub DeshacerSeleccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' The bulk-delete entry is disabled because no rows remain selected.
+       DataGrid1.ClearSelection()
+       EliminarRegistrosSeleccionados.Enabled = False
+   End Sub
+
+   Private Sub DeshacerCambios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Try
+          ' RejectChanges restores every edit and deletion on this table since the last
+          ' AcceptChanges. The AcceptChanges that follows makes the current state the new
+          ' baseline, so a second undo has nothing to revert.
+          ds.Tables(pNamefile).RejectChanges()
+          If DataGrid1.Visible = False Then
+             BSrc.MovePrevious()
+             BSrc.ResetCurrentItem()
+             Ajustes_Pantalla()
+             Application.DoEvents()
+             Textobarrainferior.Text = msg_opergood
+          End If
+          ds.AcceptChanges()
+          ds.BeginInit()
+          Application.DoEvents()
+       Catch exs As Exception
+       End Try
+       ' The undo option is disabled even when the block above threw.
+       DeshacerCambios.Enabled = False
+   End Sub
+
+   Private Sub Agrandar_Area_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Toggling AutoScroll lets the user scroll form-view fields that extend past the page.
+       If TabPage1.AutoScroll Then
+          TabPage1.AutoScroll = False
+       Else
+          TabPage1.AutoScroll = True
+       End If
+   End Sub
+
+   Private Sub FondoColor_Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       If ColorDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+          BackColor = ColorDialog1.Color
+          pcolordesk = ColorDialog1.Color.ToArgb
+       End If
+   End Sub
+
+   Private Sub Menu_Form1_Expandir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Stretch fills the form and ignores the aspect ratio.
+       BackgroundImageLayout = ImageLayout.Stretch
+   End Sub
+
+   Private Sub Menu_Form1_Centrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' Zoom keeps the aspect ratio and centres the image.
+       BackgroundImageLayout = ImageLayout.Zoom
+   End Sub
+
+   Private Sub Menu_Form1_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       BackgroundImageLayout = ImageLayout.None
+   End Sub
+
+   Private Sub Menu_Form1_Buscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       ' The file dialog can change the current directory. It is restored after a successful pick
+       ' so relative paths such as Iconos\172.ico and SETDBF\BDMENU.dbc still resolve.
+       pdirectory = My.Computer.FileSystem.CurrentDirectory
+       If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+          ' Image.FromFile keeps the file open while the image is in use.
+          Dim imagen As Image = Image.FromFile(OpenFileDialog1.FileName.ToString)
+          BackgroundImage = imagen
+          BackgroundImageLayout = ImageLayout.Zoom
+          My.Computer.FileSystem.CurrentDirectory = pdirectory
+          Menu_Form1_Centrar.Enabled = True
+          Menu_Form1_Expandir.Enabled = True
+          Menu_Form1_Normal.Enabled = True
+          ' The path is written to Imagedesk when the form closes.
+          pimagendesk = OpenFileDialog1.FileName.ToString
+       End If
+   End Sub
+
+   Private Sub ComboMenu2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       pWhere = ""
+       xOpcion = "A"
+       TabControlMulti.Visible = False
+       pRelation = 0
+       pError = 0
+       pWindow = 0
+       pNoveces = 0
+       pNoGrid = 0                  ' Lo uso para evitar que se vuelva a crear la grilla en algunos casos...
+       pCiclo = 1
+       ' Same disposal rule as in ToolStripButton9_Click_1: keep indices 0 and 1 and DataGrid1,
+       ' and dispose the rest.
+       If TabPage1.Controls.Count > 3 Then
+          Dim pxxx As Integer
+          Dim plop As Integer
+
+          pxxx = 2
+          plop = TabPage1.Controls.Count
+          While pxxx < TabPage1.Controls.Count
+             If TabPage1.Controls(pxxx).Name.ToUpper <> "DATAGRID1" Then
+                   TabPage1.Controls(pxxx).Dispose()
+                Else
+                   pxxx = pxxx + 1
+                End If
+          End While
+       End If
+       ' This path is relative, so it depends on the current directory restored in
+       ' Menu_Form1_Buscar_Click.
+       BotonBuscar.Image = Image.FromFile("Iconos\172.ico")
+
+       BotonAbrir.Enabled = True
+       BotonBuscar.Enabled = True
+       BotonModificar.Enabled = False
+       Botonaceptar.Enabled = False
+       Botondelete.Enabled = False
+       Botonanterior.Enabled = False
+       Botonprimero.Enabled = False
+       Botonultimo.Enabled = False
+       Botonsiguiente.Enabled = False
+       Botondescartar.Enabled = True
+       GridCentrar.Enabled = False
+       Letramas.Enabled = False
+       Letramenos.Enabled = False
+       Fuentes.Enabled = False
+
+       DataGrid1.ScrollBars = ScrollBars.Both
+       ' Columns are cleared before the grid is built again for the newly chosen entry.
+       DataGrid1.Columns.Clear()
+       DataGrid1.Visible = False
+       DataGrid1.Width = TabControl1.Width - 12
+       If pRelation > 0 Then
+          DataGrid1.Height = TabControlMulti.Top - 14
+       Else
+          DataGrid1.Height = TabControl1.Height - 65
+       End If
+       Armo_Pantalla()
+       pError = 0
+       pWhere = ""
+       xOpcion = "A"
+       Call subabrir()
+   End Sub
+
+   ''' <summary>
+   ''' The preferences are saved on close. OLE DB binds "?" markers by position, not by name, so the
+   ''' AddWithValue calls must stay in the same order as the columns in psqlsentence.
+   ''' </summary>
+   Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+       Dim cmcon As OleDbConnection
+       Dim comando As OleDbCommand
+
+       psqlsentence = "letragrid =? , letratab=?"
+       psqlsentence = psqlsentence & ", tsizegrid=? ,tsizetab=?"
+       psqlsentence = psqlsentence & ", colortab=? ,Colordesk =?"
+       psqlsentence = psqlsentence & ", Imagedesk=?"
+       psqlsentence = psqlsentence & ", Colorgrid=?"
+       psqlsentence = psqlsentence & ", Colortreev=?"
+       cmcon = New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+       cmcon.Open()
+       comando = New OleDbCommand()
+       ' There is no WHERE clause, so every row of zConfigura receives these values.
+       comando.CommandText = "UPDATE zConfigura SET " & psqlsentence & ";"
+       comando.CommandType = CommandType.Text
+       ' The two-argument If passes "" when the value is Nothing.
+       comando.Parameters.AddWithValue("letragrid", If(pletragrids, ""))
+       comando.Parameters.AddWithValue("letratab", If(pletratab, ""))
+       comando.Parameters.AddWithValue("tsizegrid", pletragrid)
+       comando.Parameters.AddWithValue("tsizetab", pletracampo)
+       comando.Parameters.AddWithValue("colortab", If(pcolortab, ""))
+       comando.Parameters.AddWithValue("Colordesk", If(pcolordesk, ""))
+       comando.Parameters.AddWithValue("Imagedesk", If(pimagendesk, ""))
+       comando.Parameters.AddWithValue("Colorgrid", If(pcoloraltergrid, ""))
+       comando.Parameters.AddWithValue("Colortreev", If(pcolortreeview, ""))
+       comando.Connection = cmcon
+       comando.ExecuteNonQuery()
+       cmcon.Close()
+       ' The other forms are closed only after the update has run. An exception in Open or
+       ' ExecuteNonQuery skips these two lines.
+       LoginForm1.Close()
+       Form4.Close()
+   End Sub
+
+   Private Sub DataGrid1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+       ' Entering any cell enables the whole button bar.
+       Menubotones.Enabled = True
+   End Sub
+
+   Private Sub MenuBotonR_Form1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+       If DataGrid1.Visible Or TabControl1.Visible Then
+          ' The form's context menu is available only when neither the grid nor the tab control is
+          ' showing.
+          Me.ContextMenuStrip.Enabled = False
+       Else
+          Me.ContextMenuStrip.Enabled = True
+       End If
+   End Sub
+
+   Private Sub QuitarImagenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Me.BackgroundImage = Nothing
+       ' Clearing the path makes the next save store no background image.
+       pimagendesk = ""
+   End Sub
+
+   Private Sub DataGrid1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+       If DataGrid1.Visible = True Then
+
+       End If
+   End Sub
+
+   Private Sub ModGrid2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Call Modificar1()
+   End Sub
+End Class

@@ -1,0 +1,648 @@
+Imports System
+Imports System.IO
+Imports System.Text
+Imports System.Data
+Imports System.Runtime.InteropServices.Marshal
+Imports System.Data.Odbc
+Imports System.Data.Common
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Data.SqlServerCe
+Imports Advantage.Data.Provider
+Imports System.Data.OracleClient
+Imports MySql.Data
+Imports MySql.Data.MySqlClient
+Partial Public Class FormSetup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_Trabajo As System.Windows.Forms.Panel
+    Friend WithEvents DataGrid2 As System.Windows.Forms.DataGridView
+    Friend WithEvents TabControl_Campos As System.Windows.Forms.TabControl
+    Friend WithEvents msgbarra_conf As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox_clave As System.Windows.Forms.CheckBox
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents Textbox_indice As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridCampos As System.Windows.Forms.DataGridView
+    Friend WithEvents Boton_Importar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_Dic As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Reposi_Colapse As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Reposi_Expande As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_regresar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_Save As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_Del As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_primero As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_Antes As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_next As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Boton_ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Proceso_Activo As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Boton_Salir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabControl_Importa As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_Importa As System.Windows.Forms.TabPage
+    Friend WithEvents Boton_Aceptar As System.Windows.Forms.Button
+    Friend WithEvents ComboBox_Datasource As System.Windows.Forms.ComboBox
+    Friend WithEvents TituloTablas As System.Windows.Forms.Panel
+    Friend WithEvents TextTituloTablas As System.Windows.Forms.Label
+    Friend WithEvents Boton_cerrar_datagrid2 As System.Windows.Forms.Button
+    Friend WithEvents Boton_verdata As System.Windows.Forms.Button
+    Friend WithEvents TextBox_Tablaimporta As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Strincon As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_destabla As System.Windows.Forms.TextBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Label_selectabla As System.Windows.Forms.Label
+    Friend WithEvents Boton_Testcon As System.Windows.Forms.Button
+    Friend WithEvents DataGrid_Estructura As System.Windows.Forms.DataGridView
+    Friend WithEvents Label_tabla As System.Windows.Forms.Label
+    Friend WithEvents Label_Arbolmenu As System.Windows.Forms.Label
+    Friend WithEvents Label_des As System.Windows.Forms.Label
+    Friend WithEvents DataGrid_Datos As System.Windows.Forms.DataGridView
+    Friend WithEvents ComboBox_TipoMenu As System.Windows.Forms.ListBox
+
+    Private Sub ComboBox_Datasource_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        Dim plen1 As Integer
+        Dim SelectCmd80 As OleDbCommand
+
+
+        Boton_Testcon.Enabled = True
+        TextBox_Tablaimporta.Text = ""
+        TextBox_Strincon.Text = Trim(ComboBox_Datasource.SelectedItem)
+        TextBox_Strincon.Enabled = True
+        TextBox_Strincon.Focus()
+        If ListBox1.Visible = True Then
+            ListBox1.Items.Clear()
+        End If
+
+        ' When the structure grid is showing, choosing a source returns the import panel to its
+        ' table list state first.
+        If DataGrid_Estructura.Visible = True Then
+            TituloTablas.Visible = True
+            TextTituloTablas.Visible = True
+            Boton_Save.Enabled = False
+            TabControl_Importa.Visible = True
+            DataGrid_Estructura.Visible = False
+            ListBox1.Items.Clear()
+            ListBox1.Visible = True
+            TextBox_Tablaimporta.Text = " "
+            TextBox_Strincon.Text = " "
+
+
+            DataGrid_Estructura.Visible = False
+            DataGrid_Datos.Visible = False
+            Label_des.Visible = False
+            Label_Arbolmenu.Visible = False
+            TextBox_destabla.Visible = False
+            ComboBox_TipoMenu.Visible = False
+            Label_selectabla.Visible = True
+            Boton_Aceptar.Visible = False
+            Boton_verdata.Visible = False
+            Boton_cerrar_datagrid2.Visible = False
+        End If
+
+        plen1 = Len(Trim(ComboBox_Datasource.SelectedItem.ToString))
+        ' Drops the first four characters of the item and keeps the rest as the connection string;
+        ' a trimmed item of 30 characters yields characters 5 to 30. Items shorter than four
+        ' characters throw here, outside the Try below.
+        TextBox_Strincon.Text = ComboBox_Datasource.SelectedItem.ToString.Substring(4, plen1 - 4)
+        TextBox_Strincon.Focus()
+        msgbarra_conf.Text = msg_presstest
+        Try
+            Dim plen00 As String
+            ' The first two characters are the record ID in xoledbcon, so "07" selects ID 7. A
+            ' non-numeric prefix makes CInt throw and falls to the OLEDB default.
+            plen00 = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
+            plen1 = CInt(plen00)
+            ' Exclusive=NO lets this read run while other users have the menu database open. The
+            ' relative path resolves against the current working directory.
+            Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+            SelectCmd80 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen1, connection8)
+            connection8.Open()
+            Dim dr2 As OleDbDataReader = SelectCmd80.ExecuteReader()
+            dr2.Read()
+            ' Column index 2 holds the connection type that test_conecta reads, so it has to be
+            ' set before that call. With no matching ID, Read returns False and GetValue throws,
+            ' which also lands on the OLEDB default.
+            pTipoConnect = Trim(dr2.GetValue(2))
+            test_conecta()
+        Catch ex As Exception
+            MsgBox(msg_error)
+            pTipoConnect = "OLEDB"
+        End Try
+
+    End Sub
+
+    Private Sub ComboBox_TipoMenu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        Boton_Aceptar.Visible = True
+    End Sub
+
+    Private Sub TextBox_Strincon_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Boton_Testcon.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Stores the ID in the shared field plen, not a local, and keeps the full item text as the
+    ''' connection string without dropping its first four characters.
+    ''' </summary>
+    Private Sub ComboBox_Datasource_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        Boton_Testcon.Enabled = True
+        TextBox_Strincon.Enabled = True
+        TextBox_Strincon.Text = ""
+        TextBox_Tablaimporta.Text = ""
+        TextBox_Strincon.Text = Trim(ComboBox_Datasource.SelectedItem)
+        TextBox_Strincon.Focus()
+        msgbarra_conf.Text = msg_presstest
+        Try
+            Dim plen00 As String
+            Dim SelectCmd8 As OleDbCommand
+            plen00 = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
+            plen = CInt(plen00)
+            Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+            SelectCmd8 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen, connection8)
+            connection8.Open()
+            Dim dr2 As OleDbDataReader = SelectCmd8.ExecuteReader()
+            dr2.Read()
+            pTipoConnect = Trim(dr2.GetValue(2))
+            msgbarra_conf.Text = msg_presstest
+            test_conecta()
+        Catch ex As Exception
+            MsgBox(msg_error)
+            pTipoConnect = "OLEDB"
+        End Try
+
+    End Sub
+
+    Private Sub DataGridCampos_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+        If DataGridCampos.Visible = True Then
+            Try
+                ' The index comes from DataGridCampos but the value from DataGrid2, so both grids
+                ' must list rows in the same order. A missing row or null value is swallowed and
+                ' leaves the check box as it was.
+                If DataGrid2.Item("indicex", DataGridCampos.CurrentRow.Index).Value.ToString = "S" Then
+                    CheckBox_clave.Checked = True
+                    PictureBox4.Visible = True
+                Else
+                    CheckBox_clave.Checked = False
+                    PictureBox4.Visible = False
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' When attached, an empty DataError handler stops the grid from showing its default error
+    ''' dialog for values it cannot display or parse.
+    ''' </summary>
+    Private Sub DataGrid_Datos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+    Private Sub DataGrid_Estructura_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+    Private Sub DataGrid1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+    Private Sub DataGridCampos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' On forms up to 1366 pixels wide the work panel is moved over the tree and widened so the
+    ''' import tab fits.
+    ''' </summary>
+    Private Sub Boton_Importar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Me.Width <= 1366 Then
+            TreeView1.SendToBack()
+            pWindow = Panel_Trabajo.Left   ' Posición actual
+            ' Left = 1 is the marker Boton_regresar_Click checks to put the panel back at 296;
+            ' keep both values in step. With a form 1366 wide the panel gets 1356, the tab control
+            ' 1346 and the page 1306.
+            Panel_Trabajo.Left = 1
+            Panel_Trabajo.Width = Me.Width - 10
+            Panel_Trabajo.AutoScroll = True
+            TabControl_Importa.Width = Me.Width - 20
+            TabPage_Importa.Width = Me.Width - 60
+        End If
+        ComboBox_TipoMenu.SelectedIndex = 0
+        ' ComboBox_TipoMenu_SelectedIndexChanged shows this button, so it is hidden only after the
+        ' index has been set. SelectedIndex 0 needs at least one item in the list.
+        Boton_Aceptar.Visible = False
+        pError = 0
+        Boton_regresar.Enabled = True
+        Boton_Importar.Enabled = False
+        Boton_Dic.Enabled = False
+        Boton_Del.Enabled = False
+        Boton_primero.Enabled = False
+        Boton_ultimo.Enabled = False
+        Boton_next.Enabled = False
+        Boton_Antes.Enabled = False
+        Reposi_Colapse.Enabled = False
+        Reposi_Expande.Enabled = False
+        Proceso_Activo.Visible = False
+        TextBox_Strincon.Enabled = True
+        msgbarra_conf.Text = "  "
+        TabControl_Importa.Visible = True
+        ComboBox_Datasource.ResetText()
+
+    End Sub
+
+    Private Sub Boton_Dic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Boton_Del.Enabled = False
+        Boton_Importar.Enabled = False
+        If TabControl_Campos.Visible = True Then
+            TabControl_Campos.Visible = False
+        End If
+        Abredic()
+        DataGrid2.Visible = True
+    End Sub
+
+    Private Sub Reposi_Colapse_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        TreeView1.CollapseAll()
+    End Sub
+
+    Private Sub Reposi_Expande_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        TreeView1.ExpandAll()
+    End Sub
+
+    Private Sub Boton_Salir_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+        Salida_Conf()
+    End Sub
+    Private Sub Boton_regresar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        If Panel_Trabajo.Left = 1 Then
+            ' Restores the side-by-side layout beside the tree; a form 1366 wide gives 1036, 986
+            ' and 966. DoEvents lets the move paint before the tree is brought to the front.
+            Panel_Trabajo.Left = 296
+            Application.DoEvents()
+            TreeView1.BringToFront()
+            Panel_Trabajo.Width = Me.Width() - 330
+            TabControl_Importa.Width = Me.Width() - 380
+            TabPage_Importa.Width = Me.Width() - 400
+        End If
+        TreeView1.BackColor = Color.White
+        TreeView1.Enabled = True
+        pError = 0
+        TituloTablas.Visible = False
+        TextTituloTablas.Visible = False
+        Boton_Save.Enabled = False
+        TabControl_Importa.Visible = False
+        DataGrid_Estructura.Visible = False
+        ListBox1.Items.Clear()
+        ListBox1.Visible = False
+        TextBox_Tablaimporta.Text = " "
+        TextBox_Strincon.Text = " "
+        DataGrid_Estructura.Visible = False
+        DataGrid_Datos.Visible = False
+        Label_des.Visible = False
+        Label_Arbolmenu.Visible = False
+        TextBox_destabla.Visible = False
+        ComboBox_TipoMenu.Visible = False
+        Label_selectabla.Visible = False
+        Boton_Aceptar.Visible = False
+        Boton_verdata.Visible = False
+        Boton_cerrar_datagrid2.Visible = False
+        Label_tabla.Visible = True
+        TextBox_Tablaimporta.Visible = True
+        ListBox1.Enabled = True
+        DataGrid_Datos.Visible = False
+        Boton_Importar.Enabled = True
+        Boton_Antes.Enabled = False
+        Boton_next.Enabled = False
+        Boton_primero.Enabled = False
+        Boton_ultimo.Enabled = False
+        ' A visible TabControl_Campos means a single field is being edited; going back then
+        ' returns only to the dictionary grid, otherwise all the way to the menu tree.
+        If TabControl_Campos.Visible = False Then
+            DataGrid2.Visible = False
+            Boton_regresar.Enabled = False
+            Boton_Dic.Enabled = False
+            Boton_Del.Enabled = True
+            msgbarra_conf.Text = msg_selectclick
+            Proceso_Activo.Visible = False
+            Boton_Salir.Enabled = True
+        Else
+            TabControl_Campos.Visible = False
+            Boton_regresar.Enabled = True
+            Boton_Dic.Enabled = True
+            msgbarra_conf.Text = "  "
+        End If
+
+        ' These checks run after the branch above and override its Boton_Del and Boton_regresar
+        ' settings; the DataGrid2 check comes last so deletion stays off while the dictionary grid
+        ' is open.
+        If TreeView1.Visible = True Then
+            Boton_Del.Enabled = True
+            Boton_regresar.Enabled = False
+            Boton_Salir.Enabled = True
+            Reposi_Colapse.Enabled = True
+            Reposi_Expande.Enabled = True
+        Else
+            Boton_Del.Enabled = False
+        End If
+        If DataGrid2.Visible = True Then
+            Boton_Del.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub Boton_Del_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        ' Nothing is touched unless the user answers Yes.
+        If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            pError = 0
+            Dim SelectCmd7, DeleteCmd7, DeleteCmd8 As OleDbCommand
+            Dim scmd As String
+            Dim CommandText_del, CommandText_del1 As String
+            Try
+                ' Exclusive=YES makes the open fail while anyone else has BDMENU.dbc open; the
+                ' error is shown and pError = 1 stops the tree reload below.
+                Dim connection7 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=NO")  ' Abre Bases de datos menutree y xoledbcon
+                scmd = "SELECT * FROM menutree Where Text like ?"
+                SelectCmd7 = New OleDbCommand(scmd, connection7)
+                ' No wildcard is added, so LIKE matches the node text itself, with any % or _ in
+                ' it still acting as patterns.
+                SelectCmd7.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
+                connection7.Open()
+                'obtención del dato
+                Dim dr7 As OleDbDataReader = SelectCmd7.ExecuteReader()
+                ' Column 6 holds the set name that names the table files. When several entries
+                ' match, the last one wins; when none match, vSetConf keeps its earlier value.
+                While dr7.Read()
+                    vSetConf = Trim(dr7.GetValue(6))
+                End While
+                dr7.Close()
+                ' A FoxPro table is a .dbf file plus an optional .fpt memo file, so both are
+                ' removed. A failed file delete jumps to the Catch and the menutree row stays.
+                CommandText_del = pdirectory & "\DATABASE\" & vSetConf & ".dbf"
+                CommandText_del1 = pdirectory & "\DATABASE\" & vSetConf & ".fpt"
+                If System.IO.File.Exists(CommandText_del) Then
+                    System.IO.File.Delete(CommandText_del)
+                End If
+                If System.IO.File.Exists(CommandText_del1) Then
+                    System.IO.File.Delete(CommandText_del1)
+                End If
+                connection7.Close()
+
+                scmd = "DELETE FROM menutree Where Text like ?"
+                DeleteCmd7 = New OleDbCommand(scmd, connection7)
+                DeleteCmd7.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
+                connection7.Open()
+                DeleteCmd7.ExecuteNonQuery()
+                connection7.Close()
+            Catch ex7 As Exception
+                MsgBox(msg_error & Chr(13) & Chr(13) & ex7.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+                pError = 1
+            End Try
+
+            ' PACK rewrites menutree, so the form's other connection is released first.
+            If opendsnConf2.State <> ConnectionState.Closed Then
+                opendsnConf2.Close()
+            End If
+
+            Try
+                Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=YES")  ' Abre Bases de datos menutree y xoledbcon
+                ' In a FoxPro table DELETE only marks rows; PACK rewrites menutree to drop them
+                ' for good. It runs even when the delete above failed, and a failure here forces
+                ' the program to close through Salida.
+                DeleteCmd8 = New OleDbCommand("PACK menutree", connection8)
+                connection8.Open()
+                DeleteCmd8.ExecuteNonQuery()
+                connection8.Close()
+                msgbarra_conf.Text = msg_opergood
+            Catch ex8 As Exception
+                MsgBox(msg_requiereexit, MsgBoxStyle.Exclamation, "Info DBM4")
+                Salida()
+                Exit Sub
+            End Try
+            ' Both trees are cleared and Abresetdbf refills them, keeping this form and Form1
+            ' showing the same menu; skipped when the delete failed.
+            If pError = 0 Then
+                TreeView1.Nodes.Clear()
+                Form1.Treev1.Nodes.Clear()
+                Abresetdbf()
+                Form1.Treev1.ResumeLayout()
+                TreeView1.ResumeLayout()
+                Form1.Treev1.ExpandAll()
+                TreeView1.ExpandAll()
+                TreeView1.Visible = True
+                Boton_Dic.Enabled = False
+            End If
+        Else
+            msgbarra_conf.Text = msg_opercan
+        End If
+    End Sub
+
+    Private Sub Boton_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' EndEdit pushes the value still being edited in a bound control into the dataset;
+            ' without it HasChanges below would miss the last edit.
+            BSrcConf.EndEdit()
+            BSrcConf2.EndEdit()
+        Catch ex1 As Exception
+            MsgBox(msg_error & Chr(13) & Chr(13) & ex1.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+            Exit Sub
+        End Try
+        If dsConf.HasChanges = True Then ' Si hay cambios 
+            msgbarra_conf.Text = msg_espere
+            Application.DoEvents()
+            ' The field dictionary tables live in DATABASE\DBFOXPRO.dbc, while the menu lives in
+            ' SETDBF\BDMENU.dbc; vSetConf names the table inside the first.
+            pString2 = "Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"
+            Dim connection3 As New OleDbConnection(pString2)
+            Dim daConf As New OleDbDataAdapter("SELECT * FROM " & vSetConf, connection3)
+            Dim UpdateCmdConf As OleDbCommand
+
+            connection3.Open()
+            daConf.MissingSchemaAction = System.Data.MissingSchemaAction.AddWithKey
+            daConf.FillSchema(dsConf, SchemaType.Source, vSetConf)
+            ' OLE DB binds ? markers by position, not by name, so the Parameters.Add calls below
+            ' must follow the SET list in this exact order, with Orden last for the WHERE clause.
+            UpdateCmdConf = New OleDbCommand("UPDATE " & vSetConf & " SET encabezado = ?, utilizar = ?, consultar = ?, mayuscula = ?, acceso_no = ?, tipo = ?, origen = ?, atributos = ?," & "campo = ?, longuitud = ?, formato = ?, decimales = ?, redondear = ?, indicex = ?, archivo = ?, titulo = ?, conname = ?, conorigen = ?, conuser = ?, conpassw = ?, ubicacion = ? WHERE Orden = ?", connection3)
+            daConf.UpdateCommand = UpdateCmdConf
+
+            daConf.UpdateCommand.Parameters.Add("encabezado", OleDbType.Char, 30, "encabezado")
+            daConf.UpdateCommand.Parameters.Add("utilizar", OleDbType.Numeric, 1, "utilizar")
+            daConf.UpdateCommand.Parameters.Add("consultar", OleDbType.Numeric, 1, "consultar")
+            daConf.UpdateCommand.Parameters.Add("mayuscula", OleDbType.Numeric, 1, "mayuscula")
+            daConf.UpdateCommand.Parameters.Add("acceso_no", OleDbType.Numeric, 1, "acceso_no")
+            daConf.UpdateCommand.Parameters.Add("tipo", OleDbType.Char, 15, "tipo")
+            daConf.UpdateCommand.Parameters.Add("origen", OleDbType.Char, 200, "origen")
+            daConf.UpdateCommand.Parameters.Add("atributos", OleDbType.Char, 6, "atributos")
+            daConf.UpdateCommand.Parameters.Add("campo", OleDbType.Char, 60, "campo")
+            daConf.UpdateCommand.Parameters.Add("longuitud", OleDbType.Numeric, 3, "longuitud")
+            daConf.UpdateCommand.Parameters.Add("formato", OleDbType.Char, 4, "formato")
+            daConf.UpdateCommand.Parameters.Add("decimales", OleDbType.Numeric, 1, "decimales")
+            daConf.UpdateCommand.Parameters.Add("redondear", OleDbType.Numeric, 1, "redondear")
+            daConf.UpdateCommand.Parameters.Add("indicex", OleDbType.Char, 1, "indicex")
+            daConf.UpdateCommand.Parameters.Add("archivo", OleDbType.Char, 60, "archivo")
+            daConf.UpdateCommand.Parameters.Add("titulo", OleDbType.Char, 30, "titulo")
+            daConf.UpdateCommand.Parameters.Add("conname", OleDbType.Char, 20, "conname")
+            daConf.UpdateCommand.Parameters.Add("conorigen", OleDbType.Char, 50, "conorigen")
+            daConf.UpdateCommand.Parameters.Add("conuser", OleDbType.Char, 15, "conuser")
+            daConf.UpdateCommand.Parameters.Add("conpassw", OleDbType.Char, 10, "conpassw")
+            daConf.UpdateCommand.Parameters.Add("ubicacion", OleDbType.Char, 254, "ubicacion")
+            daConf.UpdateCommand.Parameters.Add("Orden", OleDbType.Numeric, 3, "Orden")
+            Try
+                daConf.Update(dsConf, vSetConf)
+                msgbarra_conf.Text = msg_opergood   ' Operación de actualización perfecta
+                TabControl_Campos.Focus()
+            Catch dbcon As Exception
+                MsgBox("Motivo del error: Otro Usuario puede estar trabajando con el mismo registro" & Chr(13) & _
+                        "Verifique e intentelo de nuevo " & Chr(13) & Chr(13) & _
+                        "ADVERTENCIA: Se volverán a cargar los datos con las ultimas actualizaciones y sus cambios se perderán   " & Chr(13) & Chr(13) & _
+                        "Recomendaciones: Para evitar este conflicto intente grabar sus cambios antes de pasar a otros registros   ", MsgBoxStyle.Critical, "Error detectado al actualizar los datos !!!")
+                ' Only when rows carry errors is the table reloaded, which discards the user's
+                ' edits as the message warns. The cursor is restored by row index, so it lands on
+                ' the same record only while row order is unchanged.
+                If dsConf.Tables(vSetConf).HasErrors Then
+
+                    pCols = DataGrid2.CurrentRow.Index
+                    dsConf.Clear()
+                    daConf.FillSchema(dsConf, SchemaType.Mapped, vSetConf)
+                    daConf.Fill(dsConf, vSetConf)
+                    Try
+                        BSrcConf.Position = pCols
+                    Catch dbp As Exception
+                        MsgBox("El registro que intentaba modificar ha sido eliminado por otro usuario", MsgBoxStyle.Exclamation, "Atención !")
+                    End Try
+                End If
+            End Try
+            connection3.Close()
+            ' Runs whether or not the update succeeded, so a rejected edit is not sent again by
+            ' the next save.
+            dsConf.AcceptChanges()
+        Else
+            msgbarra_conf.Text = msg_noupdate
+        End If
+        If dsConf3.HasChanges = True Then
+            Dim connection38 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+            Dim daConf3 As New OleDbDataAdapter("SELECT * FROM menutree", connection38)
+            Dim UpdateCmdConf As OleDbCommand
+            connection38.Open()
+            daConf3.MissingSchemaAction = System.Data.MissingSchemaAction.AddWithKey
+            daConf3.FillSchema(dsConf3, SchemaType.Source, "menutree")
+            ' The WHERE value is fixed to vSetConf rather than taken from each row, so every
+            ' changed row is written to the menutree entries of the current set.
+            UpdateCmdConf = New OleDbCommand("UPDATE menutree SET Key = ?, Parent = ?, Text = ?  WHERE trim(nameset) = ?", connection38)
+            daConf3.UpdateCommand = UpdateCmdConf
+            daConf3.UpdateCommand.Parameters.Add("Key", OleDbType.Numeric, 3, "Key")
+            daConf3.UpdateCommand.Parameters.Add("parent", OleDbType.Numeric, 3, "Parent")
+            daConf3.UpdateCommand.Parameters.Add("text", OleDbType.Char, 40, "Text")
+            daConf3.UpdateCommand.Parameters.Add("nameset", OleDbType.Char, 254).Value = Trim(vSetConf)
+            Try
+                daConf3.Update(dsConf3, "menutree")
+                msgbarra_conf.Text = msg_opergood   ' Operación de actualización perfecta
+                TabControl_Campos.Focus()
+                dsConf3.AcceptChanges()
+                ' After saving the menu, both trees are rebuilt from menutree so renamed or moved
+                ' entries show in this form and in Form1.
+                TreeView1.Nodes.Clear()
+                Form1.Treev1.Nodes.Clear()
+                Abresetdbf()
+                Form1.Treev1.ResumeLayout()
+                TreeView1.ResumeLayout()
+                TreeView1.ExpandAll()
+                Form1.Treev1.ExpandAll()
+            Catch dbcon As Exception
+                MsgBox(dbcon.Message)
+            End Try
+            connection38.Close()
+        End If
+    End Sub
+
+    Private Sub Boton_primero_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        BSrcConf.MoveFirst()
+        ' Textbox_indice shows the indicex value of the current record; "S" marks a key field,
+        ' shown by the check box and the key picture.
+        If Textbox_indice.Text = "S" Then
+            CheckBox_clave.Checked = True
+            PictureBox4.Visible = True
+        Else
+            CheckBox_clave.Checked = False
+            PictureBox4.Visible = False
+        End If
+        ' CurrentRow.Index is zero-based, so the first record shows as "Rec 1".
+        msgbarra_conf.Text = "Rec " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
+    End Sub
+
+    Private Sub Boton_Antes_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        BSrcConf.MovePrevious()
+        ' MovePrevious stays on the first record, so repeated presses keep showing "Rec No. 1".
+        If DataGrid2.CurrentRow.Index = 0 Then
+            msgbarra_conf.Text = "Rec No. 1"
+            If Textbox_indice.Text = "S" Then
+                CheckBox_clave.Checked = True
+                PictureBox4.Visible = True
+            Else
+                CheckBox_clave.Checked = False
+                PictureBox4.Visible = False
+            End If
+        Else
+            msgbarra_conf.Text = "Rec No. " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
+            If Textbox_indice.Text = "S" Then
+                CheckBox_clave.Checked = True
+            Else
+                CheckBox_clave.Checked = False
+            End If
+        End If
+    End Sub
+
+    Private Sub Boton_next_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        BSrcConf.MoveNext()
+        msgbarra_conf.Text = "Rec No. " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
+        If Textbox_indice.Text = "S" Then
+            CheckBox_clave.Checked = True
+            PictureBox4.Visible = True
+        Else
+            CheckBox_clave.Checked = False
+            PictureBox4.Visible = False
+        End If
+    End Sub
+
+    Private Sub Boton_ultimo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        BSrcConf.MoveLast()
+        If Textbox_indice.Text = "S" Then
+            CheckBox_clave.Checked = True
+            PictureBox4.Visible = True
+        Else
+            CheckBox_clave.Checked = False
+            PictureBox4.Visible = False
+        End If
+        msgbarra_conf.Text = "Rec No. " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
+    End Sub
+
+    Private Sub Menu_ConfigurarProcesos_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Abredic reports failure through pError, so it is cleared first and the setup screen is
+        ' only shown when it stays 0.
+        pError = 0
+
+        Abredic()
+        If pError = 0 Then
+            Reposi_Colapse.Enabled = False
+            Reposi_Expande.Enabled = False
+            If Me.Width <= 1366 Then
+                pWindow = Panel_Trabajo.Left   ' Posición actual
+                Panel_Trabajo.Width = Me.Width - 10
+                Panel_Trabajo.AutoScroll = True
+                TabControl_Importa.Width = Me.Width - 20
+                TabPage_Importa.Width = Me.Width - 60
+            End If
+            Boton_regresar.Enabled = True
+            Boton_Del.Enabled = False
+            Boton_Importar.Enabled = False
+            modifica_setup()
+        End If
+    End Sub
+
+    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    End Sub
+
+    Private Sub ComboBox_TipoMenu_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Boton_Aceptar.Visible = True
+    End Sub
+
+    Private Sub ComboBox_TipoMenu_MouseClick_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Boton_Aceptar.Visible = True
+    End Sub
+
+End Class

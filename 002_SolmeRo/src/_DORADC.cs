@@ -1,0 +1,24 @@
+namespace SolmeRo
+{
+    using System;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+    using System.Security;
+
+    /// <summary>
+    /// InterfaceType 2 is IDispatch-only, so members are bound by DispId at run time and their
+    /// order here carries no meaning.
+    /// </summary>
+    [ComImport, TypeLibType((short) 0x1010), Guid("92096211-97DF-11CF-9F27-02608C4BF3B5"), InterfaceType((short) 2)]
+    public interface _DORADC
+    {
+        [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(-552)]
+        void AboutBox();
+        [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(21)]
+        void UpdateRecord();
+        [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(-550)]
+        void Refresh();
+        [DispId(22), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
+        void UpdateControls();
+    }
+}
