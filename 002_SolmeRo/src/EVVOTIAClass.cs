@@ -28,5 +28,12 @@ namespace SolmeRo
         public virtual extern void UpdateRecord();
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(-550)]
         public virtual extern void Refresh();
+
+        public virtual extern event _DORADCEvents_ValidateEventHandler Validate;
+        public virtual extern event _DORADCEvents_RepositionEventHandler Reposition;
+        public virtual extern event _DORADCEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _DORADCEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _DORADCEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _DORADCEvents_ErrorEventHandler Error;
     }
 }
