@@ -137,7 +137,7 @@ Partial Public Class Form1
 
 #Region "Funciones de Botones y Menús"
 
-    Private Sub RegresaGrid2_Click(sender As Object, e As EventArgs)
+    Private Sub RegresaGrid2_Click(sender As Object, e As EventArgs) Handles RegresaGrid2.Click
         ' Commits the pending edit in the binding source into ds first; otherwise HasChanges would
         ' miss the last edited cell.
         DataGrid2.Height = pPointer
@@ -184,13 +184,13 @@ Partial Public Class Form1
         DataGrid1.Visible = True
     End Sub
 
-    Private Sub DataGrid2_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs)
+    Private Sub DataGrid2_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles DataGrid2.RowPostPaint
         If DataGrid2.Visible = False Then
             Exit Sub
         End If
     End Sub
 
-    Private Sub DataGrid1_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGrid1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid1.CellClick
         Dim iextension As Integer
         Dim strPath As String
         Menubotones.Enabled = True
@@ -241,7 +241,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGrid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGrid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid1.CellDoubleClick
         Dim iextension As Integer
         ' An empty or DBNull cell gives an empty string and goes straight to the edit form.
         If Len(RTrim(DataGrid1.CurrentCell.Value.ToString)) >= 1 Then
@@ -289,7 +289,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellClick
         ' A click in the detail grid hands the toolbar to the detail buttons and turns SaveGrid2
         ' off again, even after a delete has turned it on.
         Menubotones.Enabled = False
@@ -304,7 +304,7 @@ Partial Public Class Form1
         DataGrid2.ScrollBars = ScrollBars.Both
     End Sub
 
-    Private Sub DataGrid2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGrid2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellDoubleClick
         Dim iextension As Integer
         If Len(RTrim(DataGrid2.CurrentCell.Value.ToString)) >= 1 Then
             ' No Try here, unlike the master grid handler; an exception leaves this handler.
@@ -339,7 +339,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DelGrid2_Click(sender As Object, e As EventArgs)
+    Private Sub DelGrid2_Click(sender As Object, e As EventArgs) Handles DelGrid2.Click
         ' Deleting uses the pDEL permission but shows the same message as a refused modification.
         If Not pDEL Then
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
@@ -387,7 +387,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SaveGrid2_Click(sender As Object, e As EventArgs)
+    Private Sub SaveGrid2_Click(sender As Object, e As EventArgs) Handles SaveGrid2.Click
         Actualiza_Tabla()
     End Sub
 

@@ -5,7 +5,7 @@ Imports System.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public Sub Report_Excel_Multicols()
+    Public Sub Report_Excel_Multicols() Handles Report_Excel.Click
         Dim objExcel As Object
 
         ProgressBar1.Maximum = 150

@@ -14,7 +14,7 @@ Partial Public Class Form1
 
     Inherits System.Windows.Forms.Form
 
-    Private Sub Report_HTML_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Report_HTML_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Report_HTML.Click
         DataGrid1.Visible = False
         Dim selec_col, selec_toprow, xvar, xcadena2, Where_main1, where3, xlibre As String
         Dim where4, Longitud, archi, vsearch, where1, where2, formatted, where5, xopcion_txt As String
@@ -303,13 +303,13 @@ salte2:
     End Sub
 
 
-    Private Sub Report_PDF_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Report_PDF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Report_PDF.Click
         If pExporta = False Then
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             Exit Sub
         End If
     End Sub
-    Private Sub Report_texto_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Report_texto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Report_texto.Click
         If pExporta = False Then
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             Exit Sub
@@ -392,12 +392,12 @@ salte2:
     End Sub
 
 
-    Private Sub Save_Report_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Save_Report_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Save_Report.ButtonClick
         ' The main part of the split button only opens its drop-down, so the export format is
         ' always chosen from the menu.
         Save_Report.ShowDropDown()
     End Sub
-    Private Sub QReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub QReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QReportToolStripMenuItem.Click
         ' The query report is open to access levels 1 and 2. Setup and options are limited to
         ' level 1.
         If xAcceso > 2 Then
@@ -439,7 +439,7 @@ salte2:
         FormQReport.Show()
 
     End Sub
-    Private Sub VisorWebDocumentosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VisorWebDocumentosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VisorWebDocumentosToolStripMenuItem.Click
         Dim xcadena2 As String
         ' Opens the viewer on a blank page, leaving the user to type an address or open a saved
         ' report.
@@ -455,13 +455,13 @@ salte2:
         Form3.WebBrowser1.Width = Form3.Width - 30
         Form3.WebBrowser1.Height = Form3.Height - 90
     End Sub
-    Private Sub OptionsToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OptionsToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Opt.Click
         If xAcceso <> 1 Then
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             Exit Sub
         End If
     End Sub
-    Private Sub QWizard_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub QWizard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Asiste.Click
         If xAcceso <> 1 Then
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             Exit Sub
@@ -500,7 +500,7 @@ salte2:
         FormSetup.Visible = True
         FormSetup.Show()
     End Sub
-    Private Sub ImagenUser_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ImagenUser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImagenUser.Click
         pCiclo = 1
         ' Clears the previous credentials before the login window is shown again.
         LoginForm1.Username.Text = ""
@@ -508,7 +508,7 @@ salte2:
         LoginForm1.Show()
         LoginForm1.Username.Focus()
     End Sub
-    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGrid2.DataError
     End Sub
 
 End Class

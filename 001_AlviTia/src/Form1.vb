@@ -11,7 +11,11 @@ Imports Oracle.DataAccess.Client
 Partial Public Class Form1
    Inherits System.Windows.Forms.Form
 
-   Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   ' The dictionaries of the open set and of its detail.
+   Private campos_set As DataTable
+   Private campos_hijo As DataTable
+
+   Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
        ' With a table open, the button closes it and returns the toolbar to its initial state.
        ' Otherwise it calls Salida.
        If TabControl1.Visible Then
@@ -47,7 +51,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botondescartar.Click
        ' Extra controls exist only after the form view was built. Both this path and the grid path
        ' end with the grid hidden and the first tab selected.
        If TabPage1.Controls.Count > 2 Then
@@ -74,11 +78,11 @@ Partial Public Class Form1
        TabControl1.SelectedIndex = 0
    End Sub
 
-   Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
        Treev1.CollapseAll()
    End Sub
 
-   Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
        Treev1.ExpandAll()
    End Sub
 
@@ -86,7 +90,7 @@ Partial Public Class Form1
        InitializeComponent()
    End Sub
 
-   Private Sub Colores_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Colores_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Colores.Click
        ' AndAlso keeps the dialog from opening unless its branch applies. DataGrid1.Visible does
        ' not change between the two tests, so one click shows exactly one dialog: tab page colour
        ' in form view, alternating row colour in grid view.
@@ -100,7 +104,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub Letramas_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Letramas_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Letramas.Click
        Dim cnt As Integer
 
        ' Grid size grows one point per click up to 16. Headers use one point more, so 15 becomes
@@ -137,7 +141,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub Letramenos_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Letramenos_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Letramenos.Click
        Dim cnt As Integer
 
        ' Grid size shrinks one point per click down to 8. Unlike Letramas, headers get the same
@@ -175,7 +179,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub Fuentes_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Fuentes_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fuentes.Click
        If FontDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
           If (DataGrid1.Visible = False) And (TabPage1.Controls.Count > 4) Then
                 ' The chosen size is stored before the confirmation. Re-reading TabPage1.Font.Size
@@ -205,7 +209,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub Botondelete_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Botondelete_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botondelete.Click
        ' Deletion is refused unless pDEL allows it, and always refused for Excel sources.
        If (pDEL = False) Then
           MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
@@ -262,7 +266,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub GridCentrar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub GridCentrar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridCentrar.Click
        ' DataGridView throws if ColumnHeaderSelect is set while any column is Automatic-sortable.
        ' So the sort modes are cleared before the switch, and on the way back FullRowSelect is set
        ' before Automatic is restored.
@@ -285,7 +289,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub opcopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub opcopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opcopiar.Click
        ' Header text is included in the copy. If another process holds the clipboard,
        ' SetDataObject raises ExternalException and the copy is dropped with no message.
        DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
@@ -299,7 +303,7 @@ Partial Public Class Form1
           End Try
        End If
    End Sub
-   Private Sub CopiarSoloDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub CopiarSoloDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiarSoloDatos.Click
        ' Set the ClipBoardCopyMode property.
        DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
 
@@ -312,13 +316,13 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub DataGrid1_Sorted(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub DataGrid1_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid1.Sorted
        ' The status text shows the header of the column just sorted.
        pCols = Me.DataGrid1.SortedColumn.Index
        Textobarrainferior.Text = msg_sortby & "  " & RTrim(DataGrid1.Columns(pCols).HeaderText).ToUpper
    End Sub
 
-   Private Sub EliminarRegistrosSeleccionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub EliminarRegistrosSeleccionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminarRegistrosSeleccionados.Click
        'Opcion cuando se selecciona ROWS en vez de filas
        If DataGrid1.SelectedRows.Count > 1 Then
           If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -345,17 +349,17 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub SeleccionarTodosLosRegistros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub SeleccionarTodosLosRegistros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeleccionarTodosLosRegistros.Click
        DataGrid1.SelectAll()
    End Sub
 
-   Private Sub DeshacerSeleccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub DeshacerSeleccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeshacerSeleccion.Click
        ' The bulk-delete entry is disabled because no rows remain selected.
        DataGrid1.ClearSelection()
        EliminarRegistrosSeleccionados.Enabled = False
    End Sub
 
-   Private Sub DeshacerCambios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub DeshacerCambios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeshacerCambios.Click
        Try
           ' RejectChanges restores every edit and deletion on this table since the last
           ' AcceptChanges. The AcceptChanges that follows makes the current state the new
@@ -377,7 +381,7 @@ Partial Public Class Form1
        DeshacerCambios.Enabled = False
    End Sub
 
-   Private Sub Agrandar_Area_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Agrandar_Area_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Agrandar_Area.Click
        ' Toggling AutoScroll lets the user scroll form-view fields that extend past the page.
        If TabPage1.AutoScroll Then
           TabPage1.AutoScroll = False
@@ -386,28 +390,28 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub FondoColor_Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub FondoColor_Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FondoColor_Form1.Click
        If ColorDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
           BackColor = ColorDialog1.Color
           pcolordesk = ColorDialog1.Color.ToArgb
        End If
    End Sub
 
-   Private Sub Menu_Form1_Expandir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Menu_Form1_Expandir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Form1_Expandir.Click
        ' Stretch fills the form and ignores the aspect ratio.
        BackgroundImageLayout = ImageLayout.Stretch
    End Sub
 
-   Private Sub Menu_Form1_Centrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Menu_Form1_Centrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Form1_Centrar.Click
        ' Zoom keeps the aspect ratio and centres the image.
        BackgroundImageLayout = ImageLayout.Zoom
    End Sub
 
-   Private Sub Menu_Form1_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Menu_Form1_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Form1_Normal.Click
        BackgroundImageLayout = ImageLayout.None
    End Sub
 
-   Private Sub Menu_Form1_Buscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Menu_Form1_Buscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Form1_Buscar.Click
        ' The file dialog can change the current directory. It is restored after a successful pick
        ' so relative paths such as Iconos\172.ico and SETDBF\BDMENU.dbc still resolve.
        pdirectory = My.Computer.FileSystem.CurrentDirectory
@@ -425,7 +429,7 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub ComboMenu2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ComboMenu2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboMenu2.SelectedIndexChanged
        pWhere = ""
        xOpcion = "A"
        TabControlMulti.Visible = False
@@ -526,12 +530,12 @@ Partial Public Class Form1
        Form4.Close()
    End Sub
 
-   Private Sub DataGrid1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+   Private Sub DataGrid1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid1.CellEnter
        ' Entering any cell enables the whole button bar.
        Menubotones.Enabled = True
    End Sub
 
-   Private Sub MenuBotonR_Form1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+   Private Sub MenuBotonR_Form1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MenuBotonR_Form1.Opening
        If DataGrid1.Visible Or TabControl1.Visible Then
           ' The form's context menu is available only when neither the grid nor the tab control is
           ' showing.
@@ -541,19 +545,309 @@ Partial Public Class Form1
        End If
    End Sub
 
-   Private Sub QuitarImagenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub QuitarImagenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitarImagenToolStripMenuItem.Click
        Me.BackgroundImage = Nothing
        ' Clearing the path makes the next save store no background image.
        pimagendesk = ""
    End Sub
 
-   Private Sub DataGrid1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+   Private Sub DataGrid1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGrid1.RowPostPaint
        If DataGrid1.Visible = True Then
 
        End If
    End Sub
 
-   Private Sub ModGrid2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub ModGrid2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModGrid2.Click
        Call Modificar1()
+   End Sub
+
+   ''' <summary>
+   ''' The saved preferences (colours, background image, fonts) are applied and the menu tree is
+   ''' built from menutree.
+   ''' </summary>
+   Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+       If pcolordesk <> "" Then BackColor = Color.FromArgb(pcolordesk)
+       If pcolortab <> "" Then TabPage1.BackColor = Color.FromArgb(pcolortab)
+       If pcoloraltergrid <> "" Then DataGrid1.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(pcoloraltergrid)
+       If pcolortreeview <> "" Then Treev1.BackColor = Color.FromArgb(pcolortreeview)
+       If pimagendesk <> "" AndAlso IO.File.Exists(pimagendesk) Then
+          BackgroundImage = Image.FromFile(pimagendesk)
+          BackgroundImageLayout = ImageLayout.Zoom
+       End If
+       If pletragrids <> "" And pletragrid > 0 Then
+          DataGrid1.RowsDefaultCellStyle.Font = New Font(pletragrids, pletragrid, FontStyle.Regular)
+          DataGrid1.AlternatingRowsDefaultCellStyle.Font = DataGrid1.RowsDefaultCellStyle.Font
+          DataGrid1.ColumnHeadersDefaultCellStyle.Font = New Font(pletragrids, pletragrid + 1, FontStyle.Regular)
+       End If
+       If pletratab <> "" And pletracampo > 0 Then TabPage1.Font = New Font(pletratab, pletracampo)
+       Abresetdbf()
+       Treev1.ExpandAll()
+   End Sub
+
+   ''' <summary>
+   ''' Finds the set of the entry chosen in ComboMenu2 and reads its dictionary: the data's kind,
+   ''' file and table, the fields the user's level may see (in Orden) and the set's detail table.
+   ''' </summary>
+   Sub Armo_Pantalla()
+       Dim cn As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+       Dim cm As New OleDbCommand("SELECT nameset FROM menutree WHERE trim(Text) = ? AND Parent > 0", cn)
+       cm.Parameters.AddWithValue("Text", Trim(ComboMenu2.Text))
+       cn.Open()
+       vSet = Trim(cm.ExecuteScalar())
+       cm = New OleDbCommand("SELECT * FROM zrelaciones WHERE trim(proceso) = ?", cn)
+       cm.Parameters.AddWithValue("proceso", vSet)
+       Dim dr As OleDbDataReader = cm.ExecuteReader()
+       pRelation = 0
+       While dr.Read()
+          pRelation = pRelation + 1
+          If pRelation = 1 Then
+             ptabla1 = Trim(dr("tablapadre"))
+             pcampo1 = Trim(dr("clavepadre"))
+             ptabla2 = Trim(dr("tablahijo"))
+             pcampo2 = Trim(dr("clavehijo"))
+             pNamehijo = ptabla2
+             pRelatename = ptabla1 & "_" & ptabla2
+             pHijosPantalla = Trim(dr("titulohijo"))
+             hSet1 = Trim(dr("dicchijo"))
+          End If
+       End While
+       cn.Close()
+
+       campos_set = Lee_Diccionario(vSet)
+       Dim primero As DataRow = campos_set.Rows(0)
+       pTitulo = Trim(primero("titulo"))
+       pTipoConnect = Trim(primero("conname")).ToUpper
+       pPathFile = Trim(primero("ubicacion"))
+       pNamefile = Trim(primero("archivo"))
+       If pTipoConnect = "EXCEL" Then
+          pStringConnect = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & pPathFile & ";Extended Properties=""Excel 8.0;HDR=Yes;IMEX=1"""
+       Else
+          pStringConnect = "Provider=vfpoledb;Data Source=" & pPathFile & ";Exclusive=NO;NULL=NO"
+       End If
+       If pRelation > 0 Then campos_hijo = Lee_Diccionario(hSet1)
+   End Sub
+
+   ''' <summary>A set's dictionary, one row per field, in Orden.</summary>
+   Private Function Lee_Diccionario(ByVal dic As String) As DataTable
+       Dim tabla As New DataTable(dic)
+       Dim da As New OleDbDataAdapter("SELECT * FROM " & dic & " ORDER BY Orden", New OleDbConnection("Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"))
+       da.Fill(tabla)
+       Return tabla
+   End Function
+
+   ''' <summary>
+   ''' Fills ds with the set's data (the master table first, its detail after it, related), binds
+   ''' both grids and shows the columns the user's level may see under their captions.
+   ''' </summary>
+   Sub subabrir()
+       Try
+          BSrcDetails1.DataSource = Nothing
+          BSrc.DataSource = Nothing
+          DataGrid1.DataSource = Nothing
+          DataGrid2.DataSource = Nothing
+          ds.Relations.Clear()
+          ds.Tables.Clear()
+          Dim cn As New OleDbConnection(pStringConnect)
+          Dim da As New OleDbDataAdapter("SELECT * FROM " & pNamefile & pWhere, cn)
+          da.Fill(ds, pNamefile)
+          BSrc.DataSource = ds
+          BSrc.DataMember = pNamefile
+          DataGrid1.DataSource = BSrc
+          Columnas_Grid(DataGrid1, campos_set)
+          If pRelation > 0 Then
+             da = New OleDbDataAdapter("SELECT * FROM " & pNamehijo, cn)
+             da.Fill(ds, pNamehijo)
+             ds.Relations.Add(pRelatename, ds.Tables(pNamefile).Columns(pcampo1), ds.Tables(pNamehijo).Columns(pcampo2), False)
+             BSrcDetails1.DataSource = BSrc
+             BSrcDetails1.DataMember = pRelatename
+             DataGrid2.DataSource = BSrcDetails1
+             Columnas_Grid(DataGrid2, campos_hijo)
+             TabPageMulti1.Text = pHijosPantalla
+             DataGrid1.Height = TabControlMulti.Top - TabControl1.Top - 30
+             DataGrid2.Visible = True
+             TabControlMulti.Visible = True
+          Else
+             DataGrid1.Height = TabControl1.Height - 30
+          End If
+       Catch ex As Exception
+          MsgBox(msg_erroropen & vbCr & vbCr & ex.Message, MsgBoxStyle.Information, "Info DBM4")
+          pError = 1
+          Exit Sub
+       End Try
+       TabPage1.Text = pTitulo
+       TabControl1.Visible = True
+       DataGrid1.Visible = True
+       Textobarrainferior.Text = pTitulo & "  " & BSrc.Count.ToString
+       BotonModificar.Enabled = True
+       Botondelete.Enabled = True
+       Botonprimero.Enabled = True
+       Botonanterior.Enabled = True
+       Botonsiguiente.Enabled = True
+       Botonultimo.Enabled = True
+       GridCentrar.Enabled = True
+       Letramas.Enabled = True
+       Letramenos.Enabled = True
+       Fuentes.Enabled = True
+       Agrandar_Area.Enabled = True
+       Save_Report.Enabled = True
+       Colores.Enabled = True
+   End Sub
+
+   ''' <summary>Captions from encabezado; fields the user's level may not see are hidden.</summary>
+   Private Sub Columnas_Grid(ByVal grid As DataGridView, ByVal campos As DataTable)
+       For Each col As DataGridViewColumn In grid.Columns
+          col.Visible = False
+       Next
+       For Each campo As DataRow In campos.Rows
+          Dim col As DataGridViewColumn = grid.Columns(Trim(campo("campo")))
+          If col IsNot Nothing And campo("utilizar") = 1 And xAcceso <= campo("acceso_no") Then
+             col.HeaderText = Trim(campo("encabezado"))
+             col.DisplayIndex = grid.ColumnCount - 1
+             col.Visible = True
+          End If
+       Next
+   End Sub
+
+   ''' <summary>
+   ''' Writes the pending deletions, edits and additions of ds back to the set's data, each row
+   ''' found by the dictionary's key fields (indicex = "S").
+   ''' </summary>
+   Sub Actualiza_Tabla()
+       BSrc.EndEdit()
+       BSrcDetails1.EndEdit()
+       If Not ds.HasChanges Then
+          Textobarrainferior.Text = msg_noupdate
+          Exit Sub
+       End If
+       Dim cn As New OleDbConnection(pStringConnect)
+       Try
+          cn.Open()
+          Graba_Tabla(cn, ds.Tables(pNamefile), campos_set)
+          If pRelation > 0 Then Graba_Tabla(cn, ds.Tables(pNamehijo), campos_hijo)
+          cn.Close()
+       Catch ex As Exception
+          cn.Close()
+          MsgBox(msg_errorbd & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+          Exit Sub
+       End Try
+       ds.AcceptChanges()
+       xOpcion = " "
+       Botonaceptar.Enabled = False
+       SaveGrid2.Enabled = False
+       DeshacerCambios.Enabled = False
+       Textobarrainferior.Text = msg_opergood
+   End Sub
+
+   Private Sub Graba_Tabla(ByVal cn As OleDbConnection, ByVal tabla As DataTable, ByVal campos As DataTable)
+       Dim claves As New List(Of String)
+       For Each campo As DataRow In campos.Rows
+          If Trim(campo("indicex")) = "S" Then claves.Add(Trim(campo("campo")))
+       Next
+       Dim columnas As New List(Of String)
+       For Each col As DataColumn In tabla.Columns
+          columnas.Add(col.ColumnName)
+       Next
+       Dim dondeClave As String = " WHERE " & String.Join(" = ? AND ", claves) & " = ?"
+       For Each fila As DataRow In tabla.Rows
+          Dim cm As New OleDbCommand()
+          cm.Connection = cn
+          If fila.RowState = DataRowState.Deleted Then
+             cm.CommandText = "DELETE FROM " & tabla.TableName & dondeClave
+          ElseIf fila.RowState = DataRowState.Modified Then
+             cm.CommandText = "UPDATE " & tabla.TableName & " SET " & String.Join(" = ?, ", columnas) & " = ?" & dondeClave
+             For Each col As String In columnas
+                cm.Parameters.AddWithValue(col, fila(col))
+             Next
+          ElseIf fila.RowState = DataRowState.Added Then
+             cm.CommandText = "INSERT INTO " & tabla.TableName & " (" & String.Join(", ", columnas) & ") VALUES (" & String.Join(", ", columnas.Select(Function(c) "?")) & ")"
+             For Each col As String In columnas
+                cm.Parameters.AddWithValue(col, fila(col))
+             Next
+          Else
+             Continue For
+          End If
+          If fila.RowState <> DataRowState.Added Then
+             For Each clave As String In claves
+                cm.Parameters.AddWithValue(clave, fila(clave, DataRowVersion.Original))
+             Next
+          End If
+          cm.ExecuteNonQuery()
+       Next
+   End Sub
+
+   ''' <summary>
+   ''' The current record's form view: a label and an input control for each field of the set's
+   ''' dictionary that the user's level may see, bound to the record, as Modificar1 does for a
+   ''' detail record.
+   ''' </summary>
+   Sub Modificar()
+       If Not pMOD Then
+          MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
+          Exit Sub
+       End If
+       Dim pagina As Control = If(pRelation = 0, CType(TabPage1, Control), TabPageMulti1)
+       Dim i As Integer = 3
+       Do While i < pagina.Controls.Count
+          If pagina.Controls(i).Name.ToUpper <> "DATAGRID1" And pagina.Controls(i).Name.ToUpper <> "DATAGRID2" Then
+             pagina.Controls(i).Dispose()
+          Else
+             i = i + 1
+          End If
+       Loop
+       Treev1.Enabled = False
+       DataGrid1.Visible = False
+       If pRelation > 0 Then
+          DataGrid2.Visible = False
+          RegresaGrid2.Enabled = True
+          SaveGrid2.Enabled = True
+          ModGrid2.Enabled = False
+          pTopControl2 = TabControlMulti.Top
+          TabControlMulti.Dock = DockStyle.Top
+          TabControlMulti.Height = (Me.Height) - 130
+       End If
+       pHijos = 0
+       xOpcion = "M"
+       pLayout = "N"
+       Titulo_Set.Text = pTitulo
+       pTop = 60
+       pTabIndex = 10
+       For Each campo As DataRow In campos_set.Rows
+          If campo("utilizar") = 1 And xAcceso <= campo("acceso_no") Then
+             pTipocampo = Trim(campo("tipo"))
+             pGet = Trim(campo("nameobj"))
+             pCampo = Trim(campo("campo"))
+             pLonguitud = campo("longuitud")
+             pFormato = Trim(campo("formato"))
+             pDecimal = campo("decimales")
+             pOrigen = Trim(campo("origen"))
+             pAlto = campo("alto")
+             pAncho = campo("ancho")
+             pInmask = Trim(campo("inmask"))
+             pMayuscula = campo("mayuscula")
+             pEncabeza = Trim(campo("encabezado"))
+             ptexto = Trim(campo("ayuda"))
+             pTabIndex = pTabIndex + 1
+             creaLabel()
+             If pTipocampo = "TextBox" Then
+                creaTextBox()
+             ElseIf pTipocampo = "ComboBox" Then
+                creaComboBox()
+             ElseIf pTipocampo = "ListBox" Then
+                creaListBox()
+             ElseIf pTipocampo = "Imagen" Then
+                creaImage()
+             ElseIf pTipocampo = "File" Then
+                creaFile()
+             ElseIf pTipocampo = "Boolean" Then
+                creacheckBox()
+             End If
+             pTop = pTop + 35
+             If pFormato.ToUpper = "MEMO" Or pTipocampo = "Imagen" Then pTop = pTop + 100
+          End If
+       Next
+       Ajustes_Pantalla()
+       Botonaceptar.Enabled = True
+       DeshacerCambios.Enabled = True
+       Colores.Enabled = True
    End Sub
 End Class

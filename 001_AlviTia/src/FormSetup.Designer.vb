@@ -1778,4 +1778,103 @@ Partial Class FormSetup
         Me.PerformLayout()
 
     End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TextoConf_Barra As System.Windows.Forms.StatusStrip
+    Friend WithEvents ProgressBarSetup As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ArchivosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_ConfigurarProcesos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Importar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Menu_Salir As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label_SelectProviderCon As System.Windows.Forms.Label
+    Friend WithEvents TituloVerTabla As System.Windows.Forms.Label
+    Friend WithEvents Label_Textconect As System.Windows.Forms.Label
+    Friend WithEvents Button_Explora As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Tab_infocampos As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox_NivelUser As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_acceso As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_consulta As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_consulta As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_utilizar As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_utilizar As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_mayus As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_mayus As System.Windows.Forms.Label
+    Friend WithEvents TextBox_origen As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Origen As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Atributo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_atributo As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Control As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_Encabeza As System.Windows.Forms.TextBox
+    Friend WithEvents Label_tipo As System.Windows.Forms.Label
+    Friend WithEvents Label_encabeza As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_redondear As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_redondear As System.Windows.Forms.Label
+    Friend WithEvents TextBox_decimal As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox_format As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_longuitud As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_campo As System.Windows.Forms.TextBox
+    Friend WithEvents Label_decimal As System.Windows.Forms.Label
+    Friend WithEvents Label_format As System.Windows.Forms.Label
+    Friend WithEvents Label_long As System.Windows.Forms.Label
+    Friend WithEvents Label_campo As System.Windows.Forms.Label
+    Friend WithEvents Label_nametabla As System.Windows.Forms.Label
+    Friend WithEvents Tab_infodatacon As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_ubica As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label_Conorigen As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_conname As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_nametabla2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Conorigen As System.Windows.Forms.TextBox
+    Friend WithEvents Label_conname As System.Windows.Forms.Label
+    Friend WithEvents Tab_Related As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_dicchijo As System.Windows.Forms.TextBox
+    Friend WithEvents Label_related_dicchijo As System.Windows.Forms.Label
+    Friend WithEvents TextBox_titulohijo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_clavehijo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_tablahijo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_clavepadre As System.Windows.Forms.TextBox
+    Friend WithEvents Label_related_titulohijo As System.Windows.Forms.Label
+    Friend WithEvents Label_related_Clavehijo As System.Windows.Forms.Label
+    Friend WithEvents Label_Related_Tablahijo As System.Windows.Forms.Label
+    Friend WithEvents Label_Related_clavePadre As System.Windows.Forms.Label
+    Friend WithEvents Label_related_Tablapadre As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_related_procesos As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_tablapadre As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Relate_proceso As System.Windows.Forms.Label
+    Friend WithEvents Tab_MenuTreev As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox_Keyitem As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_keyitem As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Parentitem As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_parentitem As System.Windows.Forms.Label
+    Friend WithEvents Label_Textoitem As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Textoitem As System.Windows.Forms.TextBox
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Textobarratop As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Font As System.Drawing.Font
 End Class

@@ -58,7 +58,7 @@ Partial Public Class FormSetup
     Friend WithEvents DataGrid_Datos As System.Windows.Forms.DataGridView
     Friend WithEvents ComboBox_TipoMenu As System.Windows.Forms.ListBox
 
-    Private Sub ComboBox_Datasource_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Datasource_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Datasource.SelectedIndexChanged
 
         Dim plen1 As Integer
         Dim SelectCmd80 As OleDbCommand
@@ -131,11 +131,11 @@ Partial Public Class FormSetup
 
     End Sub
 
-    Private Sub ComboBox_TipoMenu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ComboBox_TipoMenu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_TipoMenu.KeyPress
         Boton_Aceptar.Visible = True
     End Sub
 
-    Private Sub TextBox_Strincon_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox_Strincon_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox_Strincon.MouseClick
         Boton_Testcon.Enabled = True
     End Sub
 
@@ -172,7 +172,7 @@ Partial Public Class FormSetup
 
     End Sub
 
-    Private Sub DataGridCampos_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridCampos_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridCampos.CellEnter
         If DataGridCampos.Visible = True Then
             Try
                 ' The index comes from DataGridCampos but the value from DataGrid2, so both grids
@@ -194,23 +194,23 @@ Partial Public Class FormSetup
     ''' When attached, an empty DataError handler stops the grid from showing its default error
     ''' dialog for values it cannot display or parse.
     ''' </summary>
-    Private Sub DataGrid_Datos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGrid_Datos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGrid_Datos.DataError
     End Sub
 
-    Private Sub DataGrid_Estructura_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGrid_Estructura_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGrid_Estructura.DataError
     End Sub
 
     Private Sub DataGrid1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
     End Sub
 
-    Private Sub DataGridCampos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGridCampos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridCampos.DataError
     End Sub
 
     ''' <summary>
     ''' On forms up to 1366 pixels wide the work panel is moved over the tree and widened so the
     ''' import tab fits.
     ''' </summary>
-    Private Sub Boton_Importar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Importar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Importar.Click
         If Me.Width <= 1366 Then
             TreeView1.SendToBack()
             pWindow = Panel_Trabajo.Left   ' Posición actual
@@ -246,7 +246,7 @@ Partial Public Class FormSetup
 
     End Sub
 
-    Private Sub Boton_Dic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Dic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Dic.Click
         Boton_Del.Enabled = False
         Boton_Importar.Enabled = False
         If TabControl_Campos.Visible = True Then
@@ -256,18 +256,18 @@ Partial Public Class FormSetup
         DataGrid2.Visible = True
     End Sub
 
-    Private Sub Reposi_Colapse_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Reposi_Colapse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reposi_Colapse.Click
         TreeView1.CollapseAll()
     End Sub
 
-    Private Sub Reposi_Expande_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Reposi_Expande_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reposi_Expande.Click
         TreeView1.ExpandAll()
     End Sub
 
-    Private Sub Boton_Salir_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Salir_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Salir.Click
         Salida_Conf()
     End Sub
-    Private Sub Boton_regresar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_regresar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_regresar.Click
 
         If Panel_Trabajo.Left = 1 Then
             ' Restores the side-by-side layout beside the tree; a form 1366 wide gives 1036, 986
@@ -345,7 +345,7 @@ Partial Public Class FormSetup
 
     End Sub
 
-    Private Sub Boton_Del_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Del.Click
 
         ' Nothing is touched unless the user answers Yes.
         If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
@@ -432,7 +432,7 @@ Partial Public Class FormSetup
         End If
     End Sub
 
-    Private Sub Boton_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Save.Click
         Try
             ' EndEdit pushes the value still being edited in a bound control into the dataset;
             ' without it HasChanges below would miss the last edit.
@@ -550,7 +550,7 @@ Partial Public Class FormSetup
         End If
     End Sub
 
-    Private Sub Boton_primero_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_primero_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_primero.Click
         BSrcConf.MoveFirst()
         ' Textbox_indice shows the indicex value of the current record; "S" marks a key field,
         ' shown by the check box and the key picture.
@@ -565,7 +565,7 @@ Partial Public Class FormSetup
         msgbarra_conf.Text = "Rec " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
     End Sub
 
-    Private Sub Boton_Antes_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_Antes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Antes.Click
         BSrcConf.MovePrevious()
         ' MovePrevious stays on the first record, so repeated presses keep showing "Rec No. 1".
         If DataGrid2.CurrentRow.Index = 0 Then
@@ -587,7 +587,7 @@ Partial Public Class FormSetup
         End If
     End Sub
 
-    Private Sub Boton_next_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_next_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_next.Click
         BSrcConf.MoveNext()
         msgbarra_conf.Text = "Rec No. " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
         If Textbox_indice.Text = "S" Then
@@ -599,7 +599,7 @@ Partial Public Class FormSetup
         End If
     End Sub
 
-    Private Sub Boton_ultimo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Boton_ultimo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_ultimo.Click
         BSrcConf.MoveLast()
         If Textbox_indice.Text = "S" Then
             CheckBox_clave.Checked = True
@@ -611,7 +611,7 @@ Partial Public Class FormSetup
         msgbarra_conf.Text = "Rec No. " & System.Convert.ToString(DataGrid2.CurrentRow.Index + 1)
     End Sub
 
-    Private Sub Menu_ConfigurarProcesos_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Menu_ConfigurarProcesos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_ConfigurarProcesos.Click
         ' Abredic reports failure through pError, so it is cleared first and the setup screen is
         ' only shown when it stays 0.
         pError = 0
@@ -634,15 +634,44 @@ Partial Public Class FormSetup
         End If
     End Sub
 
-    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGrid2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGrid2.DataError
     End Sub
 
-    Private Sub ComboBox_TipoMenu_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_TipoMenu_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_TipoMenu.SelectedIndexChanged
         Boton_Aceptar.Visible = True
     End Sub
 
-    Private Sub ComboBox_TipoMenu_MouseClick_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ComboBox_TipoMenu_MouseClick_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox_TipoMenu.MouseClick
         Boton_Aceptar.Visible = True
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' The data sources of xoledbcon, each as its ID in two digits, two spaces and its connection
+    ''' string, the form both SelectedIndexChanged handlers parse.
+    ''' </summary>
+    Private Sub FormSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim cn As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+        Dim cm As New OleDbCommand("SELECT * FROM xoledbcon ORDER BY ID", cn)
+        cn.Open()
+        Dim dr As OleDbDataReader = cm.ExecuteReader()
+        ComboBox_Datasource.Items.Clear()
+        While dr.Read()
+            ComboBox_Datasource.Items.Add(Format(dr("ID"), "00") & "  " & Trim(dr("Cadena")))
+        End While
+        cn.Close()
+    End Sub
+
+    Sub test_conecta()
+    End Sub
+
+    Sub Abredic()
+    End Sub
+
+    Sub modifica_setup()
     End Sub
 
 End Class

@@ -248,4 +248,46 @@ Module Module_Inicio
     Public pTopControl2 As Integer
     Public xAcceso As Integer
     Public img As System.Drawing.Image
+    ''' <summary>
+    ''' Builds Form1's and FormSetup's trees from menutree (the root, its groups, and the entries
+    ''' under their group) and lists the entries in Form1.ComboMenu2.
+    ''' </summary>
+    Public Sub Abresetdbf()
+        Dim cn As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+        Dim cm As New OleDbCommand("SELECT * FROM menutree ORDER BY Key, Parent", cn)
+        Dim grupos As New Dictionary(Of Integer, TreeNode())
+        cn.Open()
+        Dim dr As OleDbDataReader = cm.ExecuteReader()
+        Form1.Treev1.Nodes.Clear()
+        FormSetup.TreeView1.Nodes.Clear()
+        Form1.ComboMenu2.Items.Clear()
+        While dr.Read()
+            pnode = dr("Key")
+            pnode2 = dr("Parent")
+            ptexto = Trim(dr("Text"))
+            If pnode = 0 And pnode2 = 0 Then
+                n = Form1.Treev1.Nodes.Add(ptexto)
+                n2 = FormSetup.TreeView1.Nodes.Add(ptexto)
+            ElseIf pnode2 = 0 Then
+                grupos(pnode) = New TreeNode() {n.Nodes.Add(ptexto), n2.Nodes.Add(ptexto)}
+            ElseIf grupos.ContainsKey(pnode) Then
+                grupos(pnode)(0).Nodes.Add(ptexto)
+                grupos(pnode)(1).Nodes.Add(ptexto)
+                Form1.ComboMenu2.Items.Add(ptexto)
+            End If
+        End While
+        cn.Close()
+    End Sub
+
+    ''' <summary>Asks before closing the main window, which ends the program.</summary>
+    Public Sub Salida()
+        If MessageBox.Show(msg_salir, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            Form1.Close()
+        End If
+    End Sub
+
+    ''' <summary>Closes the setup window; the menu opens it again.</summary>
+    Public Sub Salida_Conf()
+        FormSetup.Hide()
+    End Sub
 End Module

@@ -25,4 +25,185 @@ Partial Module Modulo_Opciones_Iconos
     Public WithEvents FechaCalendar2 As New DateTimePicker
 
 
+    ''' <summary>The page the form view is built on, and the binding source of its record.</summary>
+    Private Function Pagina() As Control
+        If pRelation = 0 Then Return Form1.TabPage1
+        Return Form1.TabPageMulti1
+    End Function
+
+    Private Function Origen() As BindingSource
+        If pHijos = 1 Then Return BSrcDetails1
+        Return BSrc
+    End Function
+
+    ''' <summary>Places an input control at pTop, named pGet, with the field's help as tool tip.</summary>
+    Private Sub Coloca(ByVal campo As Control, ByVal izquierda As Integer, ByVal ancho As Integer, ByVal alto As Integer)
+        campo.Name = pGet
+        campo.Location = New Point(izquierda, pTop)
+        campo.Size = New Size(ancho, alto)
+        campo.TabIndex = pTabIndex
+        Pagina().Controls.Add(campo)
+        Dim ayuda As New ToolTip()
+        ayuda.SetToolTip(campo, ptexto)
+    End Sub
+
+    Public Sub creaLabel()
+        Dim etiqueta As New Label
+        etiqueta.Name = "Label" & pGet
+        etiqueta.Text = pEncabeza
+        etiqueta.Location = New Point(10, pTop + 3)
+        etiqueta.AutoSize = True
+        Pagina().Controls.Add(etiqueta)
+    End Sub
+
+    ''' <summary>
+    ''' DATE fields get a date picker, numbers a box that takes only numbers, a mask a masked box
+    ''' and memo fields a box of several lines.
+    ''' </summary>
+    Public Sub creaTextBox()
+        Dim campo As Control
+        If Trim(pFormato).ToUpper = "DATE" Then
+            Dim fecha As New DateTimePicker
+            fecha.Format = DateTimePickerFormat.Long
+            AddHandler fecha.CloseUp, AddressOf FechaCampo_closeup
+            fecha.DataBindings.Add("Value", Origen(), pCampo, True)
+            campo = fecha
+        ElseIf Trim(pFormato).ToUpper = "MEMO" Then
+            Dim memo As New TextBox
+            memo.Multiline = True
+            memo.ScrollBars = ScrollBars.Vertical
+            memo.DataBindings.Add("Text", Origen(), pCampo, True)
+            Coloca(memo, 150, pAncho, pAlto + 100)
+            Exit Sub
+        ElseIf Trim(pInmask) <> "" Then
+            Dim mascara As New MaskedTextBox(Trim(pInmask))
+            If Trim(pFormato).ToUpper = "NUME" Then
+                AddHandler mascara.KeyPress, AddressOf MyTextboxN_KeyPress
+            Else
+                AddHandler mascara.KeyPress, AddressOf MyTextbox_KeyPress
+            End If
+            mascara.DataBindings.Add("Text", Origen(), pCampo, True)
+            campo = mascara
+        ElseIf Trim(pFormato).ToUpper = "NUME" Then
+            Dim numero As New TextBox
+            numero.TextAlign = HorizontalAlignment.Right
+            AddHandler numero.KeyPress, AddressOf MyTextboxN_KeyPress
+            numero.DataBindings.Add("Text", Origen(), pCampo, True)
+            campo = numero
+        Else
+            Dim texto As New MaskedTextBox
+            texto.MaxLength = Math.Max(pLonguitud, 1)
+            If pMayuscula = 1 Then texto.TextMaskFormat = MaskFormat.IncludeLiterals
+            AddHandler texto.KeyPress, AddressOf MyTextbox_KeyPress
+            texto.DataBindings.Add("Text", Origen(), pCampo, True)
+            campo = texto
+        End If
+        Coloca(campo, 150, pAncho, 22)
+    End Sub
+
+    Public Sub creaComboBox()
+        Dim lista As New ComboBox
+        lista.Items.AddRange(Split(pOrigen, ","))
+        lista.DataBindings.Add("Text", Origen(), pCampo, True)
+        Coloca(lista, 150, pAncho, 22)
+    End Sub
+
+    Public Sub creaListBox()
+        Dim lista As New ListBox
+        lista.Items.AddRange(Split(pOrigen, ","))
+        lista.DataBindings.Add("SelectedItem", Origen(), pCampo, True)
+        Coloca(lista, 150, pAncho, pAlto)
+    End Sub
+
+    ''' <summary>Path box, browse button, view button and the picture, in that order.</summary>
+    Public Sub creaImage()
+        Dim ruta As New TextBox
+        ruta.DataBindings.Add("Text", Origen(), pCampo, True)
+        Coloca(ruta, 150, 300, 22)
+        Dim buscar As New Button
+        buscar.Name = "Image" & pGet
+        buscar.Text = "..."
+        buscar.Location = New Point(455, pTop)
+        buscar.Size = New Size(30, 22)
+        AddHandler buscar.Click, AddressOf BotonImage_Click
+        Pagina().Controls.Add(buscar)
+        Dim ver As New Button
+        ver.Name = "Image2" & pGet
+        ver.Text = "Ver"
+        ver.Location = New Point(490, pTop)
+        ver.Size = New Size(40, 22)
+        AddHandler ver.Click, AddressOf BotonImage2_Click
+        Pagina().Controls.Add(ver)
+        Dim foto As New PictureBox
+        foto.Name = "Picture" & pGet
+        foto.Location = New Point(540, pTop)
+        foto.Size = New Size(200, 150)
+        foto.SizeMode = PictureBoxSizeMode.Zoom
+        foto.BorderStyle = BorderStyle.FixedSingle
+        AddHandler foto.MouseClick, AddressOf MyImage_MouseClick
+        Pagina().Controls.Add(foto)
+    End Sub
+
+    ''' <summary>Path box, browse button ("File2") and open button ("File"), in that order.</summary>
+    Public Sub creaFile()
+        Dim ruta As New TextBox
+        ruta.DataBindings.Add("Text", Origen(), pCampo, True)
+        Coloca(ruta, 150, 300, 22)
+        Dim buscar As New Button
+        buscar.Name = "File2"
+        buscar.Text = "..."
+        buscar.Location = New Point(455, pTop)
+        buscar.Size = New Size(30, 22)
+        AddHandler buscar.Click, AddressOf BotonFile2_Click
+        Pagina().Controls.Add(buscar)
+        Dim abrir As New Button
+        abrir.Name = "File"
+        abrir.Text = "Abrir"
+        abrir.Location = New Point(490, pTop)
+        abrir.Size = New Size(50, 22)
+        AddHandler abrir.Click, AddressOf BotonFile_Click
+        Pagina().Controls.Add(abrir)
+    End Sub
+
+    Public Sub creacheckBox()
+        Dim marca As New CheckBox
+        marca.DataBindings.Add("Checked", Origen(), pCampo, True)
+        Coloca(marca, 150, 30, 22)
+    End Sub
+
+    ''' <summary>Enter moves to the next field.</summary>
+    Sub MyTextbox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyTextbox.KeyPress
+        KeyAscii = AscW(e.KeyChar)
+        If KeyAscii = 13 Then
+            e.Handled = True
+            Dim campo As Control = sender
+            campo.Parent.SelectNextControl(campo, True, True, False, True)
+        End If
+    End Sub
+
+    ''' <summary>Only digits, a sign, a decimal separator and editing keys get in.</summary>
+    Sub MyTextboxN_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyTextboxN.KeyPress
+        KeyAscii = AscW(e.KeyChar)
+        If Not (Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = "-"c Or e.KeyChar = "."c Or e.KeyChar = ","c) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>Each picture of the form view shows the image of its path box (three controls before it).</summary>
+    Public Sub Ajustes_Pantalla()
+        Dim hoja As Control = Pagina()
+        For i As Integer = 3 To hoja.Controls.Count - 1
+            Dim foto As PictureBox = TryCast(hoja.Controls(i), PictureBox)
+            If foto IsNot Nothing Then
+                Dim ruta As String = Trim(hoja.Controls(i - 3).Text)
+                If ruta <> "" AndAlso IO.File.Exists(ruta) Then
+                    foto.ImageLocation = ruta
+                Else
+                    foto.ImageLocation = Nothing
+                    foto.Image = Nothing
+                End If
+            End If
+        Next
+    End Sub
+
 End Module

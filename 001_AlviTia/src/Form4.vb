@@ -1,0 +1,3 @@
+Public Class Form4
+    Inherits System.Windows.Forms.Form
+End Class
