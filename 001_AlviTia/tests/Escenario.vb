@@ -1,0 +1,100 @@
+Imports System.IO
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Runs a test's steps as the program would: on a UI thread of their own (so the forms' default
+''' instances are new), in a fresh copy of the working folder, answering the modal windows that
+''' show on the way with the answers the test queued, and keeping the texts they showed.
+''' </summary>
+Friend Module Escenario
+    Public ReadOnly Mensajes As New List(Of String)
+    Private ReadOnly respuestas As New Queue(Of DialogResult)
+
+    Public ReadOnly Property Formas As AlviTia.My.MyProject.MyForms
+        Get
+            Return AlviTia.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub Responder(ParamArray resultados() As DialogResult)
+        For Each r As DialogResult In resultados
+            respuestas.Enqueue(r)
+        Next
+    End Sub
+
+    ''' <summary>Runs SQL on a database of the working folder, before or after the program uses it.</summary>
+    Public Function Sql(ByVal base As String, ByVal texto As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & base)
+            Dim nueva As Boolean = Not File.Exists(base)
+            cn.Open()
+            If nueva Then
+                Using script As New SqliteCommand(File.ReadAllText(base & ".sql"), cn)
+                    script.ExecuteNonQuery()
+                End Using
+            End If
+            Using cm As New SqliteCommand(texto, cn)
+                Return cm.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A start of the program; with otraVez the working folder of the previous one is kept.</summary>
+    Public Sub Ejecuta(ByVal pasos As Action, Optional ByVal antes As Action = Nothing, Optional ByVal otraVez As Boolean = False)
+        If Not otraVez Then
+            Dim carpeta As String = Path.Combine(Path.GetTempPath(), "alvitia-" & Guid.NewGuid().ToString("N"))
+            For Each sub_ As String In {"SETDBF", "DATABASE", "Iconos", "Images", "INFORMES"}
+                Directory.CreateDirectory(Path.Combine(carpeta, sub_))
+                For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, sub_))
+                    If Not f.EndsWith(".dbc") Then File.Copy(f, Path.Combine(carpeta, sub_, Path.GetFileName(f)))
+                Next
+            Next
+            Environment.CurrentDirectory = carpeta
+        End If
+        Mensajes.Clear()
+        respuestas.Clear()
+        If antes IsNot Nothing Then antes()
+        Dim fallo As Exception = Nothing
+        Dim hilo As New Thread(
+            Sub()
+                Dim reloj As New Windows.Forms.Timer With {.Interval = 50}
+                AddHandler reloj.Tick, AddressOf Responde
+                reloj.Start()
+                Try
+                    pasos()
+                Catch ex As Exception
+                    fallo = ex
+                End Try
+                reloj.Stop()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    f.Dispose()
+                Next
+            End Sub)
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+    End Sub
+
+    ''' <summary>Starts the program and logs in through the login window.</summary>
+    Public Sub Entra(ByVal usuario As String, ByVal clave As String)
+        Formas.LoginForm1.Show()
+        Formas.LoginForm1.Username.Text = usuario
+        Formas.LoginForm1.Password.Text = clave
+        Formas.LoginForm1.OK.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible Then
+                Dim texto As String = f.Text
+                For Each campo In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If campo.FieldType Is GetType(String) AndAlso campo.Name.Contains("text") Then texto = CStr(campo.GetValue(f))
+                Next
+                Mensajes.Add(texto)
+                f.DialogResult = If(respuestas.Count > 0, respuestas.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+End Module
