@@ -457,7 +457,7 @@ Partial Public Class Form1
        End If
        ' This path is relative, so it depends on the current directory restored in
        ' Menu_Form1_Buscar_Click.
-       BotonBuscar.Image = Image.FromFile("Iconos\172.ico")
+       BotonBuscar.Image = Image.FromFile(IO.Path.Combine("Iconos", "172.ico"))
 
        BotonAbrir.Enabled = True
        BotonBuscar.Enabled = True
@@ -652,6 +652,8 @@ Partial Public Class Form1
           da.Fill(ds, pNamefile)
           BSrc.DataSource = ds
           BSrc.DataMember = pNamefile
+          TabControl1.Visible = True
+          DataGrid1.Visible = True
           DataGrid1.DataSource = BSrc
           Columnas_Grid(DataGrid1, campos_set)
           If pRelation > 0 Then
@@ -660,12 +662,12 @@ Partial Public Class Form1
              ds.Relations.Add(pRelatename, ds.Tables(pNamefile).Columns(pcampo1), ds.Tables(pNamehijo).Columns(pcampo2), False)
              BSrcDetails1.DataSource = BSrc
              BSrcDetails1.DataMember = pRelatename
+             TabControlMulti.Visible = True
+             DataGrid2.Visible = True
              DataGrid2.DataSource = BSrcDetails1
              Columnas_Grid(DataGrid2, campos_hijo)
              TabPageMulti1.Text = pHijosPantalla
              DataGrid1.Height = TabControlMulti.Top - TabControl1.Top - 30
-             DataGrid2.Visible = True
-             TabControlMulti.Visible = True
           Else
              DataGrid1.Height = TabControl1.Height - 30
           End If
@@ -675,8 +677,6 @@ Partial Public Class Form1
           Exit Sub
        End Try
        TabPage1.Text = pTitulo
-       TabControl1.Visible = True
-       DataGrid1.Visible = True
        Textobarrainferior.Text = pTitulo & "  " & BSrc.Count.ToString
        BotonModificar.Enabled = True
        Botondelete.Enabled = True
