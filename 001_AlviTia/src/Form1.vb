@@ -712,7 +712,7 @@ Partial Public Class Form1
    ''' Writes the pending deletions, edits and additions of ds back to the set's data, each row
    ''' found by the dictionary's key fields (indicex = "S").
    ''' </summary>
-   Sub Actualiza_Tabla()
+   Sub Actualiza_Tabla() Handles Botonaceptar.Click
        BSrc.EndEdit()
        BSrcDetails1.EndEdit()
        If Not ds.HasChanges Then
