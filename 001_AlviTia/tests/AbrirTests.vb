@@ -1,10 +1,5 @@
 Public Class AbrirTests
 
-    Private Shared Sub Abre(ByVal entrada As String)
-        Formas.Form1.ComboMenu2.SelectedItem = entrada
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub ElegirUnaEntradaAbreSuConjuntoConElDetalle()
         Ejecuta(Sub()

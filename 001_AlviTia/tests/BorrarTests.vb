@@ -1,10 +1,5 @@
 Public Class BorrarTests
 
-    Private Shared Sub Abre(ByVal entrada As String)
-        Formas.Form1.ComboMenu2.SelectedItem = entrada
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function Clientes() As Long
         Return Sql("DATABASE/DBFOXPRO.dbc", "SELECT count(*) FROM clientes")
     End Function

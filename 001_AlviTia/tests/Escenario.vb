@@ -9,7 +9,7 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Friend Module Escenario
     Public ReadOnly Mensajes As New List(Of String)
-    Private ReadOnly respuestas As New Queue(Of DialogResult)
+    Private ReadOnly respuestas As New Queue(Of Object)
 
     Public ReadOnly Property Formas As AlviTia.My.MyProject.MyForms
         Get
@@ -17,8 +17,9 @@ Friend Module Escenario
         End Get
     End Property
 
-    Public Sub Responder(ParamArray resultados() As DialogResult)
-        For Each r As DialogResult In resultados
+    ''' <summary>Answers for the next modal windows: a DialogResult, or a file to choose in a file dialog.</summary>
+    Public Sub Responder(ParamArray resultados() As Object)
+        For Each r As Object In resultados
             respuestas.Enqueue(r)
         Next
     End Sub
@@ -85,6 +86,19 @@ Friend Module Escenario
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Opens a set by choosing its entry in ComboMenu2.</summary>
+    Public Sub Abre(ByVal entrada As String)
+        Formas.Form1.ComboMenu2.SelectedItem = entrada
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A double click on a cell of a grid, as the mouse gives it.</summary>
+    Public Sub DobleClic(ByVal grid As DataGridView, ByVal columna As String, ByVal fila As Integer)
+        grid.CurrentCell = grid(columna, fila)
+        Dim evento As New DataGridViewCellEventArgs(grid.Columns(columna).Index, fila)
+        grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {evento})
+    End Sub
+
     Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso f.Visible Then
@@ -93,7 +107,13 @@ Friend Module Escenario
                     If campo.FieldType Is GetType(String) AndAlso campo.Name.Contains("text") Then texto = CStr(campo.GetValue(f))
                 Next
                 Mensajes.Add(texto)
-                f.DialogResult = If(respuestas.Count > 0, respuestas.Dequeue(), DialogResult.OK)
+                Dim respuesta As Object = If(respuestas.Count > 0, respuestas.Dequeue(), DialogResult.OK)
+                If TypeOf respuesta Is String Then
+                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = respuesta
+                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
+                Else
+                    f.DialogResult = respuesta
+                End If
             End If
         Next
     End Sub
