@@ -109,6 +109,7 @@ Partial Module Modulo_Opciones_Iconos
 
                 i = i + 1
             End While
+        Else
             'Esto en el caso de multiregistro
             While i < Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPageMulti1.Controls(i).Focused = True Then
@@ -151,6 +152,7 @@ Partial Module Modulo_Opciones_Iconos
                 End If
                 i = i + 1
             End While
+        Else
             While i <> Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPageMulti1.Controls(i).Name = "File" Then
                     Dim P As New Process
@@ -187,7 +189,8 @@ Partial Module Modulo_Opciones_Iconos
                 End If
                 i = i + 1
             End While
-            While i <> Form1.TabPage1.Controls.Count
+        Else
+            While i <> Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPageMulti1.Controls(i).Name = "File2" Then
                     If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         Form1.TabPageMulti1.Controls(i - 1).Text = Form1.OpenFileDialog1.FileName

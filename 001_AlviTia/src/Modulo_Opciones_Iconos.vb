@@ -66,13 +66,13 @@ Partial Module Modulo_Opciones_Iconos
             Dim fecha As New DateTimePicker
             fecha.Format = DateTimePickerFormat.Long
             AddHandler fecha.CloseUp, AddressOf FechaCampo_closeup
-            fecha.DataBindings.Add("Value", Origen(), pCampo, True)
+            fecha.DataBindings.Add("Value", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
             campo = fecha
         ElseIf Trim(pFormato).ToUpper = "MEMO" Then
             Dim memo As New TextBox
             memo.Multiline = True
             memo.ScrollBars = ScrollBars.Vertical
-            memo.DataBindings.Add("Text", Origen(), pCampo, True)
+            memo.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
             Coloca(memo, 150, pAncho, pAlto + 100)
             Exit Sub
         ElseIf Trim(pInmask) <> "" Then
@@ -82,20 +82,20 @@ Partial Module Modulo_Opciones_Iconos
             Else
                 AddHandler mascara.KeyPress, AddressOf MyTextbox_KeyPress
             End If
-            mascara.DataBindings.Add("Text", Origen(), pCampo, True)
+            mascara.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
             campo = mascara
         ElseIf Trim(pFormato).ToUpper = "NUME" Then
             Dim numero As New TextBox
             numero.TextAlign = HorizontalAlignment.Right
             AddHandler numero.KeyPress, AddressOf MyTextboxN_KeyPress
-            numero.DataBindings.Add("Text", Origen(), pCampo, True)
+            numero.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
             campo = numero
         Else
             Dim texto As New MaskedTextBox
             texto.MaxLength = Math.Max(pLonguitud, 1)
             If pMayuscula = 1 Then texto.TextMaskFormat = MaskFormat.IncludeLiterals
             AddHandler texto.KeyPress, AddressOf MyTextbox_KeyPress
-            texto.DataBindings.Add("Text", Origen(), pCampo, True)
+            texto.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
             campo = texto
         End If
         Coloca(campo, 150, pAncho, 22)
@@ -104,21 +104,23 @@ Partial Module Modulo_Opciones_Iconos
     Public Sub creaComboBox()
         Dim lista As New ComboBox
         lista.Items.AddRange(Split(pOrigen, ","))
-        lista.DataBindings.Add("Text", Origen(), pCampo, True)
+        lista.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(lista, 150, pAncho, 22)
     End Sub
 
     Public Sub creaListBox()
         Dim lista As New ListBox
         lista.Items.AddRange(Split(pOrigen, ","))
-        lista.DataBindings.Add("SelectedItem", Origen(), pCampo, True)
+        lista.DataBindings.Add("SelectedItem", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        ' SelectedItem has no change event of its own, so the choice is written when the index changes.
+        AddHandler lista.SelectedIndexChanged, Sub(s, e) lista.DataBindings(0).WriteValue()
         Coloca(lista, 150, pAncho, pAlto)
     End Sub
 
     ''' <summary>Path box, browse button, view button and the picture, in that order.</summary>
     Public Sub creaImage()
         Dim ruta As New TextBox
-        ruta.DataBindings.Add("Text", Origen(), pCampo, True)
+        ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(ruta, 150, 300, 22)
         Dim buscar As New Button
         buscar.Name = "Image" & pGet
@@ -139,6 +141,7 @@ Partial Module Modulo_Opciones_Iconos
         foto.Location = New Point(540, pTop)
         foto.Size = New Size(200, 150)
         foto.SizeMode = PictureBoxSizeMode.Zoom
+        foto.WaitOnLoad = True
         foto.BorderStyle = BorderStyle.FixedSingle
         AddHandler foto.MouseClick, AddressOf MyImage_MouseClick
         Pagina().Controls.Add(foto)
@@ -147,7 +150,7 @@ Partial Module Modulo_Opciones_Iconos
     ''' <summary>Path box, browse button ("File2") and open button ("File"), in that order.</summary>
     Public Sub creaFile()
         Dim ruta As New TextBox
-        ruta.DataBindings.Add("Text", Origen(), pCampo, True)
+        ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(ruta, 150, 300, 22)
         Dim buscar As New Button
         buscar.Name = "File2"
@@ -167,7 +170,7 @@ Partial Module Modulo_Opciones_Iconos
 
     Public Sub creacheckBox()
         Dim marca As New CheckBox
-        marca.DataBindings.Add("Checked", Origen(), pCampo, True)
+        marca.DataBindings.Add("Checked", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(marca, 150, 30, 22)
     End Sub
 
@@ -195,6 +198,7 @@ Partial Module Modulo_Opciones_Iconos
         For i As Integer = 3 To hoja.Controls.Count - 1
             Dim foto As PictureBox = TryCast(hoja.Controls(i), PictureBox)
             If foto IsNot Nothing Then
+                hoja.Controls(i - 3).DataBindings(0).ReadValue()
                 Dim ruta As String = Trim(hoja.Controls(i - 3).Text)
                 If ruta <> "" AndAlso IO.File.Exists(ruta) Then
                     foto.ImageLocation = ruta

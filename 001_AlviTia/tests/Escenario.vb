@@ -95,16 +95,26 @@ Friend Module Escenario
     ''' <summary>A double click on a cell of a grid, as the mouse gives it.</summary>
     Public Sub DobleClic(ByVal grid As DataGridView, ByVal columna As String, ByVal fila As Integer)
         grid.CurrentCell = grid(columna, fila)
-        Dim evento As New DataGridViewCellEventArgs(grid.Columns(columna).Index, fila)
-        grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {evento})
+        Dim celda As New DataGridViewCellEventArgs(grid.Columns(columna).Index, fila)
+        Evento(grid, "OnCellDoubleClick", celda)
     End Sub
+
+    ''' <summary>Raises a protected On... event method of a control, as the input would.</summary>
+    Public Sub Evento(ByVal control As Control, ByVal metodo As String, ByVal argumentos As EventArgs)
+        control.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {argumentos})
+    End Sub
+
+    ''' <summary>The form view's control named nombre on a page.</summary>
+    Public Function Campo(ByVal pagina As Control, ByVal nombre As String) As Control
+        Return pagina.Controls.Cast(Of Control)().Single(Function(c) c.Name = nombre)
+    End Function
 
     Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso f.Visible Then
                 Dim texto As String = f.Text
-                For Each campo In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    If campo.FieldType Is GetType(String) AndAlso campo.Name.Contains("text") Then texto = CStr(campo.GetValue(f))
+                For Each dato In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If dato.FieldType Is GetType(String) AndAlso dato.Name.Contains("text") Then texto = CStr(dato.GetValue(f))
                 Next
                 Mensajes.Add(texto)
                 Dim respuesta As Object = If(respuestas.Count > 0, respuestas.Dequeue(), DialogResult.OK)
