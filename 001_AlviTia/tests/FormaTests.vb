@@ -149,4 +149,35 @@ Public Class FormaTests
                     Assert.Null(foto.ImageLocation)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LetraYColorActuanSobreLaFichaSinDetalle()
+        Ejecuta(Sub()
+                    Entra("admin", "admin1")
+                    Abre("Pedidos")
+                    Dim f As AlviTia.Form1 = Formas.Form1
+                    DobleClic(f.DataGrid1, "articulo", 0)
+                    Dim p As Control = f.TabPage1
+                    Assert.Equal("Tornillos 4mm", Campo(p, "Getarticulo").Text)
+                    Dim fecha As DateTimePicker = Campo(p, "Getfecha")
+                    fecha.Focus()
+                    Evento(fecha, "OnCloseUp", EventArgs.Empty)
+                    Assert.Equal(DateTimePickerFormat.Short, fecha.Format)
+                    f.Letramas.PerformClick()
+                    Assert.Equal(10, p.Font.Size)
+                    f.FontDialog1.Font = New Font("Arial", 18)
+                    Responder(DialogResult.OK, DialogResult.No)
+                    f.Fuentes.PerformClick()
+                    Assert.Equal("Confirma la operacion?", Mensajes.Last())
+                    Assert.Equal(10, p.Font.Size)
+                    Responder(DialogResult.OK, DialogResult.Yes)
+                    f.Fuentes.PerformClick()
+                    Assert.Equal(18, p.Font.Size)
+                    f.ColorDialog1.Color = Color.Blue
+                    Responder(DialogResult.OK)
+                    f.Colores.PerformClick()
+                    Assert.Equal(Color.Blue.ToArgb(), p.BackColor.ToArgb())
+                    Assert.Equal(Color.Blue.ToArgb().ToString(), pcolortab)
+                End Sub)
+    End Sub
 End Class
