@@ -665,13 +665,137 @@ Partial Public Class FormSetup
         cn.Close()
     End Sub
 
+    ''' <summary>
+    ''' Opens TextBox_Strincon's connection as kind pTipoConnect (OLEDB and EXCEL through OLE DB,
+    ''' MYSQL through MySqlClient) and lists its tables in ListBox1.
+    ''' </summary>
     Sub test_conecta()
+        ListBox1.Items.Clear()
+        Try
+            Dim tablas As DataTable
+            If Trim(pTipoConnect).ToUpper = "MYSQL" Then
+                Using cn As New MySqlConnection(Trim(TextBox_Strincon.Text))
+                    cn.Open()
+                    tablas = cn.GetSchema("Tables")
+                End Using
+            Else
+                Using cn As New OleDbConnection(Trim(TextBox_Strincon.Text))
+                    cn.Open()
+                    tablas = cn.GetSchema("Tables")
+                End Using
+            End If
+            For Each tabla As DataRow In tablas.Rows
+                If Not tabla("TABLE_NAME").ToString.StartsWith("sqlite_") Then ListBox1.Items.Add(tabla("TABLE_NAME"))
+            Next
+            ListBox1.Visible = True
+            Label_selectabla.Visible = True
+            msgbarra_conf.Text = msg_opergood
+        Catch ex As Exception
+            msgbarra_conf.Text = msg_erroropen & ": " & ex.Message
+        End Try
     End Sub
 
+    ''' <summary>
+    ''' The dictionary of the entry selected in the tree, in Orden, into dsConf and DataGrid2; with
+    ''' no entry selected it says so and sets pError.
+    ''' </summary>
     Sub Abredic()
+        If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level < 2 Then
+            msgbarra_conf.Text = msg_selectclick
+            MsgBox(msg_selectclick, MsgBoxStyle.Information, "Info DBM4")
+            pError = 1
+            Exit Sub
+        End If
+        Try
+            Dim cn As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+            Dim cm As New OleDbCommand("SELECT nameset FROM menutree WHERE trim(Text) = ?", cn)
+            cm.Parameters.AddWithValue("Text", Trim(TreeView1.SelectedNode.Text))
+            cn.Open()
+            vSetConf = Trim(cm.ExecuteScalar())
+            cn.Close()
+            BSrcConf.DataSource = Nothing
+            dsConf.Tables.Clear()
+            Dim da As New OleDbDataAdapter("SELECT * FROM " & vSetConf & " ORDER BY Orden", New OleDbConnection("Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"))
+            da.Fill(dsConf, vSetConf)
+        Catch ex As Exception
+            MsgBox(msg_notdicopen & vbCr & vbCr & ex.Message, MsgBoxStyle.Information, "Info DBM4")
+            pError = 1
+            Exit Sub
+        End Try
+        BSrcConf.DataSource = dsConf
+        BSrcConf.DataMember = vSetConf
+        DataGrid2.DataSource = BSrcConf
+        Proceso_Activo.Text = TreeView1.SelectedNode.Text
+        Proceso_Activo.Visible = True
+        Boton_regresar.Enabled = True
+        msgbarra_conf.Text = "Rec No. 1"
     End Sub
 
+    ''' <summary>
+    ''' Shows the field attributes of the current dictionary row, its connection, the set's
+    ''' relations (zrelaciones) and its menu row (menutree), each control bound to its column.
+    ''' </summary>
     Sub modifica_setup()
+        Dim cn As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+        Dim da As New OleDbDataAdapter("SELECT * FROM zrelaciones WHERE trim(proceso) = ?", cn)
+        da.SelectCommand.Parameters.AddWithValue("proceso", vSetConf)
+        BSrcConf2.DataSource = Nothing
+        dsConf2.Tables.Clear()
+        da.Fill(dsConf2, "zrelaciones")
+        BSrcConf2.DataSource = dsConf2
+        BSrcConf2.DataMember = "zrelaciones"
+        da = New OleDbDataAdapter("SELECT * FROM menutree WHERE trim(nameset) = ?", cn)
+        da.SelectCommand.Parameters.AddWithValue("nameset", vSetConf)
+        dsConf3.Tables.Clear()
+        da.Fill(dsConf3, "menutree")
+
+        Dim columnas() As String = {"campo", "longuitud", "formato", "decimales", "indicex", "encabezado", "tipo", "atributos", "origen", "acceso_no", "ubicacion", "conname", "conorigen"}
+        Dim textos() As Control = {TextBox_campo, TextBox_longuitud, ComboBox_format, TextBox_decimal, Textbox_indice, TextBox_Encabeza, ComboBox_Control, ComboBox_Atributo, TextBox_origen, ComboBox_NivelUser, TextBox_ubica, ComboBox_conname, TextBox_Conorigen}
+        For i As Integer = 0 To textos.Length - 1
+            Enlaza(textos(i), "Text", BSrcConf, columnas(i))
+        Next
+        Enlaza(CheckBox_redondear, "Checked", BSrcConf, "redondear")
+        Enlaza(CheckBox_mayus, "Checked", BSrcConf, "mayuscula")
+        Enlaza(CheckBox_utilizar, "Checked", BSrcConf, "utilizar")
+        Enlaza(CheckBox_consulta, "Checked", BSrcConf, "consultar")
+        columnas = {"tablapadre", "clavepadre", "tablahijo", "clavehijo", "titulohijo", "dicchijo"}
+        textos = {TextBox_tablapadre, TextBox_clavepadre, TextBox_tablahijo, TextBox_clavehijo, TextBox_titulohijo, TextBox_dicchijo}
+        For i As Integer = 0 To textos.Length - 1
+            Enlaza(textos(i), "Text", BSrcConf2, columnas(i))
+        Next
+        Enlaza(ComboBox_Keyitem, "Text", dsConf3.Tables("menutree"), "Key")
+        Enlaza(ComboBox_Parentitem, "Text", dsConf3.Tables("menutree"), "Parent")
+        Enlaza(TextBox_Textoitem, "Text", dsConf3.Tables("menutree"), "Text")
+        ' The menu row has no binding source for Boton_Save to end its edit, so each change ends it.
+        For Each control As Control In {ComboBox_Keyitem, ComboBox_Parentitem, TextBox_Textoitem}
+            AddHandler control.DataBindings(0).BindingComplete, AddressOf Fin_Edicion_Menu
+        Next
+        DataGridCampos.DataSource = BSrcConf
+        Label_nametabla.Text = vSetConf
+        Label_nametabla2.Text = vSetConf
+        TabControl_Campos.Visible = True
+        TabControl_Campos.BringToFront()
+        Boton_Save.Enabled = True
+        Boton_primero.Enabled = True
+        Boton_Antes.Enabled = True
+        Boton_next.Enabled = True
+        Boton_ultimo.Enabled = True
+        Boton_primero_Click(Boton_primero, EventArgs.Empty)
+    End Sub
+
+    Private Sub Fin_Edicion_Menu(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+        If e.BindingCompleteContext = BindingCompleteContext.DataSourceUpdate Then BindingContext(dsConf3.Tables("menutree")).EndCurrentEdit()
+    End Sub
+
+    Private Sub Enlaza(ByVal control As Control, ByVal propiedad As String, ByVal origen As Object, ByVal columna As String)
+        control.DataBindings.Clear()
+        control.DataBindings.Add(propiedad, origen, columna, True, DataSourceUpdateMode.OnPropertyChanged)
+    End Sub
+
+    ''' <summary>An entry (not the root or a group) chosen in the tree can be configured or deleted.</summary>
+    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        Boton_Dic.Enabled = e.Node.Level >= 2
+        Boton_Del.Enabled = e.Node.Level >= 2
     End Sub
 
 End Class

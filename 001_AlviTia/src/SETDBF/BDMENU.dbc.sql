@@ -1,11 +1,11 @@
 -- Menu database (SETDBF\BDMENU.dbc): menu tree, data sources, preferences, users, relations.
 CREATE TABLE menutree (Key INTEGER, Parent INTEGER, Text VARCHAR(40), tipomenu VARCHAR(20), descripcion VARCHAR(60), archivo VARCHAR(60), nameset VARCHAR(254));
-INSERT INTO menutree VALUES (0, 0, 'Menu Principal', 'Menu', '', '', '');
-INSERT INTO menutree VALUES (1, 0, 'Gestion', 'Menu', 'Clientes y pedidos', '', '');
-INSERT INTO menutree VALUES (2, 0, 'Consultas', 'Menu', 'Hojas de calculo', '', '');
-INSERT INTO menutree VALUES (1, 1, 'Clientes', 'Proceso', 'Clientes con sus pedidos', 'clientes', 'dic_clientes');
-INSERT INTO menutree VALUES (1, 2, 'Pedidos', 'Proceso', 'Pedidos de clientes', 'pedidos', 'dic_pedidos');
-INSERT INTO menutree VALUES (2, 1, 'Tarifas', 'Proceso', 'Tarifas en Excel', 'tarifas.xls', 'dic_tarifas');
+INSERT INTO menutree VALUES (0, 0, 'Menu Principal', 'General', '', '', '');
+INSERT INTO menutree VALUES (1, 0, 'Gestion', 'General', 'Clientes y pedidos', '', '');
+INSERT INTO menutree VALUES (2, 0, 'Consultas', 'General', 'Hojas de calculo', '', '');
+INSERT INTO menutree VALUES (1, 1, 'Clientes', 'Procesos', 'Clientes con sus pedidos', 'clientes', 'dic_clientes');
+INSERT INTO menutree VALUES (1, 2, 'Pedidos', 'Procesos', 'Pedidos de clientes', 'pedidos', 'dic_pedidos');
+INSERT INTO menutree VALUES (2, 1, 'Tarifas', 'Procesos', 'Tarifas en Excel', 'tarifas.xls', 'dic_tarifas');
 
 CREATE TABLE xoledbcon (ID INTEGER, Nombre VARCHAR(40), Tipo VARCHAR(10), Cadena VARCHAR(254));
 INSERT INTO xoledbcon VALUES (1, 'Datos FoxPro', 'OLEDB', 'Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO');
