@@ -99,4 +99,18 @@ Public Class InicioTests
                     Assert.True(Formas.Form1.Visible)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ConsultasEInformesSeAbrenDesdeElNivelDos()
+        Ejecuta(Sub()
+                    Entra("consulta", "consulta1")
+                    Formas.Form1.QReportToolStripMenuItem.PerformClick()
+                    Assert.Equal("No tiene permiso para esta operacion", Mensajes.Single())
+                    Assert.False(Formas.FormQReport.Visible)
+                    Entra("admin", "admin1")
+                    Formas.Form1.QReportToolStripMenuItem.PerformClick()
+                    Assert.True(Formas.FormQReport.Visible)
+                    Assert.Equal(1, Formas.FormQReport.Opacity)
+                End Sub)
+    End Sub
 End Class
