@@ -627,14 +627,6 @@ Partial Public Class Form1
        If pRelation > 0 Then campos_hijo = Lee_Diccionario(hSet1)
    End Sub
 
-   ''' <summary>A set's dictionary, one row per field, in Orden.</summary>
-   Private Function Lee_Diccionario(ByVal dic As String) As DataTable
-       Dim tabla As New DataTable(dic)
-       Dim da As New OleDbDataAdapter("SELECT * FROM " & dic & " ORDER BY Orden", New OleDbConnection("Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"))
-       da.Fill(tabla)
-       Return tabla
-   End Function
-
    ''' <summary>
    ''' Fills ds with the set's data (the master table first, its detail after it, related), binds
    ''' both grids and shows the columns the user's level may see under their captions.

@@ -715,8 +715,7 @@ Partial Public Class FormSetup
             cn.Close()
             BSrcConf.DataSource = Nothing
             dsConf.Tables.Clear()
-            Dim da As New OleDbDataAdapter("SELECT * FROM " & vSetConf & " ORDER BY Orden", New OleDbConnection("Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"))
-            da.Fill(dsConf, vSetConf)
+            dsConf.Tables.Add(Lee_Diccionario(vSetConf))
         Catch ex As Exception
             MsgBox(msg_notdicopen & vbCr & vbCr & ex.Message, MsgBoxStyle.Information, "Info DBM4")
             pError = 1

@@ -290,4 +290,12 @@ Module Module_Inicio
     Public Sub Salida_Conf()
         FormSetup.Hide()
     End Sub
+
+    ''' <summary>A set's dictionary, one row per field, in Orden.</summary>
+    Public Function Lee_Diccionario(ByVal dic As String) As DataTable
+        Dim tabla As New DataTable(dic)
+        Dim da As New OleDbDataAdapter("SELECT * FROM " & dic & " ORDER BY Orden", New OleDbConnection("Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"))
+        da.Fill(tabla)
+        Return tabla
+    End Function
 End Module
