@@ -2760,5 +2760,4 @@ Partial Class FormQReport
     Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Reposi_Colapse As System.Windows.Forms.ToolStripButton
     Friend WithEvents Reposi_Expande As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Font As System.Drawing.Font
 End Class
