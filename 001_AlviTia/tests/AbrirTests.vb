@@ -55,6 +55,8 @@ Public Class AbrirTests
         Ejecuta(Sub()
                     Entra("admin", "admin1")
                     Abre("Clientes")
+                    Formas.Form1.Botondescartar.PerformClick()
+                    Assert.False(Formas.Form1.DataGrid1.Visible)
                     Formas.Form1.ToolStripButton3.PerformClick()
                     Assert.False(Formas.Form1.TabControl1.Visible)
                     Assert.False(Formas.Form1.Botondelete.Enabled)

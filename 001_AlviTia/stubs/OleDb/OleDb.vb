@@ -14,13 +14,9 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Enum OleDbType
-        [Boolean] = 11
-        [Integer] = 3
         Numeric = 131
         [Char] = 129
         VarChar = 200
-        [Date] = 7
-        Binary = 128
     End Enum
 
     Public Class OleDbConnection
@@ -193,10 +189,6 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly parametros As New OleDbParameterCollection()
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(cmdText As String)
-            CommandText = cmdText
         End Sub
 
         Public Sub New(cmdText As String, connection As OleDbConnection)
@@ -464,10 +456,6 @@ Namespace Global.System.Data.OleDb
             MyBase.SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
 
-        Public Sub New(selectCommand As OleDbCommand)
-            MyBase.SelectCommand = selectCommand
-        End Sub
-
         Public Shadows Property SelectCommand As OleDbCommand
             Get
                 Return DirectCast(MyBase.SelectCommand, OleDbCommand)
@@ -483,24 +471,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(value As OleDbCommand)
                 MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property InsertCommand As OleDbCommand
-            Get
-                Return DirectCast(MyBase.InsertCommand, OleDbCommand)
-            End Get
-            Set(value As OleDbCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand As OleDbCommand
-            Get
-                Return DirectCast(MyBase.DeleteCommand, OleDbCommand)
-            End Get
-            Set(value As OleDbCommand)
-                MyBase.DeleteCommand = value
             End Set
         End Property
     End Class
@@ -553,10 +523,6 @@ Namespace Global.System.Data.OleDb
 
         Public Overloads Function Add(name As String, type As OleDbType, size As Integer) As OleDbParameter
             Return Add(New OleDbParameter() With {.ParameterName = name, .OleDbType = type, .Size = size})
-        End Function
-
-        Public Overloads Function Add(name As String, type As OleDbType) As OleDbParameter
-            Return Add(New OleDbParameter() With {.ParameterName = name, .OleDbType = type})
         End Function
 
         Public Overloads Function Add(parameter As OleDbParameter) As OleDbParameter
