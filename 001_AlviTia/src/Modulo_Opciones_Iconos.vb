@@ -117,25 +117,24 @@ Partial Module Modulo_Opciones_Iconos
         Coloca(lista, 150, pAncho, pAlto)
     End Sub
 
+    ''' <summary>A button of the form view at pTop, its click going to one of the module's handlers.</summary>
+    Private Sub Boton(ByVal nombre As String, ByVal texto As String, ByVal izquierda As Integer, ByVal ancho As Integer, ByVal accion As EventHandler)
+        Dim boton_ As New Button
+        boton_.Name = nombre
+        boton_.Text = texto
+        boton_.Location = New Point(izquierda, pTop)
+        boton_.Size = New Size(ancho, 22)
+        AddHandler boton_.Click, accion
+        Pagina().Controls.Add(boton_)
+    End Sub
+
     ''' <summary>Path box, browse button, view button and the picture, in that order.</summary>
     Public Sub creaImage()
         Dim ruta As New TextBox
         ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(ruta, 150, 300, 22)
-        Dim buscar As New Button
-        buscar.Name = "Image" & pGet
-        buscar.Text = "..."
-        buscar.Location = New Point(455, pTop)
-        buscar.Size = New Size(30, 22)
-        AddHandler buscar.Click, AddressOf BotonImage_Click
-        Pagina().Controls.Add(buscar)
-        Dim ver As New Button
-        ver.Name = "Image2" & pGet
-        ver.Text = "Ver"
-        ver.Location = New Point(490, pTop)
-        ver.Size = New Size(40, 22)
-        AddHandler ver.Click, AddressOf BotonImage2_Click
-        Pagina().Controls.Add(ver)
+        Boton("Image" & pGet, "...", 455, 30, AddressOf BotonImage_Click)
+        Boton("Image2" & pGet, "Ver", 490, 40, AddressOf BotonImage2_Click)
         Dim foto As New PictureBox
         foto.Name = "Picture" & pGet
         foto.Location = New Point(540, pTop)
@@ -152,20 +151,8 @@ Partial Module Modulo_Opciones_Iconos
         Dim ruta As New TextBox
         ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
         Coloca(ruta, 150, 300, 22)
-        Dim buscar As New Button
-        buscar.Name = "File2"
-        buscar.Text = "..."
-        buscar.Location = New Point(455, pTop)
-        buscar.Size = New Size(30, 22)
-        AddHandler buscar.Click, AddressOf BotonFile2_Click
-        Pagina().Controls.Add(buscar)
-        Dim abrir As New Button
-        abrir.Name = "File"
-        abrir.Text = "Abrir"
-        abrir.Location = New Point(490, pTop)
-        abrir.Size = New Size(50, 22)
-        AddHandler abrir.Click, AddressOf BotonFile_Click
-        Pagina().Controls.Add(abrir)
+        Boton("File2", "...", 455, 30, AddressOf BotonFile2_Click)
+        Boton("File", "Abrir", 490, 50, AddressOf BotonFile_Click)
     End Sub
 
     Public Sub creacheckBox()
