@@ -253,10 +253,8 @@ Partial Public Class Form1
             End Try
             Try
                 ' And binds tighter than Or: a name with a three-letter extension or a value
-                ' beginning with "HTTP" is opened. Or does not short-circuit, so Substring runs
-                ' for every value. A value under four characters throws, and the empty Catch ends
-                ' the handler without opening or editing.
-                If Len(RTrim(DataGrid1.CurrentCell.Value.ToString)) - 4 = iextension And Len(RTrim(DataGrid1.CurrentCell.Value.ToString)) >= 5 Or DataGrid1.CurrentCell.Value.ToString.Substring(0, 4).ToUpper = "HTTP" Then
+                ' beginning with "HTTP" is opened.
+                If Len(RTrim(DataGrid1.CurrentCell.Value.ToString)) - 4 = iextension And Len(RTrim(DataGrid1.CurrentCell.Value.ToString)) >= 5 Or DataGrid1.CurrentCell.Value.ToString.ToUpper.StartsWith("HTTP") Then
                     ptexto = Textobarrainferior.Text
                     ProgressBar1.Visible = True
                     Textobarrainferior.Text = msg_espere & "  Rec No. " & RTrim(DataGrid1.CurrentCell.Value) & " ..."

@@ -444,6 +444,7 @@ Partial Class Form1
         Me.Textobarrainferior.Name = "Textobarrainferior"
         Me.Textobarrainferior.Spring = True
         Me.Textobarrainferior.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ProgressBar1.Maximum = 150
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Visible = False
         Me.usuarioconectado.Name = "usuarioconectado"
@@ -487,6 +488,7 @@ Partial Class Form1
         Me.DataGrid1.ContextMenuStrip = Me.MenuBotonright_Datagrid
         Me.DataGrid1.Location = New System.Drawing.Point(3, 3)
         Me.DataGrid1.Name = "DataGrid1"
+        Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGrid1.Size = New System.Drawing.Size(740, 520)
         Me.DataGrid1.Visible = False
@@ -529,6 +531,7 @@ Partial Class Form1
         Me.DataGrid2.AllowUserToAddRows = False
         Me.DataGrid2.Location = New System.Drawing.Point(3, 28)
         Me.DataGrid2.Name = "DataGrid2"
+        Me.DataGrid2.ReadOnly = True
         Me.DataGrid2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGrid2.Size = New System.Drawing.Size(740, 230)
         Me.Titulo_Hijo.AutoSize = True
@@ -547,6 +550,7 @@ Partial Class Form1
         Me.SeleccionarTodosLosRegistros.Text = "Seleccionar todos"
         Me.DeshacerSeleccion.Name = "DeshacerSeleccion"
         Me.DeshacerSeleccion.Text = "Deshacer seleccion"
+        Me.EliminarRegistrosSeleccionados.Enabled = False
         Me.EliminarRegistrosSeleccionados.Name = "EliminarRegistrosSeleccionados"
         Me.EliminarRegistrosSeleccionados.Text = "Eliminar seleccionados"
         Me.DeshacerCambios.Name = "DeshacerCambios"

@@ -359,6 +359,11 @@ Partial Public Class Form1
        EliminarRegistrosSeleccionados.Enabled = False
    End Sub
 
+   Private Sub DataGrid1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid1.SelectionChanged
+       ' The bulk delete follows Botondelete's rules: the delete right, and never an Excel set.
+       EliminarRegistrosSeleccionados.Enabled = DataGrid1.SelectedRows.Count > 1 And pDEL And Trim(pTipoConnect).ToUpper <> "EXCEL"
+   End Sub
+
    Private Sub DeshacerCambios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeshacerCambios.Click
        Try
           ' RejectChanges restores every edit and deletion on this table since the last
@@ -476,6 +481,7 @@ Partial Public Class Form1
 
        DataGrid1.ScrollBars = ScrollBars.Both
        ' Columns are cleared before the grid is built again for the newly chosen entry.
+       DataGrid1.ClearSelection()
        DataGrid1.Columns.Clear()
        DataGrid1.Visible = False
        DataGrid1.Width = TabControl1.Width - 12
@@ -658,6 +664,7 @@ Partial Public Class Form1
              DataGrid2.Visible = True
              DataGrid2.DataSource = BSrcDetails1
              Columnas_Grid(DataGrid2, campos_hijo)
+             pPointer = DataGrid2.Height
              TabPageMulti1.Text = pHijosPantalla
              DataGrid1.Height = TabControlMulti.Top - TabControl1.Top - 30
           Else
@@ -685,7 +692,7 @@ Partial Public Class Form1
        Colores.Enabled = True
    End Sub
 
-   ''' <summary>Captions from encabezado; fields the user's level may not see are hidden.</summary>
+   ''' <summary>Captions from encabezado; fields the user's level may not see are left out of the grid.</summary>
    Private Sub Columnas_Grid(ByVal grid As DataGridView, ByVal campos As DataTable)
        For Each col As DataGridViewColumn In grid.Columns
           col.Visible = False
@@ -697,6 +704,9 @@ Partial Public Class Form1
              col.DisplayIndex = grid.ColumnCount - 1
              col.Visible = True
           End If
+       Next
+       For Each col As DataGridViewColumn In grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) Not c.Visible).ToList()
+          grid.Columns.Remove(col)
        Next
    End Sub
 

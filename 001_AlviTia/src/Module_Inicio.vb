@@ -22,7 +22,7 @@ Module Module_Inicio
     ''' module. Every screen bound to them sees the same data, so rebinding or clearing one affects
     ''' all open screens.
     ''' </summary>
-    Public BSrc As BindingSource = New BindingSource()
+    Public WithEvents BSrc As BindingSource = New BindingSource()
     Public BSrcConf As BindingSource = New BindingSource()
     Public BSrcConf2 As BindingSource = New BindingSource()
     Public BSrc1 As BindingSource = New BindingSource()
@@ -284,6 +284,11 @@ Module Module_Inicio
         If MessageBox.Show(msg_salir, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Form1.Close()
         End If
+    End Sub
+
+    ''' <summary>The detail grid follows a new master record from its first row.</summary>
+    Private Sub BSrc_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles BSrc.CurrentChanged
+        BSrcDetails1.Position = 0
     End Sub
 
     ''' <summary>Closes the setup window; the menu opens it again.</summary>

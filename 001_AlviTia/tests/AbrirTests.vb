@@ -19,10 +19,13 @@ Public Class AbrirTests
                     Assert.True(f.DataGrid1.Columns("saldo").Visible)
                     Assert.True(f.TabControl1.Visible And f.DataGrid1.Visible And f.TabControlMulti.Visible)
                     Assert.Equal(2, f.DataGrid2.RowCount)
-                    BSrc.Position = 1
+                    f.DataGrid2.CurrentCell = f.DataGrid2("articulo", 1)
+                    f.DataGrid1.CurrentCell = f.DataGrid1("nombre", 1)
+                    Assert.Equal(1, BSrc.Position)
                     Assert.Equal(1, f.DataGrid2.RowCount)
                     Assert.Equal("Folios A4", f.DataGrid2.Rows(0).Cells("articulo").Value)
                     Assert.True(f.Botondelete.Enabled)
+                    Assert.False(f.DataGrid1.BeginEdit(False) Or f.DataGrid2.BeginEdit(False))
                 End Sub)
     End Sub
 
@@ -31,7 +34,7 @@ Public Class AbrirTests
         Ejecuta(Sub()
                     Entra("consulta", "consulta1")
                     Abre("Clientes")
-                    Assert.False(Formas.Form1.DataGrid1.Columns("saldo").Visible)
+                    Assert.Null(Formas.Form1.DataGrid1.Columns("saldo"))
                     Assert.True(Formas.Form1.DataGrid1.Columns("nombre").Visible)
                 End Sub)
     End Sub

@@ -9,9 +9,14 @@ Public Class BorrarTests
         Ejecuta(Sub()
                     Entra("consulta", "consulta1")
                     Abre("Clientes")
+                    Formas.Form1.SeleccionarTodosLosRegistros.PerformClick()
+                    Assert.False(Formas.Form1.EliminarRegistrosSeleccionados.Enabled)
                     Formas.Form1.Botondelete.PerformClick()
                     Entra("admin", "admin1")
                     Abre("Tarifas")
+                    Formas.Form1.SeleccionarTodosLosRegistros.PerformClick()
+                    Assert.False(Formas.Form1.EliminarRegistrosSeleccionados.Enabled)
+                    Formas.Form1.DataGrid1.ClearSelection()
                     Formas.Form1.DataGrid1.Rows(0).Selected = True
                     Formas.Form1.Botondelete.PerformClick()
                     Assert.Equal({"No tiene permiso para esta operacion", "No se pueden eliminar filas de una hoja Excel"}, Mensajes)
@@ -45,7 +50,7 @@ Public Class BorrarTests
                     Entra("admin", "admin1")
                     Abre("Clientes")
                     Dim f As AlviTia.Form1 = Formas.Form1
-                    f.DataGrid1.ClearSelection()
+                    f.DeshacerSeleccion.PerformClick()
                     f.DataGrid1.Rows(1).Selected = True
                     f.DataGrid1.Rows(2).Selected = True
                     Responder(DialogResult.Yes)

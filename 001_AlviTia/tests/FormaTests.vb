@@ -22,7 +22,7 @@ Public Class FormaTests
                     Entra("admin", "admin1")
                     Abre("Clientes")
                     Dim f As AlviTia.Form1 = Formas.Form1
-                    DobleClic(f.DataGrid1, "nombre", 0)
+                    DobleClic(f.DataGrid1, "codigo", 0)
                     Dim p As Control = f.TabPageMulti1
                     Assert.False(f.DataGrid1.Visible)
                     Assert.Equal("Ferreteria Luna", Campo(p, "Getnombre").Text)
@@ -69,6 +69,7 @@ Public Class FormaTests
                     f.RegresaGrid2.PerformClick()
                     Assert.Equal("Desea guardar los cambios?", Mensajes.Single())
                     Assert.True(f.DataGrid2.Visible)
+                    Assert.NotEqual(0, f.DataGrid2.Height)
                     Assert.Equal(2, p.Controls.Count)
                     f.ModGrid2.PerformClick()
                     Campo(p, "Getarticulo").Text = "Arandelas"

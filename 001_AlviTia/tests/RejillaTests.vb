@@ -11,6 +11,9 @@ Public Class RejillaTests
                     Assert.Equal("Talleres Norte", f.DataGrid1(1, 0).Value)
                     f.GridCentrar.PerformClick()
                     Assert.Equal(DataGridViewSelectionMode.ColumnHeaderSelect, f.DataGrid1.SelectionMode)
+                    f.DataGrid1.Columns("nombre").Selected = True
+                    Abre("Tarifas")
+                    Abre("Clientes")
                     f.GridCentrar.PerformClick()
                     Assert.Equal(DataGridViewSelectionMode.FullRowSelect, f.DataGrid1.SelectionMode)
                     Assert.Equal(DataGridViewColumnSortMode.Automatic, f.DataGrid1.Columns(0).SortMode)
@@ -114,7 +117,10 @@ Public Class RejillaTests
                     Dim f As AlviTia.Form1 = Formas.Form1
                     DobleClic(f.DataGrid1, "contrato", 1)
                     DobleClic(f.DataGrid1, "web", 0)
-                    Assert.All(Mensajes, Sub(m) Assert.EndsWith("Compruebe la ruta configurada de acceso", m))
+                    Assert.All(Mensajes, Sub(m)
+                                             Assert.DoesNotContain("'Value'", m)
+                                             Assert.EndsWith("Compruebe la ruta configurada de acceso", m)
+                                         End Sub)
                     Assert.Equal(3, f.TabPage1.Controls.Count)
                 End Sub)
     End Sub
