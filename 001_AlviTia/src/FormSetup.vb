@@ -210,7 +210,7 @@ Partial Public Class FormSetup
     ''' On forms up to 1366 pixels wide the work panel is moved over the tree and widened so the
     ''' import tab fits.
     ''' </summary>
-    Private Sub Boton_Importar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Importar.Click
+    Private Sub Boton_Importar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Importar.Click, Menu_Importar.Click
         If Me.Width <= 1366 Then
             TreeView1.SendToBack()
             pWindow = Panel_Trabajo.Left   ' Posición actual
@@ -264,7 +264,7 @@ Partial Public Class FormSetup
         TreeView1.ExpandAll()
     End Sub
 
-    Private Sub Boton_Salir_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Salir.Click
+    Private Sub Boton_Salir_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_Salir.Click, Menu_Salir.Click
         Salida_Conf()
     End Sub
     Private Sub Boton_regresar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Boton_regresar.Click

@@ -26,6 +26,7 @@ Public Class LoginForm1
             Pidioma = Trim(dr("idioma")).ToUpper
         End If
         cn.Close()
+        pdirectory = My.Computer.FileSystem.CurrentDirectory
         Idiomas()
     End Sub
 

@@ -26,7 +26,7 @@ Friend Module Escenario
 
     ''' <summary>Runs SQL on a database of the working folder, before or after the program uses it.</summary>
     Public Function Sql(ByVal base As String, ByVal texto As String) As Object
-        Using cn As New SqliteConnection("Data Source=" & base)
+        Using cn As New SqliteConnection("Data Source=" & base & ";Journal Mode=WAL")
             Dim nueva As Boolean = Not File.Exists(base)
             cn.Open()
             If nueva Then

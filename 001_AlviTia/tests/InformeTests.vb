@@ -30,6 +30,9 @@ Public Class InformeTests
                     Assert.Contains("clientes_Reporte.html   No. de páginas 1", Formas.Form3.Texto_Barra_info_Form3.Text)
                     Assert.StartsWith("file://", Formas.Form3.Combobox_report_web.Text)
                     Assert.True(Formas.Form3.Boton_Centrar_Html.Enabled)
+                    Formas.Form3.Close()
+                    Assert.True(Formas.Form1.DataGrid1.Visible)
+                    Assert.Equal(3, Formas.Form1.DataGrid1.RowCount)
                 End Sub)
     End Sub
 

@@ -63,6 +63,7 @@ Public Class InicioTests
                     Entra("admin", "admin1")
                     Assert.Equal("Tools", Formas.Form1.Menu_Herra.Text)
                     Assert.Equal("Setup wizard", Formas.Form1.Menu_Asiste.Text)
+                    Assert.Equal("Open", Formas.Form1.BotonAbrir.Text)
                     Assert.Equal("Do you want to exit the program?", msg_salir)
                 End Sub,
                 Sub() Sql("SETDBF/BDMENU.dbc", "UPDATE zConfigura SET idioma = 'EN'"))

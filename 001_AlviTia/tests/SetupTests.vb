@@ -36,7 +36,7 @@ Public Class SetupTests
                     Assert.True(s.TreeView1.Nodes(0).Nodes(1).IsExpanded)
                     s.Reposi_Colapse.PerformClick()
                     Assert.False(s.TreeView1.Nodes(0).IsExpanded)
-                    s.Boton_Salir.PerformClick()
+                    s.Menu_Salir.PerformClick()
                     Assert.False(s.Visible)
                     Formas.Form1.Menu_Asiste.PerformClick()
                     Assert.True(s.Visible)
@@ -48,7 +48,7 @@ Public Class SetupTests
         Ejecuta(Sub()
                     Entra("admin", "admin1")
                     Dim s As AlviTia.FormSetup = Setup()
-                    s.Boton_Importar.PerformClick()
+                    s.Menu_Importar.PerformClick()
                     Assert.True(s.TabControl_Importa.Visible)
                     Assert.StartsWith("01  Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc", s.ComboBox_Datasource.Items(0))
                     s.ComboBox_Datasource.SelectedIndex = 0
@@ -123,6 +123,7 @@ Public Class SetupTests
         Ejecuta(Sub()
                     Entra("admin", "admin1")
                     Dim s As AlviTia.FormSetup = Setup()
+                    s.ComboBox_Datasource.SelectedIndex = 0
                     Elige(s, "Tarifas")
                     Responder(DialogResult.No)
                     s.Boton_Del.PerformClick()
@@ -133,6 +134,12 @@ Public Class SetupTests
                     Assert.Empty(s.TreeView1.Nodes(0).Nodes(1).Nodes)
                     Assert.Empty(Formas.Form1.Treev1.Nodes(0).Nodes(1).Nodes)
                     Assert.Equal({"Clientes", "Pedidos"}, Formas.Form1.ComboMenu2.Items.Cast(Of String))
+                    Assert.Empty(IO.Directory.GetFiles("DATABASE", "dic_tarifas.*"))
+                End Sub,
+                Sub()
+                    pdirectory = Nothing
+                    IO.File.WriteAllText("DATABASE/dic_tarifas.dbf", "")
+                    IO.File.WriteAllText("DATABASE/dic_tarifas.fpt", "")
                 End Sub)
         Assert.Equal(0L, Sql("SETDBF/BDMENU.dbc", "SELECT count(*) FROM menutree WHERE Text = 'Tarifas'"))
     End Sub

@@ -62,7 +62,9 @@ Namespace Global.System.Data.OleDb
                 If nuevo AndAlso Not File.Exists(archivo & ".sql") Then
                     Throw New OleDbException("No existe la base de datos " & archivo)
                 End If
-                inner = New SqliteConnection("Data Source=" & archivo)
+                ' The container is shared: a reader left open on one connection does not stop
+                ' another connection's write.
+                inner = New SqliteConnection("Data Source=" & archivo & ";Journal Mode=WAL")
                 inner.Open()
                 If nuevo Then
                     Using cmd As SqliteCommand = inner.CreateCommand()
