@@ -845,7 +845,6 @@ Partial Public Class Form1
              End If
              pTop = pTop + 35
              If pFormato.ToUpper = "MEMO" Then pTop = pTop + 100
-             If pTipocampo = "Imagen" Then pTop = pTop + 120
           End If
        Next
        Ajustes_Pantalla()

@@ -73,7 +73,7 @@ Partial Module Modulo_Opciones_Iconos
             memo.Multiline = True
             memo.ScrollBars = ScrollBars.Vertical
             memo.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
-            Coloca(memo, 150, pAncho, 120)
+            Coloca(memo, 150, pAncho, pAlto)
             Exit Sub
         ElseIf Trim(pInmask) <> "" Then
             Dim mascara As New MaskedTextBox(Trim(pInmask))

@@ -35,6 +35,7 @@ Public Class FormaTests
                     Assert.Equal("000-000-000", CType(Campo(p, "Gettelefono"), MaskedTextBox).Mask)
                     Assert.True(CType(Campo(p, "Getnotas"), TextBox).Multiline)
                     Assert.IsType(Of PictureBox)(Campo(p, "PictureGetfoto"))
+                    Assert.All(p.Controls.Cast(Of Control), Sub(c) Assert.InRange(c.Bottom, 0, p.ClientSize.Height))
                     Assert.Equal("File", Campo(p, "File").Name)
                     Campo(p, "Getnombre").Text = "Ferreteria Sol"
                     CType(Campo(p, "Getprovincia"), ComboBox).Text = "Sevilla"
