@@ -1,7 +1,8 @@
 ' Stand-in for the OLE DB layer (Mono's System.Data.OleDb is not implemented). Only the members the
 ' program calls, on System.Data.Common, handing the work on:
 '   Provider=vfpoledb;Data Source=X.dbc   a SQLite file at that path (Mono.Data.Sqlite), made from
-'                                         the script X.dbc.sql the first time it is opened.
+'                                         the script X.dbc.sql the first time it is opened,
+'                                         shared between connections (WAL journal).
 '   Provider=Microsoft.Jet.OLEDB.4.0;Data Source=X.xls   the workbook read with ExcelDataReader into
 '                                         an in-memory SQLite database, one table per sheet named
 '                                         [Sheet$], first row as column names, cells as text,
