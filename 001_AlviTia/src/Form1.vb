@@ -648,6 +648,7 @@ Partial Public Class Form1
           Dim cn As New OleDbConnection(pStringConnect)
           Dim da As New OleDbDataAdapter("SELECT * FROM " & pNamefile & pWhere, cn)
           da.Fill(ds, pNamefile)
+          Orden_Columnas(ds.Tables(pNamefile), campos_set)
           BSrc.DataSource = ds
           BSrc.DataMember = pNamefile
           TabControl1.Visible = True
@@ -657,6 +658,7 @@ Partial Public Class Form1
           If pRelation > 0 Then
              da = New OleDbDataAdapter("SELECT * FROM " & pNamehijo, cn)
              da.Fill(ds, pNamehijo)
+             Orden_Columnas(ds.Tables(pNamehijo), campos_hijo)
              ds.Relations.Add(pRelatename, ds.Tables(pNamefile).Columns(pcampo1), ds.Tables(pNamehijo).Columns(pcampo2), False)
              BSrcDetails1.DataSource = BSrc
              BSrcDetails1.DataMember = pRelatename
@@ -692,6 +694,17 @@ Partial Public Class Form1
        Colores.Enabled = True
    End Sub
 
+   ''' <summary>Puts the table's columns in the dictionary's Orden; fields it does not name stay last.</summary>
+   Private Sub Orden_Columnas(ByVal tabla As DataTable, ByVal campos As DataTable)
+       Dim pos As Integer = 0
+       For Each campo As DataRow In campos.Rows
+          If tabla.Columns.Contains(Trim(campo("campo"))) Then
+             tabla.Columns(Trim(campo("campo"))).SetOrdinal(pos)
+             pos += 1
+          End If
+       Next
+   End Sub
+
    ''' <summary>Captions from encabezado; fields the user's level may not see are left out of the grid.</summary>
    Private Sub Columnas_Grid(ByVal grid As DataGridView, ByVal campos As DataTable)
        For Each col As DataGridViewColumn In grid.Columns
@@ -701,7 +714,6 @@ Partial Public Class Form1
           Dim col As DataGridViewColumn = grid.Columns(Trim(campo("campo")))
           If col IsNot Nothing And campo("utilizar") = 1 And xAcceso <= campo("acceso_no") Then
              col.HeaderText = Trim(campo("encabezado"))
-             col.DisplayIndex = grid.ColumnCount - 1
              col.Visible = True
           End If
        Next
