@@ -786,11 +786,6 @@ Partial Public Class FormSetup
         If e.BindingCompleteContext = BindingCompleteContext.DataSourceUpdate Then BindingContext(dsConf3.Tables("menutree")).EndCurrentEdit()
     End Sub
 
-    Private Sub Enlaza(ByVal control As Control, ByVal propiedad As String, ByVal origen As Object, ByVal columna As String)
-        control.DataBindings.Clear()
-        control.DataBindings.Add(propiedad, origen, columna, True, DataSourceUpdateMode.OnPropertyChanged)
-    End Sub
-
     ''' <summary>An entry (not the root or a group) chosen in the tree can be configured or deleted.</summary>
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         Boton_Dic.Enabled = e.Node.Level >= 2

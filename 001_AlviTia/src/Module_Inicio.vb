@@ -296,6 +296,12 @@ Module Module_Inicio
         FormSetup.Hide()
     End Sub
 
+    ''' <summary>Binds a control's property to a column, written back as it changes.</summary>
+    Public Sub Enlaza(ByVal control As Control, ByVal propiedad As String, ByVal origen As Object, ByVal columna As String)
+        control.DataBindings.Clear()
+        control.DataBindings.Add(propiedad, origen, columna, True, DataSourceUpdateMode.OnPropertyChanged)
+    End Sub
+
     ''' <summary>A set's dictionary, one row per field, in Orden.</summary>
     Public Function Lee_Diccionario(ByVal dic As String) As DataTable
         Dim tabla As New DataTable(dic)

@@ -66,13 +66,13 @@ Partial Module Modulo_Opciones_Iconos
             Dim fecha As New DateTimePicker
             fecha.Format = DateTimePickerFormat.Long
             AddHandler fecha.CloseUp, AddressOf FechaCampo_closeup
-            fecha.DataBindings.Add("Value", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+            Enlaza(fecha, "Value", Origen(), pCampo)
             campo = fecha
         ElseIf Trim(pFormato).ToUpper = "MEMO" Then
             Dim memo As New TextBox
             memo.Multiline = True
             memo.ScrollBars = ScrollBars.Vertical
-            memo.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+            Enlaza(memo, "Text", Origen(), pCampo)
             Coloca(memo, 150, pAncho, pAlto)
             Exit Sub
         ElseIf Trim(pInmask) <> "" Then
@@ -82,20 +82,20 @@ Partial Module Modulo_Opciones_Iconos
             Else
                 AddHandler mascara.KeyPress, AddressOf MyTextbox_KeyPress
             End If
-            mascara.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+            Enlaza(mascara, "Text", Origen(), pCampo)
             campo = mascara
         ElseIf Trim(pFormato).ToUpper = "NUME" Then
             Dim numero As New TextBox
             numero.TextAlign = HorizontalAlignment.Right
             AddHandler numero.KeyPress, AddressOf MyTextboxN_KeyPress
-            numero.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+            Enlaza(numero, "Text", Origen(), pCampo)
             campo = numero
         Else
             Dim texto As New MaskedTextBox
             texto.MaxLength = Math.Max(pLonguitud, 1)
             If pMayuscula = 1 Then texto.TextMaskFormat = MaskFormat.IncludeLiterals
             AddHandler texto.KeyPress, AddressOf MyTextbox_KeyPress
-            texto.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+            Enlaza(texto, "Text", Origen(), pCampo)
             campo = texto
         End If
         Coloca(campo, 150, pAncho, 22)
@@ -104,14 +104,14 @@ Partial Module Modulo_Opciones_Iconos
     Public Sub creaComboBox()
         Dim lista As New ComboBox
         lista.Items.AddRange(Split(pOrigen, ","))
-        lista.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        Enlaza(lista, "Text", Origen(), pCampo)
         Coloca(lista, 150, pAncho, 22)
     End Sub
 
     Public Sub creaListBox()
         Dim lista As New ListBox
         lista.Items.AddRange(Split(pOrigen, ","))
-        lista.DataBindings.Add("SelectedItem", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        Enlaza(lista, "SelectedItem", Origen(), pCampo)
         ' SelectedItem has no change event of its own, so the choice is written when the index changes.
         AddHandler lista.SelectedIndexChanged, Sub(s, e) lista.DataBindings(0).WriteValue()
         Coloca(lista, 150, pAncho, pAlto)
@@ -131,7 +131,7 @@ Partial Module Modulo_Opciones_Iconos
     ''' <summary>Path box, browse button, view button and the picture, in that order.</summary>
     Public Sub creaImage()
         Dim ruta As New TextBox
-        ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        Enlaza(ruta, "Text", Origen(), pCampo)
         Coloca(ruta, 150, 300, 22)
         Boton("Image" & pGet, "...", 455, 30, AddressOf BotonImage_Click)
         Boton("Image2" & pGet, "Ver", 490, 40, AddressOf BotonImage2_Click)
@@ -149,7 +149,7 @@ Partial Module Modulo_Opciones_Iconos
     ''' <summary>Path box, browse button ("File2") and open button ("File"), in that order.</summary>
     Public Sub creaFile()
         Dim ruta As New TextBox
-        ruta.DataBindings.Add("Text", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        Enlaza(ruta, "Text", Origen(), pCampo)
         Coloca(ruta, 150, 300, 22)
         Boton("File2", "...", 455, 30, AddressOf BotonFile2_Click)
         Boton("File", "Abrir", 490, 50, AddressOf BotonFile_Click)
@@ -157,7 +157,7 @@ Partial Module Modulo_Opciones_Iconos
 
     Public Sub creacheckBox()
         Dim marca As New CheckBox
-        marca.DataBindings.Add("Checked", Origen(), pCampo, True, DataSourceUpdateMode.OnPropertyChanged)
+        Enlaza(marca, "Checked", Origen(), pCampo)
         Coloca(marca, 150, 30, 22)
     End Sub
 
