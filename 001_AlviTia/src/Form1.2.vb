@@ -24,14 +24,19 @@ Partial Public Class Form1
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             Exit Sub
         End If
+        ' Edits and deletions made in the grid and not yet saved stay pending for the return.
+        BSrcDetails1.EndEdit()
+        Dim pendientes As Boolean = ds.HasChanges
 
         If TabPageMulti1.Controls.Count > 3 Then
             Dim i As Integer = 3
             ' Disposing a control removes it from Controls, so the same index is read again after
-            ' each removal; the first three controls are kept.
+            ' each removal; the first three controls and DataGrid2 are kept.
             Do While i < TabPageMulti1.Controls.Count
                 If TabPageMulti1.Controls.Item(i).Name.ToUpper <> "DATAGRID2" Then
                     TabPageMulti1.Controls.Item(i).Dispose()
+                Else
+                    i = i + 1
                 End If
             Loop
         End If
@@ -124,10 +129,10 @@ Partial Public Class Form1
         DataGrid2.Visible = False
         ' Index 3 is the first control created above, after the three that are kept.
         TabPageMulti1.Controls.Item(3).Focus()
-        ' AcceptChanges marks the current rows unchanged, so HasChanges on return only reports
-        ' edits made in this form.
+        ' With nothing pending from the grid, AcceptChanges marks the current rows unchanged, so
+        ' HasChanges on return only reports edits made in this form.
         ds.Tables(1).EndInit()
-        ds.Tables(1).AcceptChanges()
+        If Not pendientes Then ds.Tables(1).AcceptChanges()
         ds.Tables(1).BeginInit()
         ds.HasChanges(0)
         Application.DoEvents()
@@ -177,6 +182,8 @@ Partial Public Class Form1
             Do While i < TabPageMulti1.Controls.Count
                 If TabPageMulti1.Controls.Item(i).Name.ToUpper <> "DATAGRID2" Then
                     TabPageMulti1.Controls.Item(i).Dispose()
+                Else
+                    i = i + 1
                 End If
             Loop
         End If

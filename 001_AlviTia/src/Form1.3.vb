@@ -33,6 +33,8 @@ Partial Public Class Form1
         Application.DoEvents()
         ProgressBar1.Value = 10
         DataGrid1.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
+        ' With nothing selected, for example after an earlier report, the whole grid is copied.
+        If DataGrid1.SelectedCells.Count = 0 Then DataGrid1.SelectAll()
         tiposelect = 2
         ' The grid is copied through the clipboard, with headers, replacing what the clipboard
         ' held. True keeps the data after the application exits.
@@ -73,7 +75,7 @@ Partial Public Class Form1
             ProgressBar1.Value = 100
             ProgressBar1.Visible = False
 
-            objExcel.Close()
+            If objExcel IsNot Nothing Then objExcel.Close()
             objExcel = Nothing
             Application.DoEvents()
             Exit Sub
@@ -137,16 +139,16 @@ Partial Public Class Form1
                     Loop
                     If codCol <= DataGrid1.ColumnCount + 1 Then
                         Dim addcol As String = objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Cells(1, codCol).address(False, False)
-                        ' Only the first character of the address is kept, so "C1" gives "C" and
-                        ' the range "C:C".
-                        addcol = GetChar(addcol, 1)
+                        ' The row number is dropped from the address, so "C1" gives "C" and the
+                        ' range "C:C", and "AB1" gives "AB:AB".
+                        addcol = Mid(addcol, 1, Len(addcol) - 1)
                         addcol = addcol & ":" & addcol
                         If pcolname = "" Then
-                            ' Addresses are joined with ";" into one range so a single delete
+                            ' Addresses are joined with "," into one range so a single delete
                             ' removes them all.
                             pcolname = addcol
                         Else
-                            pcolname = pcolname & ";" & addcol
+                            pcolname = pcolname & "," & addcol
                         End If
                     End If
                 End If
@@ -162,10 +164,10 @@ Partial Public Class Form1
             pCiclo = pCiclo + 1
 
             Dim addcolEx As String = objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Cells(1, pCiclo).address(False, False)
-            addcolEx = GetChar(addcolEx, 1)
+            addcolEx = Mid(addcolEx, 1, Len(addcolEx) - 1)
             If pcolname <> "" Then
                 addcolEx = addcolEx & ":" & addcolEx
-                pcolname = pcolname & ";" & addcolEx
+                pcolname = pcolname & "," & addcolEx
             Else
                 pcolname = addcolEx & ":" & addcolEx
             End If
@@ -174,7 +176,7 @@ Partial Public Class Form1
                 objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Range(pcolname).entirecolumn.delete
                 objExcel.save()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
             ' The earlier list has been used, so it is cleared before collecting columns whose
@@ -185,10 +187,10 @@ Partial Public Class Form1
                 If Trim(objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Cells(1, pCols + 1).value) = "" Then
 
                     addcolEx = objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Cells(1, pCols + 1).address(False, False)
-                    addcolEx = GetChar(addcolEx, 1)
+                    addcolEx = Mid(addcolEx, 1, Len(addcolEx) - 1)
                     If pcolname <> "" Then
                         addcolEx = addcolEx & ":" & addcolEx
-                        pcolname = pcolname & ";" & addcolEx
+                        pcolname = pcolname & "," & addcolEx
                     Else
                         pcolname = addcolEx & ":" & addcolEx
                     End If
@@ -196,8 +198,10 @@ Partial Public Class Form1
                 pCols = pCols + 1
             Loop
 
-            objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Range(pcolname).entirecolumn.delete
-            objExcel.save()
+            If pcolname <> "" Then
+                objExcel.Worksheets(RTrim(pNamefile) & "_Reporte").Range(pcolname).entirecolumn.delete
+                objExcel.save()
+            End If
 
         End If
 

@@ -61,8 +61,8 @@ Partial Public Class Form1
             tiposelect = 2
         End If
         ProgressBar1.PerformStep()
-        ' If the file cannot be created, xOpcion and the column sizing are restored before
-        ' leaving.
+        ' If the file cannot be created, xOpcion, the column sizing and the grid are restored
+        ' before leaving.
         Dim Stream3 As Stream
         Try
             Stream3 = File.Create(archi)
@@ -70,6 +70,7 @@ Partial Public Class Form1
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             xOpcion = xopcion_txt
             DataGrid1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+            DataGrid1.Visible = True
             Exit Sub
         End Try
 
@@ -85,7 +86,7 @@ Partial Public Class Form1
         ' The image test reads the value type of row 0 only, so each column is classified by its
         ' first row.
         While pCiclo < DataGrid1.ColumnCount
-            If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" And
+            If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" AndAlso
             DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper = "SYSTEM.BYTE[]" Then
                 iposq = 1
             End If
@@ -161,7 +162,7 @@ Partial Public Class Form1
                 ' Image columns whose values are not byte arrays get no header cell. The row loop
                 ' skips the same cells, because neither of its branches matches them, so headers
                 ' and data columns stay aligned.
-                If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" And
+                If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" AndAlso
                 DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper <> "SYSTEM.BYTE[]" Then
                 Else
                     With sw1
@@ -192,22 +193,26 @@ Partial Public Class Form1
                     Try
                         If oDrv IsNot DBNull.Value Then
                             ivec9 = CType(oDrv, Byte())
+                        Else
+                            ivec9 = New Byte() {}
                         End If
                         ' An upper bound of 0 means one byte or less, which is not treated as an
                         ' image, so a blank cell is written instead.
                         If ivec9.GetUpperBound(0) > 0 Then
                             Dim ms As New System.IO.MemoryStream(ivec9)
                             NewBitmapImage = Image.FromStream(ms)
-                            ' The file name is the upper-cased report name plus the row index, for
-                            ' example CLIENTES3.jpeg for row 3. The page refers to it as
-                            ' ..\Images\, which resolves from the INFORMES folder to the sibling
-                            ' Images folder.
-                            myPath10 = pdirectory + "\Images\" + vsearch + jpos.ToString + ".jpeg"
+                            ' The file name is the upper-cased report name plus the row and column
+                            ' index, for example CLIENTES3_7.jpeg for row 3, column 7. The page
+                            ' refers to it as ..\Images\, which resolves from the INFORMES folder to
+                            ' the sibling Images folder.
+                            myPath10 = pdirectory + "\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg"
                             NewBitmapImage.Save(myPath10, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            NewBitmapImage.Dispose()
+                            ms.Dispose()
                             sw1.WriteLine("<td bgcolor='#ffffff'")
                             sw1.WriteLine(" height='2' valign='top' align='left'><p align='ABSMIDDLE'><img")
                             sw1.WriteLine("style='WIDTH: 150px; HEIGHT: 160px'border=1 hspace=0 ")
-                            sw1.WriteLine("src='..\Images\" + vsearch + jpos.ToString + ".jpeg'<img")
+                            sw1.WriteLine("src='..\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg'<img")
                             sw1.WriteLine("</font></p></td>")
                         Else
                             NewBitmapImage = Nothing
@@ -295,6 +300,7 @@ salte2:
             Form3.WebBrowser1.Height = Form3.Height - 90
         Else
             pError = 0
+            DataGrid1.Visible = True
         End If
         ' Restores the working directory captured at the start.
         My.Computer.FileSystem.CurrentDirectory = pdirectory
@@ -360,7 +366,7 @@ salte2:
         ' Encoding.Unicode is UTF-16 little-endian with a byte-order mark.
         Dim sw1 As New StreamWriter(Stream3, Unicode)      'Define sw as a StreamWriter
         Dim chain As String
-        chain = Clipboard.GetText(TextDataFormat.Text)
+        chain = Clipboard.GetText(TextDataFormat.UnicodeText)
         ProgressBar1.Value = 30
         ' Setting NewLine to the whole text makes the single WriteLine() write that text exactly
         ' once.

@@ -195,8 +195,8 @@ Partial Public Class Form1
                    TabPage1.Font = FontDialog1.Font
                 End If
                 pletracampo = TabPage1.Font.Size
-                ptsizetab = FontDialog1.Font.Size
-                pletratab = FontDialog1.Font.Name
+                ptsizetab = TabPage1.Font.Size
+                pletratab = TabPage1.Font.Name
              End If
           If DataGrid1.Visible Then
              pletragrid = pletragrid - 1
@@ -381,6 +381,7 @@ Partial Public Class Form1
           ds.BeginInit()
           Application.DoEvents()
        Catch exs As Exception
+          MsgBox(msg_error & Chr(13) & Chr(13) & exs.Message, MsgBoxStyle.Exclamation, "Info DBM4")
        End Try
        ' The undo option is disabled even when the block above threw.
        DeshacerCambios.Enabled = False

@@ -1521,9 +1521,9 @@ Partial Class FormSetup
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = """MsAccess (*.mdb  *.ldb  *.accdb) |*.mdb;*.ldb;*.accdb|Excel (*.xls *.xlsx *.xlsb  *" & _
+        Me.OpenFileDialog1.Filter = "MsAccess (*.mdb  *.ldb  *.accdb) |*.mdb;*.ldb;*.accdb|Excel (*.xls *.xlsx *.xlsb  *" & _
             ".xlsm) |*.xl*;|Foxpro (*.dbf *.dbc) |*.dbf;*.dbc| SQL (*.mdf *.sdf )|*.sdf;*.mdf|" & _
-            " Todos (*.*)|*.*"""
+            " Todos (*.*)|*.*"
         Me.OpenFileDialog1.Title = "Seleccione una Tabla para Importar"
         '
         'Textobarratop

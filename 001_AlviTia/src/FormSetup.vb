@@ -114,16 +114,17 @@ Partial Public Class FormSetup
             plen1 = CInt(plen00)
             ' Exclusive=NO lets this read run while other users have the menu database open. The
             ' relative path resolves against the current working directory.
-            Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
-            SelectCmd80 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen1, connection8)
-            connection8.Open()
-            Dim dr2 As OleDbDataReader = SelectCmd80.ExecuteReader()
-            dr2.Read()
-            ' Column index 2 holds the connection type that test_conecta reads, so it has to be
-            ' set before that call. With no matching ID, Read returns False and GetValue throws,
-            ' which also lands on the OLEDB default.
-            pTipoConnect = Trim(dr2.GetValue(2))
-            test_conecta()
+            Using connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+                SelectCmd80 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen1, connection8)
+                connection8.Open()
+                Dim dr2 As OleDbDataReader = SelectCmd80.ExecuteReader()
+                dr2.Read()
+                ' Column index 2 holds the connection type that test_conecta reads, so it has to be
+                ' set before that call. With no matching ID, Read returns False and GetValue throws,
+                ' which also lands on the OLEDB default.
+                pTipoConnect = Trim(dr2.GetValue(2))
+                test_conecta()
+            End Using
         Catch ex As Exception
             MsgBox(msg_error)
             pTipoConnect = "OLEDB"
@@ -157,14 +158,15 @@ Partial Public Class FormSetup
             Dim SelectCmd8 As OleDbCommand
             plen00 = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
             plen = CInt(plen00)
-            Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
-            SelectCmd8 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen, connection8)
-            connection8.Open()
-            Dim dr2 As OleDbDataReader = SelectCmd8.ExecuteReader()
-            dr2.Read()
-            pTipoConnect = Trim(dr2.GetValue(2))
-            msgbarra_conf.Text = msg_presstest
-            test_conecta()
+            Using connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+                SelectCmd8 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen, connection8)
+                connection8.Open()
+                Dim dr2 As OleDbDataReader = SelectCmd8.ExecuteReader()
+                dr2.Read()
+                pTipoConnect = Trim(dr2.GetValue(2))
+                msgbarra_conf.Text = msg_presstest
+                test_conecta()
+            End Using
         Catch ex As Exception
             MsgBox(msg_error)
             pTipoConnect = "OLEDB"
@@ -400,10 +402,11 @@ Partial Public Class FormSetup
             End If
 
             Try
-                Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=YES")  ' Abre Bases de datos menutree y xoledbcon
-                ' In a FoxPro table DELETE only marks rows; PACK rewrites menutree to drop them
-                ' for good. It runs even when the delete above failed, and a failure here forces
-                ' the program to close through Salida.
+                Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=YES")  ' Abre Bases de datos menutree y xoledbcon
+                ' In a FoxPro table DELETE only marks rows; PACK, which needs the table opened
+                ' exclusively, rewrites menutree to drop them for good. It runs even when the
+                ' delete above failed, and a failure here forces the program to close through
+                ' Salida.
                 DeleteCmd8 = New OleDbCommand("PACK menutree", connection8)
                 connection8.Open()
                 DeleteCmd8.ExecuteNonQuery()
@@ -521,14 +524,16 @@ Partial Public Class FormSetup
             connection38.Open()
             daConf3.MissingSchemaAction = System.Data.MissingSchemaAction.AddWithKey
             daConf3.FillSchema(dsConf3, SchemaType.Source, "menutree")
-            ' The WHERE value is fixed to vSetConf rather than taken from each row, so every
-            ' changed row is written to the menutree entries of the current set.
-            UpdateCmdConf = New OleDbCommand("UPDATE menutree SET Key = ?, Parent = ?, Text = ?  WHERE trim(nameset) = ?", connection38)
+            ' Each changed row is written to its own entry of the current set, found by the Key and
+            ' Parent it was read with.
+            UpdateCmdConf = New OleDbCommand("UPDATE menutree SET Key = ?, Parent = ?, Text = ?  WHERE trim(nameset) = ? AND Key = ? AND Parent = ?", connection38)
             daConf3.UpdateCommand = UpdateCmdConf
             daConf3.UpdateCommand.Parameters.Add("Key", OleDbType.Numeric, 3, "Key")
             daConf3.UpdateCommand.Parameters.Add("parent", OleDbType.Numeric, 3, "Parent")
             daConf3.UpdateCommand.Parameters.Add("text", OleDbType.Char, 40, "Text")
             daConf3.UpdateCommand.Parameters.Add("nameset", OleDbType.Char, 254).Value = Trim(vSetConf)
+            daConf3.UpdateCommand.Parameters.Add("oldkey", OleDbType.Numeric, 3, "Key").SourceVersion = DataRowVersion.Original
+            daConf3.UpdateCommand.Parameters.Add("oldparent", OleDbType.Numeric, 3, "Parent").SourceVersion = DataRowVersion.Original
             Try
                 daConf3.Update(dsConf3, "menutree")
                 msgbarra_conf.Text = msg_opergood   ' Operación de actualización perfecta

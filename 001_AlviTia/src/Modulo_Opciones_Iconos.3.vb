@@ -7,7 +7,7 @@ Partial Module Modulo_Opciones_Iconos
         ' The open dialog can change the process working directory, so it is saved here and put
         ' back at the end.
         pdirectory = My.Computer.FileSystem.CurrentDirectory
-        Form1.OpenFileDialog1.Filter = "Imagenes (*.bmp  *.jpge  *.gif) |*.bmp;*.jpge;*.gif| Todos (*.*)|*.*"
+        Form1.OpenFileDialog1.Filter = "Imagenes (*.bmp  *.jpg  *.jpeg  *.gif) |*.bmp;*.jpg;*.jpeg;*.gif| Todos (*.*)|*.*"
         ' Scanning starts at 3 so the offsets i-1 and i-2 used below always point at real
         ' controls.
         Dim i As Integer = 3
@@ -86,22 +86,23 @@ Partial Module Modulo_Opciones_Iconos
 
                     ' Fields named with a SYSBYTE prefix keep the image in the picture box instead
                     ' of a path. The image is written to a file first so the default program has
-                    ' something to open.
-                    If Form1.TabPage1.Controls(i + 1).Name.Substring(0, 7) = "SYSBYTE" Then
-                        Dim BitImage As PictureBox = Form1.TabPage1.Controls(i + 1)
-                        Dim xImagen As Image = BitImage.Image
-                        ' This path is relative, so it resolves against the current working
-                        ' directory.
-                        xImagen.Save("Images\Prueba.jpeg")
-                        P1.StartInfo.FileName = "Images\Prueba.jpeg"
-                    Else
-                        ' For these buttons the stored path sits two controls back (i-2), not one.
-                        P1.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
-                    End If
+                    ' something to open; a failure to write it is shown like a failure to open.
                     Try
+                        If Form1.TabPage1.Controls(i + 1).Name.StartsWith("SYSBYTE") Then
+                            Dim BitImage As PictureBox = Form1.TabPage1.Controls(i + 1)
+                            Dim xImagen As Image = BitImage.Image
+                            ' This path is relative, so it resolves against the current working
+                            ' directory.
+                            xImagen.Save("Images\Prueba.jpeg")
+                            P1.StartInfo.FileName = "Images\Prueba.jpeg"
+                        Else
+                            ' For these buttons the stored path sits two controls back (i-2), not one.
+                            P1.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
+                        End If
                         P1.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                    Finally
                         P1.Dispose()
                     End Try
                     i = 1000
@@ -119,6 +120,7 @@ Partial Module Modulo_Opciones_Iconos
                         P1.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                    Finally
                         P1.Dispose()
                     End Try
                     i = 1000
@@ -146,6 +148,7 @@ Partial Module Modulo_Opciones_Iconos
                         P1.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                    Finally
                         P1.Dispose()
                     End Try
                     Exit Sub
@@ -161,6 +164,7 @@ Partial Module Modulo_Opciones_Iconos
                         P.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                    Finally
                         P.Dispose()
                     End Try
                     Exit Sub

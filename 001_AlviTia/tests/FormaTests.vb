@@ -96,8 +96,13 @@ Public Class FormaTests
                     f.DelGrid2.PerformClick()
                     Assert.True(f.SaveGrid2.Enabled)
                     f.SaveGrid2.PerformClick()
+                    Assert.Equal(2L, Valor("SELECT count(*) FROM pedidos"))
+                    Responder(DialogResult.Yes, DialogResult.Yes)
+                    f.DelGrid2.PerformClick()
+                    f.ModGrid2.PerformClick()
+                    f.RegresaGrid2.PerformClick()
                 End Sub)
-        Assert.Equal(2L, Valor("SELECT count(*) FROM pedidos"))
+        Assert.Equal(1L, Valor("SELECT count(*) FROM pedidos"))
     End Sub
 
     <Fact>

@@ -90,7 +90,31 @@ Public Class InformeTests
                     Assert.Contains("<td>Talleres Norte</td><td>Valencia</td></tr>", libro)
                     Assert.DoesNotContain("Codigo", libro)
                     Assert.DoesNotContain("Madrid</td><td>A", libro)
+                    For Each columna As DataGridViewColumn In f.DataGrid1.Columns
+                        columna.Selected = True
+                    Next
+                    f.Report_Excel.PerformClick()
+                    Assert.Contains("<tr><td>Codigo</td><td>Nombre</td>", File.ReadAllText(Informe("clientes_Reporte.xls")))
+                    Assert.Contains("<td>Saldo</td><td>Notas</td></tr>", File.ReadAllText(Informe("clientes_Reporte.xls")))
+                    f.Report_Excel.PerformClick()
+                    Assert.Equal(4, Text.RegularExpressions.Regex.Matches(File.ReadAllText(Informe("clientes_Reporte.xls")), "<tr>").Count)
                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElInformeHtmlSinFilasOSinCarpetaDeInformesDevuelveLaRejilla()
+        Ejecuta(Sub()
+                    Entra("admin", "admin1")
+                    Abre("Pedidos")
+                    Formas.Form1.Report_HTML.PerformClick()
+                    Assert.Contains("Articulo", File.ReadAllText(Informe("pedidos_Reporte.html")))
+                    Formas.Form3.Close()
+                    Directory.Delete("INFORMES", True)
+                    Formas.Form1.Report_HTML.PerformClick()
+                    Assert.Equal("No tiene permiso para esta operacion", Mensajes.Single())
+                    Assert.True(Formas.Form1.DataGrid1.Visible)
+                End Sub,
+                Sub() Sql("DATABASE/DBFOXPRO.dbc", "DELETE FROM pedidos"))
     End Sub
 
     <Fact>

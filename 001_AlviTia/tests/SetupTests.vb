@@ -108,8 +108,10 @@ Public Class SetupTests
                     s.Boton_Save.PerformClick()
                     Assert.Equal("Clientes VIP", s.TreeView1.Nodes(0).Nodes(0).Nodes(0).Text)
                     Assert.Equal("Clientes VIP", Formas.Form1.Treev1.Nodes(0).Nodes(0).Nodes(0).Text)
-                End Sub)
+                End Sub,
+                Sub() Sql("SETDBF/BDMENU.dbc", "INSERT INTO menutree VALUES (1, 3, 'Clientes Madrid', 'Procesos', '', 'clientes', 'dic_clientes')"))
         Assert.Equal("Razon social", Sql("DATABASE/DBFOXPRO.dbc", "SELECT encabezado FROM dic_clientes WHERE campo = 'nombre'"))
+        Assert.Equal("Clientes Madrid", Sql("SETDBF/BDMENU.dbc", "SELECT Text FROM menutree WHERE Key = 1 AND Parent = 3"))
         Ejecuta(Sub()
                     Entra("admin", "admin1")
                     Assert.Contains("Clientes VIP", Formas.Form1.ComboMenu2.Items.Cast(Of String))

@@ -78,7 +78,7 @@ Public Class Hoja
         Return New Celda(libro, fila, columna)
     End Function
 
-    ''' <summary>Columns or ranges such as "A1:AZ1", "C:C" or "C:C;E:E".</summary>
+    ''' <summary>Columns or ranges such as "A1:AZ1", "C:C" or "C:C,E:E".</summary>
     Public Function Range(ByVal direccion As String) As Rango
         Return New Rango(libro, direccion)
     End Function
@@ -114,10 +114,13 @@ Public Class Rango
     Public Sub AutoFit()
     End Sub
 
-    ''' <summary>Deletes every column the range covers, the rightmost first.</summary>
+    ''' <summary>Deletes every column the range covers, the rightmost first; areas are joined with ",".</summary>
     Public Sub Delete()
+        If Not Regex.IsMatch(direccion, "^[A-Za-z]+\d*(:[A-Za-z]+\d*)?(,[A-Za-z]+\d*(:[A-Za-z]+\d*)?)*$") Then
+            Throw New ArgumentException("Rango no valido: " & direccion)
+        End If
         Dim columnas As New SortedSet(Of Integer)
-        For Each parte As String In direccion.Split(";"c, ","c)
+        For Each parte As String In direccion.Split(","c)
             Dim letras() As String = parte.Split(":"c).Select(Function(x) Regex.Replace(x, "[^A-Za-z]", "")).ToArray()
             For c As Integer = Numero(letras(0)) To Numero(letras(letras.Length - 1))
                 columnas.Add(c)

@@ -48,6 +48,13 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        ''' <summary>Exclusive=YES in the connection string, as FoxPro's PACK needs.</summary>
+        Friend ReadOnly Property Exclusiva As Boolean
+            Get
+                Return Parte("Exclusive").ToUpperInvariant() = "YES"
+            End Get
+        End Property
+
         Private Function Parte(nombre As String) As String
             Dim b As New DbConnectionStringBuilder()
             b.ConnectionString = cadena
@@ -264,7 +271,7 @@ Namespace Global.System.Data.OleDb
             Return cmd
         End Function
 
-        ''' <summary>FoxPro's PACK drops rows marked deleted; SQLite's DELETE is already final.</summary>
+        ''' <summary>FoxPro's PACK drops rows marked deleted, on a table opened exclusively; SQLite's DELETE is already final.</summary>
         Private ReadOnly Property EsPack As Boolean
             Get
                 Return CommandText.TrimStart().StartsWith("PACK ", StringComparison.OrdinalIgnoreCase)
@@ -272,7 +279,10 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Overrides Function ExecuteNonQuery() As Integer
-            If EsPack Then Return 0
+            If EsPack Then
+                If Not conexion.Exclusiva Then Throw New OleDbException("PACK necesita la tabla abierta en exclusiva")
+                Return 0
+            End If
             Using cmd As SqliteCommand = Prepara()
                 Return cmd.ExecuteNonQuery()
             End Using
