@@ -9,7 +9,7 @@ namespace SolmeRo
     /// The COM class; ComSourceInterfaces names _DORADCEvents as its event source, which the
     /// runtime uses to hook up the _DORADCEvents_Event members.
     /// </summary>
-    [ComImport, Guid("EC4CF635-D196-11CE-9027-02608C4BF3B5"), TypeLibType((short) 6), ClassInterface((short) 0), ComSourceInterfaces("SolmeRo._DORADCEvents\0\0")]
+    [ComImport, Guid("EC4CF635-D196-11CE-9027-02608C4BF3B5"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("SolmeRo._DORADCEvents\0\0")]
     public class EVVOTIAClass : _DORADC, EVVOTIA, _DORADCEvents_Event
     {
         /// <summary>

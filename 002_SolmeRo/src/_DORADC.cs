@@ -6,10 +6,10 @@ namespace SolmeRo
     using System.Security;
 
     /// <summary>
-    /// InterfaceType 2 is IDispatch-only, so members are bound by DispId at run time and their
+    /// InterfaceIsIDispatch is IDispatch-only, so members are bound by DispId at run time and their
     /// order here carries no meaning.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x1010), Guid("92096211-97DF-11CF-9F27-02608C4BF3B5"), InterfaceType((short) 2)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable), Guid("92096211-97DF-11CF-9F27-02608C4BF3B5"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DORADC
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(-552)]

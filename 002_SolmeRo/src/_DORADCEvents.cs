@@ -9,7 +9,7 @@ namespace SolmeRo
     /// Dispatch-only event interface that the control calls back through; every DispId must match
     /// what the control fires.
     /// </summary>
-    [ComImport, Guid("92096212-97DF-11CF-9F27-02608C4BF3B5"), InterfaceType((short) 2), TypeLibType((short) 0x1000)]
+    [ComImport, Guid("92096212-97DF-11CF-9F27-02608C4BF3B5"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface _DORADCEvents
     {
         /// <summary>

@@ -6,7 +6,7 @@ namespace SolmeRo
     /// The .NET events of _DORADCEvents; the runtime routes their add and remove to
     /// _DORADCEvents_EventProvider.
     /// </summary>
-    [ComEventInterface(typeof(_DORADCEvents), typeof(_DORADCEvents_EventProvider)), TypeLibType((short) 0x10), ComVisible(false)]
+    [ComEventInterface(typeof(_DORADCEvents), typeof(_DORADCEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface _DORADCEvents_Event
     {
         event _DORADCEvents_ValidateEventHandler Validate;

@@ -42,7 +42,6 @@ namespace SolmeRo
                 out l_ConnectionPoint);
             m_ConnectionPoint = l_ConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
-            return;
         }
 
         /// <summary>
@@ -93,7 +92,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_MouseDownDelegate is object && sinkHelper.m_MouseDownDelegate.Equals((object)handler))
+                        if (sinkHelper.m_MouseDownDelegate is object && sinkHelper.m_MouseDownDelegate.Equals(handler))
                         {
                             // The helper leaves the list before Unadvise, so it is gone even if
                             // Unadvise throws.
@@ -163,7 +162,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_MouseMoveDelegate is object && sinkHelper.m_MouseMoveDelegate.Equals((object)handler))
+                        if (sinkHelper.m_MouseMoveDelegate is object && sinkHelper.m_MouseMoveDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -225,7 +224,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_MouseUpDelegate is object && sinkHelper.m_MouseUpDelegate.Equals((object)handler))
+                        if (sinkHelper.m_MouseUpDelegate is object && sinkHelper.m_MouseUpDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -288,7 +287,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_RepositionDelegate is object && sinkHelper.m_RepositionDelegate.Equals((object)handler))
+                        if (sinkHelper.m_RepositionDelegate is object && sinkHelper.m_RepositionDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -350,7 +349,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_ErrorDelegate is object && sinkHelper.m_ErrorDelegate.Equals((object)handler))
+                        if (sinkHelper.m_ErrorDelegate is object && sinkHelper.m_ErrorDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -412,7 +411,7 @@ namespace SolmeRo
                     {
                         _DORADCEvents_SinkHelper sinkHelper = (_DORADCEvents_SinkHelper)
                             m_aEventSinkHelpers[i];
-                        if (sinkHelper.m_ValidateDelegate is object && sinkHelper.m_ValidateDelegate.Equals((object)handler))
+                        if (sinkHelper.m_ValidateDelegate is object && sinkHelper.m_ValidateDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);

@@ -21,30 +21,27 @@ namespace SolmeRo
         /// </summary>
         public int m_dwCookie;
 
-        public void MouseDown(short a, short b, int c, int d)
+        public void MouseDown(short button, short shift, int x, int y)
         {
             if (this.m_MouseDownDelegate != null)
             {
-                this.m_MouseDownDelegate(a, b, c, d);
-                return;
+                this.m_MouseDownDelegate(button, shift, x, y);
             }
         }
 
-        public void MouseMove(short a, short b, int c, int d)
+        public void MouseMove(short button, short shift, int x, int y)
         {
             if (this.m_MouseMoveDelegate != null)
             {
-                this.m_MouseMoveDelegate(a, b, c, d);
-                return;
+                this.m_MouseMoveDelegate(button, shift, x, y);
             }
         }
 
-        public void MouseUp(short a, short b, int c, int d)
+        public void MouseUp(short button, short shift, int x, int y)
         {
             if (this.m_MouseUpDelegate != null)
             {
-                this.m_MouseUpDelegate(a, b, c, d);
-                return;
+                this.m_MouseUpDelegate(button, shift, x, y);
             }
         }
 
@@ -53,7 +50,6 @@ namespace SolmeRo
             if (this.m_RepositionDelegate != null)
             {
                 this.m_RepositionDelegate();
-                return;
             }
         }
 
@@ -61,12 +57,11 @@ namespace SolmeRo
         /// Arguments are passed by ref so a handler's changes to them are seen by the control once
         /// this call returns.
         /// </summary>
-        public void Error(ref short a, ref short b)
+        public void Error(ref short dataErr, ref short response)
         {
             if (this.m_ErrorDelegate != null)
             {
-                this.m_ErrorDelegate(ref a, ref b);
-                return;
+                this.m_ErrorDelegate(ref dataErr, ref response);
             }
         }
 
@@ -74,12 +69,11 @@ namespace SolmeRo
         /// As with Error, a handler may overwrite both values and the control reads them back after
         /// the call.
         /// </summary>
-        public void Validate(ref short a, ref short b)
+        public void Validate(ref short action, ref short save)
         {
             if (this.m_ValidateDelegate != null)
             {
-                this.m_ValidateDelegate(ref a, ref b);
-                return;
+                this.m_ValidateDelegate(ref action, ref save);
             }
         }
 
