@@ -219,18 +219,15 @@ Partial Public Class Form1
                     Textobarrainferior.Text = msg_espere & " Rec No. " & RTrim(DataGrid1(e.ColumnIndex + 1, e.RowIndex).Value) & " ..."
                     Application.DoEvents()
                     ProgressBar1.Value = 90
-                    Dim proc2 As New Process
                     Try
                         strPath = RTrim(DataGrid1(e.ColumnIndex + 1, e.RowIndex).Value)
                         ProgressBar1.Value = 120
-                        proc2.StartInfo.FileName = strPath
                         ProgressBar1.Value = 140
                         ' Process.Start with a path opens the file in the program associated with
                         ' its extension.
                         Process.Start(strPath)
-                    Catch gcnew As Exception
-                        MsgBox(gcnew.Message + vbCr + vbCr + "Compruebe la ruta configurada de acceso", MsgBoxStyle.Information, "Información")
-                        proc2.Dispose()
+                    Catch ex As Exception
+                        MsgBox(ex.Message + vbCr + vbCr + "Compruebe la ruta configurada de acceso", MsgBoxStyle.Information, "Información")
                     End Try
                     ProgressBar1.Visible = False
                     Textobarrainferior.Text = ptexto
@@ -267,17 +264,14 @@ Partial Public Class Form1
                     Textobarrainferior.Text = msg_espere & "  Rec No. " & RTrim(DataGrid1.CurrentCell.Value) & " ..."
                     Application.DoEvents()
                     ProgressBar1.Value = 50
-                    Dim pFileopen1 As String
-                    Dim proc2 As New Process
-                    proc2.StartInfo.FileName = RTrim(DataGrid1.CurrentCell.Value)
-                    pFileopen1 = RTrim(DataGrid1.CurrentCell.Value)
+                    Dim pFileopen As String
+                    pFileopen = RTrim(DataGrid1.CurrentCell.Value)
                     Try
                         ProgressBar1.Value = 130
                         ' An http address is passed to the shell and opens in the default browser.
-                        Process.Start(pFileopen1)
-                    Catch gcnew As Exception
-                        MsgBox(gcnew.Message + vbCr + vbCr + "Compruebe la ruta configurada de acceso", MsgBoxStyle.Information, "Información")
-                        proc2.Dispose()
+                        Process.Start(pFileopen)
+                    Catch ex As Exception
+                        MsgBox(ex.Message + vbCr + vbCr + "Compruebe la ruta configurada de acceso", MsgBoxStyle.Information, "Información")
                     End Try
                     ProgressBar1.Visible = False
                     Textobarrainferior.Text = ptexto
@@ -320,16 +314,13 @@ Partial Public Class Form1
                 Textobarrainferior.Text = msg_espere & "  Rec No. " & RTrim(DataGrid2.CurrentCell.Value) & " ..."
                 Application.DoEvents()
                 ProgressBar1.Value = 50
-                Dim pFileopen1 As String
-                Dim proc2 As New Process
-                proc2.StartInfo.FileName = RTrim(DataGrid2.CurrentCell.Value)
-                pFileopen1 = RTrim(DataGrid2.CurrentCell.Value)
+                Dim pFileopen As String
+                pFileopen = RTrim(DataGrid2.CurrentCell.Value)
                 Try
                     ProgressBar1.Value = 130
-                    Process.Start(pFileopen1)
-                Catch gcnew As Exception
-                    MsgBox(gcnew.Message)
-                    proc2.Dispose()
+                    Process.Start(pFileopen)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
                 ProgressBar1.Visible = False
                 Textobarrainferior.Text = ptexto
@@ -354,7 +345,6 @@ Partial Public Class Form1
             If MessageBox.Show(msg_operdel, "Info DBM4 ", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 DeshacerCambios.Enabled = True
                 If DataGrid2.SelectedRows.Count > 1 Then
-                    Dim pCountfilasel As Integer = DataGrid2.SelectedRows.Count
                     xOpcion = "D"
                     Try
                         ' DataRowView.Delete only marks each row deleted in ds. The rows stay

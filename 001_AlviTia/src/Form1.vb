@@ -56,18 +56,16 @@ Partial Public Class Form1
        ' end with the grid hidden and the first tab selected.
        If TabPage1.Controls.Count > 2 Then
           If TabPage1.Controls.Count > 3 Then
-             Dim pxxx As Integer
-             Dim plop As Integer
+             Dim i As Integer
 
-             pxxx = 2
-             plop = TabPage1.Controls.Count
+             i = 2
              ' Disposing a control removes it from TabPage1.Controls, so the index only moves on
              ' past DataGrid1. Controls at positions 0 and 1 are always kept.
-             While pxxx < TabPage1.Controls.Count
-                If TabPage1.Controls(pxxx).Name.ToUpper <> "DATAGRID1" Then
-                   TabPage1.Controls(pxxx).Dispose()
+             While i < TabPage1.Controls.Count
+                If TabPage1.Controls(i).Name.ToUpper <> "DATAGRID1" Then
+                   TabPage1.Controls(i).Dispose()
                 Else
-                   pxxx = pxxx + 1
+                   i = i + 1
                 End If
              End While
           End If
@@ -227,7 +225,6 @@ Partial Public Class Form1
                    ' deleted here.
                    DeshacerCambios.Enabled = True
                    If DataGrid1.SelectedRows.Count > 1 Then
-                      Dim LRTER As Integer = DataGrid1.SelectedRows.Count
                       xOpcion = "D"
                       Try
                          ' DataRowView.Delete only marks each row as deleted in the table. An
@@ -326,7 +323,6 @@ Partial Public Class Form1
        'Opcion cuando se selecciona ROWS en vez de filas
        If DataGrid1.SelectedRows.Count > 1 Then
           If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-             Dim LRTER As Integer = DataGrid1.SelectedRows.Count
              Try
                 For Each rowx As DataGridViewRow In DataGrid1.SelectedRows
                    Dim row As DataRowView = DirectCast(rowx.DataBoundItem, DataRowView)
@@ -448,16 +444,14 @@ Partial Public Class Form1
        ' Same disposal rule as in ToolStripButton9_Click_1: keep indices 0 and 1 and DataGrid1,
        ' and dispose the rest.
        If TabPage1.Controls.Count > 3 Then
-          Dim pxxx As Integer
-          Dim plop As Integer
+          Dim i As Integer
 
-          pxxx = 2
-          plop = TabPage1.Controls.Count
-          While pxxx < TabPage1.Controls.Count
-             If TabPage1.Controls(pxxx).Name.ToUpper <> "DATAGRID1" Then
-                   TabPage1.Controls(pxxx).Dispose()
+          i = 2
+          While i < TabPage1.Controls.Count
+             If TabPage1.Controls(i).Name.ToUpper <> "DATAGRID1" Then
+                   TabPage1.Controls(i).Dispose()
                 Else
-                   pxxx = pxxx + 1
+                   i = i + 1
                 End If
           End While
        End If
