@@ -51,16 +51,16 @@ Partial Public Class Form1
             Exit Sub
         End Try
 
-        Dim sw1 As New StreamWriter(fs, System.Text.Encoding.UTF8)
+        Dim sw As New StreamWriter(fs, System.Text.Encoding.UTF8)
         Dim s As String = Clipboard.GetText(TextDataFormat.Html)
         ProgressBar1.Value = 30
         ' NewLine is set to the whole HTML text, so WriteLine writes exactly that text. The .xls
         ' file holds HTML, not a binary workbook.
-        sw1.NewLine = s
-        sw1.WriteLine()
+        sw.NewLine = s
+        sw.WriteLine()
 
         ' Escribo en el Flujo de datos y Cierro el archivo
-        sw1.Close()
+        sw.Close()
 
         Try
             ' GetObject with a path opens the file and returns its workbook. The sheet is looked
@@ -111,8 +111,8 @@ Partial Public Class Form1
 
         Try
             objExcel.save()
-        Catch ex2 As Exception
-            MsgBox(ex2.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
             ProgressBar1.Visible = False
             objExcel.Close()
             objExcel = Nothing
@@ -217,8 +217,8 @@ Partial Public Class Form1
         Try
             pProcess.Start()
             Textobarrainferior.Text = msg_opergood
-        Catch ex3 As Exception
-            MsgBox("(*) " & ex3.Message)
+        Catch ex As Exception
+            MsgBox("(*) " & ex.Message)
             pProcess.Dispose()
             ProgressBar1.Value = 100
             ProgressBar1.Visible = False

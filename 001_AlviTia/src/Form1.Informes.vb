@@ -16,12 +16,11 @@ Partial Public Class Form1
 
     Private Sub Report_HTML_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Report_HTML.Click
         DataGrid1.Visible = False
-        Dim selec_col, selec_toprow, xvar, xcadena2, Where_main1, where3, xlibre As String
-        Dim where4, Longitud, archi, vsearch, where1, where2, formatted, where5, xopcion_txt As String
+        Dim textoInforme, xvar, textoParametros As String
+        Dim Longitud, archi, vsearch, formatted, xopcion_txt As String
         Dim NewBitmapImage As System.Drawing.Bitmap
-        Dim myPath10 As String
-        Dim pos1, XLeft, pos2, pos3, Where_totaliza As Integer
-        Dim ivec9() As Byte
+        Dim rutaImagen As String
+        Dim bytesImagen() As Byte
         ' xOpcion is saved so it can be put back if the report file cannot be created.
         xopcion_txt = xOpcion
         xOpcion = "Principal"
@@ -63,9 +62,9 @@ Partial Public Class Form1
         ProgressBar1.PerformStep()
         ' If the file cannot be created, xOpcion, the column sizing and the grid are restored
         ' before leaving.
-        Dim Stream3 As Stream
+        Dim fs As Stream
         Try
-            Stream3 = File.Create(archi)
+            fs = File.Create(archi)
         Catch Ex As Exception
             MsgBox(msg_mod, MsgBoxStyle.Information, "Info DBM4")
             xOpcion = xopcion_txt
@@ -76,7 +75,7 @@ Partial Public Class Form1
 
         ' Encoding.UTF8 writes a byte-order mark. Because the page declares no charset, the mark
         ' is what tells the browser the encoding.
-        Dim sw1 As New StreamWriter(Stream3, UTF8)      'Define sw as a StreamWriter
+        Dim sw As New StreamWriter(fs, UTF8)      'Define sw as a StreamWriter
         Dim XTota As Integer
         XTota = 0
         pCiclo = 0
@@ -114,17 +113,17 @@ Partial Public Class Form1
         End If
 
         If Pidioma = "EN" Then
-            selec_toprow = "Report "
-            where3 = "Parameters: "
+            textoInforme = "Report "
+            textoParametros = "Parameters: "
 
         ElseIf Pidioma = "ES" Then
-            selec_toprow = "Informe "
-            where3 = "Parametros: "
+            textoInforme = "Informe "
+            textoParametros = "Parametros: "
         Else
-            selec_toprow = "Report "
-            where3 = "Parameters: "
+            textoInforme = "Report "
+            textoParametros = "Parameters: "
         End If
-        With sw1
+        With sw
             .WriteLine("</head>")
             .WriteLine("<body leftmargin='3' rightmargin='3' topmargin='8'>")
             .WriteLine("<p><table border='0' cellspacing='0'cellpadding='3' align='" & xvar & "' height='10' width='" & Longitud & "'>")
@@ -132,24 +131,24 @@ Partial Public Class Form1
             .WriteLine("<td bgcolor='#00699B' height='40' valign='center'>")
             ' User data such as the tab title, pWhere, headers and cell values is HTML-encoded, so
             ' characters like < or & in the data cannot break the markup.
-            .WriteLine("<p>&nbsp; <font size='4'>&nbsp;<font color='#ffffff' face='Arial'><strong>" & selec_toprow & System.Net.WebUtility.HtmlEncode(TabPage1.Text) & "</strong></font></font> </p></td></tr><strong></tbody></table>")
+            .WriteLine("<p>&nbsp; <font size='4'>&nbsp;<font color='#ffffff' face='Arial'><strong>" & textoInforme & System.Net.WebUtility.HtmlEncode(TabPage1.Text) & "</strong></font></font> </p></td></tr><strong></tbody></table>")
         End With
         If xvar = "Center" Then
-            sw1.WriteLine("</td></tr></tbody></table><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'>")
+            sw.WriteLine("</td></tr></tbody></table><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'>")
         Else
-            sw1.WriteLine("</td></tr></tbody></table><BR clear='" & xvar & "'><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'><p></p>")
+            sw.WriteLine("</td></tr></tbody></table><BR clear='" & xvar & "'><HR SIZE=1 ALIGN=" & xvar & " WIDTH='" & Longitud & "'><p></p>")
         End If
 
         If xvar.ToUpper = "CENTER" Then
-            sw1.WriteLine("<table border='0' cellspacing='0' cellpadding='2' width='" & Longitud & "' bgcolor=''")
-            sw1.WriteLine("align=center>")
-            formatted = "<tr> <td <p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='left'>&nbsp;" & where3 & System.Net.WebUtility.HtmlEncode(pWhere) & "</p></td></tr></table>"
-            sw1.WriteLine(formatted)
+            sw.WriteLine("<table border='0' cellspacing='0' cellpadding='2' width='" & Longitud & "' bgcolor=''")
+            sw.WriteLine("align=center>")
+            formatted = "<tr> <td <p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='left'>&nbsp;" & textoParametros & System.Net.WebUtility.HtmlEncode(pWhere) & "</p></td></tr></table>"
+            sw.WriteLine(formatted)
         Else
-            formatted = "<p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='" & xvar & "'>&nbsp;&nbsp;&nbsp;&nbsp; " & where3 & System.Net.WebUtility.HtmlEncode(pWhere) & "</p>"
-            sw1.WriteLine(formatted)
+            formatted = "<p class=MsoNormal><b><span style='font-size:10.0pt;font-family:""Calibri"";color:black'<p align='" & xvar & "'>&nbsp;&nbsp;&nbsp;&nbsp; " & textoParametros & System.Net.WebUtility.HtmlEncode(pWhere) & "</p>"
+            sw.WriteLine(formatted)
         End If
-        With sw1
+        With sw
             .WriteLine("<p>")
             .WriteLine("<table border='" & iposq.ToString & "' cellspacing='" & iposq.ToString & "' cellpadding='2' width='" & Longitud & "' bgcolor='#F0F7D2'")
             .WriteLine("align='" & xvar & "'>")
@@ -165,7 +164,7 @@ Partial Public Class Form1
                 If DataGrid1.Columns(pCiclo).CellType.Name = "DataGridViewImageCell" AndAlso
                 DataGrid1.Item(pCiclo, jpos).ValueType.ToString.ToUpper <> "SYSTEM.BYTE[]" Then
                 Else
-                    With sw1
+                    With sw
                         .WriteLine("<td width='" & (DataGrid1.Columns(pCiclo).Width + 10).ToString & "' height='30' align='middle'><p align='left'><span")
                         .WriteLine("style = 'TEXT-ALIGN: left; FONT-FAMILY: arial; FONT-SIZE: 13px; FONT-WEIGHT: bold'")
                         .WriteLine(">" & System.Net.WebUtility.HtmlEncode(DataGrid1.Columns(pCiclo).HeaderText) & "</span></p></td>")
@@ -175,7 +174,7 @@ Partial Public Class Form1
             pCiclo = pCiclo + 1
             ProgressBar1.PerformStep()
         End While
-        With sw1
+        With sw
             .WriteLine("</tr>")
         End With
         jpos = 0
@@ -192,44 +191,44 @@ Partial Public Class Form1
                     oDrv = DataGrid1.Item(pCiclo, jpos).Value  'conversion of data
                     Try
                         If oDrv IsNot DBNull.Value Then
-                            ivec9 = CType(oDrv, Byte())
+                            bytesImagen = CType(oDrv, Byte())
                         Else
-                            ivec9 = New Byte() {}
+                            bytesImagen = New Byte() {}
                         End If
                         ' An upper bound of 0 means one byte or less, which is not treated as an
                         ' image, so a blank cell is written instead.
-                        If ivec9.GetUpperBound(0) > 0 Then
-                            Dim ms As New System.IO.MemoryStream(ivec9)
+                        If bytesImagen.GetUpperBound(0) > 0 Then
+                            Dim ms As New System.IO.MemoryStream(bytesImagen)
                             NewBitmapImage = Image.FromStream(ms)
                             ' The file name is the upper-cased report name plus the row and column
                             ' index, for example CLIENTES3_7.jpeg for row 3, column 7. The page
                             ' refers to it as ..\Images\, which resolves from the INFORMES folder to
                             ' the sibling Images folder.
-                            myPath10 = pdirectory + "\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg"
-                            NewBitmapImage.Save(myPath10, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            rutaImagen = pdirectory + "\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg"
+                            NewBitmapImage.Save(rutaImagen, System.Drawing.Imaging.ImageFormat.Jpeg)
                             NewBitmapImage.Dispose()
                             ms.Dispose()
-                            sw1.WriteLine("<td bgcolor='#ffffff'")
-                            sw1.WriteLine(" height='2' valign='top' align='left'><p align='ABSMIDDLE'><img")
-                            sw1.WriteLine("style='WIDTH: 150px; HEIGHT: 160px'border=1 hspace=0 ")
-                            sw1.WriteLine("src='..\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg'<img")
-                            sw1.WriteLine("</font></p></td>")
+                            sw.WriteLine("<td bgcolor='#ffffff'")
+                            sw.WriteLine(" height='2' valign='top' align='left'><p align='ABSMIDDLE'><img")
+                            sw.WriteLine("style='WIDTH: 150px; HEIGHT: 160px'border=1 hspace=0 ")
+                            sw.WriteLine("src='..\Images\" + vsearch + jpos.ToString + "_" + pCiclo.ToString + ".jpeg'<img")
+                            sw.WriteLine("</font></p></td>")
                         Else
                             NewBitmapImage = Nothing
-                            sw1.WriteLine("<td bgcolor='#ffffff'")
-                            sw1.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
-                            sw1.WriteLine("face=Arial>  </font></p></td>")
+                            sw.WriteLine("<td bgcolor='#ffffff'")
+                            sw.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
+                            sw.WriteLine("face=Arial>  </font></p></td>")
                         End If
                     Catch ex As Exception
                         NewBitmapImage = Nothing
-                        sw1.WriteLine("<td bgcolor='#ffffff'")
-                        sw1.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
-                        sw1.WriteLine("face=Arial>  </font></p></td>")
+                        sw.WriteLine("<td bgcolor='#ffffff'")
+                        sw.WriteLine(" height='2' valign='top' align='left'><p align='rihgt'><font size='-1'")
+                        sw.WriteLine("face=Arial>  </font></p></td>")
                     End Try
                 End If
                 If DataGrid1.Columns(pCiclo).CellType.Name <> "DataGridViewImageCell" Then
                     If DataGrid1.Columns(pCiclo).Selected = True Or tiposelect = 1 Then
-                        With sw1
+                        With sw
                             .WriteLine("<td width='" & DataGrid1.Columns(pCiclo).Width.ToString & "'" & "bgcolor='#ffffff'")
                             ' LSet pads or cuts the type name to 10 characters. "SYSTEM.INT"
                             ' covers Int16, Int32 and Int64, and the other prefixes cover Decimal,
@@ -250,15 +249,15 @@ Partial Public Class Form1
                             ' Blank values are written as " - " so the cell is not left empty. The
                             ' GoTo skips writing the value a second time.
                             If Len(Trim(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString)) = 0 Then
-                                sw1.WriteLine(" - ")
+                                sw.WriteLine(" - ")
                                 GoTo salte2
                             End If
-                            sw1.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
+                            sw.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
                         Catch ex As Exception
-                            sw1.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
+                            sw.WriteLine(System.Net.WebUtility.HtmlEncode(DataGrid1.Item(pCiclo, jpos).FormattedValue.ToString))
                         End Try
 salte2:
-                        sw1.WriteLine("</span></p></td>")
+                        sw.WriteLine("</span></p></td>")
                     End If
 
                 End If
@@ -266,30 +265,29 @@ salte2:
             pCiclo = pCiclo + 1
             If pCiclo >= DataGrid1.Columns.Count Then
                 pCiclo = 0
-                sw1.WriteLine("</tr>")
-                sw1.WriteLine("  <tr>  ")
+                sw.WriteLine("</tr>")
+                sw.WriteLine("  <tr>  ")
                 jpos = jpos + 1
             End If
         End While
-        With sw1
+        With sw
             .WriteLine("</tr></table></p></p><BR>")
             .WriteLine("</body>")
         End With
 
-        sw1.Close()
+        sw.Close()
         pinforme = archi
-        xcadena2 = archi
         ' When pError is set, the viewer is not opened and the flag is cleared for the next run.
         If pError = 0 Then
-            Dim uri As New Uri(xcadena2)
+            Dim uri As New Uri(archi)
             Form3.WebBrowser1.Url = uri
             Application.DoEvents()
             ' Above 84 rows the page count is estimated at 65 rows per page. For example, 200 rows
             ' give 200 / 65 ≈ 3.08, shown as 3.
             If DataGrid1.RowCount > 84 Then
-                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & xcadena2 & "   No. de páginas aproximadas " & Math.Round(DataGrid1.RowCount / 65, 0).ToString
+                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & archi & "   No. de páginas aproximadas " & Math.Round(DataGrid1.RowCount / 65, 0).ToString
             Else
-                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & xcadena2 & "   No. de páginas 1"
+                Form3.Texto_Barra_info_Form3.Text = "Reporte Generado " & archi & "   No. de páginas 1"
             End If
             Form3.Combobox_report_web.Text = uri.ToString
             Form3.Combobox_report_web.ToolTipText = Form3.Combobox_report_web.Text
@@ -354,9 +352,9 @@ salte2:
         ' the user had on the clipboard. The tab-separated text is then read back.
         Clipboard.SetDataObject(DataGrid1.GetClipboardContent, True)
         ProgressBar1.Value = 20
-        Dim Stream3 As Stream
+        Dim fs As Stream
         Try
-            Stream3 = File.Create(xarchi)
+            fs = File.Create(xarchi)
         Catch Ex As Exception
             MsgBox(msg_erroropenexcel, MsgBoxStyle.Information, "Info DBM4")
             DataGrid1.Visible = True
@@ -364,35 +362,35 @@ salte2:
             Exit Sub
         End Try
         ' Encoding.Unicode is UTF-16 little-endian with a byte-order mark.
-        Dim sw1 As New StreamWriter(Stream3, Unicode)      'Define sw as a StreamWriter
+        Dim sw As New StreamWriter(fs, Unicode)      'Define sw as a StreamWriter
         Dim chain As String
         chain = Clipboard.GetText(TextDataFormat.UnicodeText)
         ProgressBar1.Value = 30
         ' Setting NewLine to the whole text makes the single WriteLine() write that text exactly
         ' once.
-        sw1.NewLine = chain
-        sw1.WriteLine()
-        sw1.Close()
+        sw.NewLine = chain
+        sw.WriteLine()
+        sw.Close()
         ProgressBar1.Value = 140
         System.Windows.Forms.Application.DoEvents()
         DataGrid1.ClearSelection()
-        Dim Proces1 As Process
-        Proces1 = New Diagnostics.Process()
+        Dim pProcess As Process
+        pProcess = New Diagnostics.Process()
         ' Starting the process on the file name opens the file with the program associated with
         ' .txt.
-        Proces1.StartInfo.FileName = xarchi
+        pProcess.StartInfo.FileName = xarchi
         Textobarrainferior.Text = " "
         Try
-            Proces1.Start()
+            pProcess.Start()
             Textobarrainferior.Text = msg_opergood
         Catch ex As Exception
             MsgBox(ex.Message)
-            Proces1.Dispose()
+            pProcess.Dispose()
         End Try
         DataGrid1.Visible = True
         DataGrid1.Focus()
         ProgressBar1.Visible = False
-        Proces1.Dispose()
+        pProcess.Dispose()
         System.Windows.Forms.Application.DoEvents()
         Textobarrainferior.Text = " "
     End Sub
@@ -446,12 +444,10 @@ salte2:
 
     End Sub
     Private Sub VisorWebDocumentosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VisorWebDocumentosToolStripMenuItem.Click
-        Dim xcadena2 As String
         ' Opens the viewer on a blank page, leaving the user to type an address or open a saved
         ' report.
-        xcadena2 = "about:blank"
         ProgressBar1.Visible = False
-        Dim uri As New Uri(xcadena2)
+        Dim uri As New Uri("about:blank")
         Form3.WebBrowser1.Url = uri
         Application.DoEvents()
         Form3.Texto_Barra_info_Form3.Text = "Escriba una direccion Web o utilice el icono Abrir para buscar un informe"
