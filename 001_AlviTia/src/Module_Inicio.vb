@@ -7,7 +7,7 @@ Imports System.Data.OleDb
 ''' are Nothing.
 ''' </summary>
 Module Module_Inicio
-    ' -- Variable que define cuando permitimos aÒadir un reg ----------------------------
+    ' -- Variable que define cuando permitimos añadir un reg ----------------------------
     Public pADD As Boolean
     ' -- Variable que define cuando permitimos modificar un reg ------------------------- 
     Public pMOD As Boolean

@@ -26,7 +26,7 @@ Partial Module Modulo_Opciones_Iconos
                         ' The preview is only refreshed outside ADD mode. In ADD mode only the
                         ' path text is set.
                         If xOpcion <> "ADD" Then
-                            Dim Mypicture As New PictureBox
+                            Dim Mypicture As PictureBox
                             Mypicture = Form1.TabPage1.Controls(i + 2)
                             Mypicture.Focus()
                             Mypicture.SizeMode = PictureBoxSizeMode.Zoom
@@ -51,7 +51,7 @@ Partial Module Modulo_Opciones_Iconos
                         Form1.TabPageMulti1.Controls(i - 1).Text = Form1.OpenFileDialog1.FileName
                         Form1.TabPageMulti1.Controls(i - 1).Focus()
                         If xOpcion <> "ADD" Then
-                            Dim Mypicture As New PictureBox
+                            Dim Mypicture As PictureBox
                             Mypicture = Form1.TabPageMulti1.Controls(i + 2)
                             Mypicture.Focus()
                             Mypicture.SizeMode = PictureBoxSizeMode.Zoom
@@ -82,7 +82,7 @@ Partial Module Modulo_Opciones_Iconos
             While i < Form1.TabPage1.Controls.Count
                 If Form1.TabPage1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPage1.Controls(i).Focused = True Then
 
-                    Dim P1 As New Process
+                    Dim proceso As New Process
 
                     ' Fields named with a SYSBYTE prefix keep the image in the picture box instead
                     ' of a path. The image is written to a file first so the default program has
@@ -94,16 +94,16 @@ Partial Module Modulo_Opciones_Iconos
                             ' This path is relative, so it resolves against the current working
                             ' directory.
                             xImagen.Save("Images\Prueba.jpeg")
-                            P1.StartInfo.FileName = "Images\Prueba.jpeg"
+                            proceso.StartInfo.FileName = "Images\Prueba.jpeg"
                         Else
                             ' For these buttons the stored path sits two controls back (i-2), not one.
-                            P1.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
+                            proceso.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
                         End If
-                        P1.Start()
+                        proceso.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     Finally
-                        P1.Dispose()
+                        proceso.Dispose()
                     End Try
                     i = 1000
                 End If
@@ -114,14 +114,14 @@ Partial Module Modulo_Opciones_Iconos
             'Esto en el caso de multiregistro
             While i < Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPageMulti1.Controls(i).Focused = True Then
-                    Dim P1 As New Process
-                    P1.StartInfo.FileName = Form1.TabPageMulti1.Controls(i - 2).Text
+                    Dim proceso As New Process
+                    proceso.StartInfo.FileName = Form1.TabPageMulti1.Controls(i - 2).Text
                     Try
-                        P1.Start()
+                        proceso.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     Finally
-                        P1.Dispose()
+                        proceso.Dispose()
                     End Try
                     i = 1000
                 End If
@@ -142,14 +142,14 @@ Partial Module Modulo_Opciones_Iconos
                 ' The button is found by its name, not by focus, so the first "File" button on the
                 ' page always wins.
                 If Form1.TabPage1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPage1.Controls(i).Name = "File" Then
-                    Dim P1 As New Process
-                    P1.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
+                    Dim proceso As New Process
+                    proceso.StartInfo.FileName = Form1.TabPage1.Controls(i - 2).Text
                     Try
-                        P1.Start()
+                        proceso.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     Finally
-                        P1.Dispose()
+                        proceso.Dispose()
                     End Try
                     Exit Sub
                 End If
@@ -158,14 +158,14 @@ Partial Module Modulo_Opciones_Iconos
         Else
             While i <> Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.Button" And Form1.TabPageMulti1.Controls(i).Name = "File" Then
-                    Dim P As New Process
-                    P.StartInfo.FileName = Form1.TabPageMulti1.Controls(i - 2).Text
+                    Dim proceso As New Process
+                    proceso.StartInfo.FileName = Form1.TabPageMulti1.Controls(i - 2).Text
                     Try
-                        P.Start()
+                        proceso.Start()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     Finally
-                        P.Dispose()
+                        proceso.Dispose()
                     End Try
                     Exit Sub
                 End If
@@ -218,7 +218,7 @@ Partial Module Modulo_Opciones_Iconos
         If pRelation = 0 Then
             While i <> Form1.TabPage1.Controls.Count
                 If Form1.TabPage1.Controls(i).GetType.ToString = "System.Windows.Forms.PictureBox" Then
-                    Dim Mypicture As New PictureBox
+                    Dim Mypicture As PictureBox
                     Mypicture = Form1.TabPage1.Controls(i)
                     Mypicture.SizeMode = PictureBoxSizeMode.Zoom
                     ' Each click adds 100 to both sides until the height reaches 450. From 200x150
@@ -241,7 +241,7 @@ Partial Module Modulo_Opciones_Iconos
         Else
             While i <> Form1.TabPageMulti1.Controls.Count
                 If Form1.TabPageMulti1.Controls(i).GetType.ToString = "System.Windows.Forms.PictureBox" Then
-                    Dim Mypicture As New PictureBox
+                    Dim Mypicture As PictureBox
                     Mypicture = Form1.TabPageMulti1.Controls(i)
                     Mypicture.SizeMode = PictureBoxSizeMode.Zoom
                     If Form1.TabPageMulti1.Controls(i).Height < 450 Then

@@ -97,9 +97,9 @@ Partial Module Modulo_Opciones_Iconos
 
                 If RTrim(drLeer.GetValue(0)).ToUpper() = "MENUB" And RTrim(drLeer.GetValue(1)) = "Menu Principal Office" Then
                     Try
-                        Dim item As New ToolStripMenuItem
+                        Dim item As ToolStripMenuItem
 
-                        Dim ASM As String = Trim(drLeer.GetValue(2))
+                        Dim nombre As String = Trim(drLeer.GetValue(2))
                         ' Only the direct drop-down items of each top-level menu are searched, not
                         ' deeper submenus. Every dropdown item with the name gets the text. Each
                         ' top-level item must be a ToolStripMenuItem; otherwise the loop
@@ -107,7 +107,7 @@ Partial Module Modulo_Opciones_Iconos
                         ' row.
                         For Each item In Form1.Menutop.Items
                             For Each key As Object In item.DropDownItems
-                                If key.Name = ASM Then
+                                If key.Name = nombre Then
                                     ' The cast runs only after a name match, so a matching
                                     ' separator or non-menu item aborts the search for this row.
                                     CType(key, ToolStripMenuItem).Text = Trim(drLeer.GetValue(pCols))
@@ -172,12 +172,12 @@ Partial Module Modulo_Opciones_Iconos
 
                 If RTrim(drLeer.GetValue(0)).ToUpper() = "MENUB" And RTrim(drLeer.GetValue(1)) = "Menu Q-Report" Then
                     Try
-                        Dim item As New ToolStripMenuItem
+                        Dim item As ToolStripMenuItem
 
-                        Dim ASM As String = Trim(drLeer.GetValue(2))
+                        Dim nombre As String = Trim(drLeer.GetValue(2))
                         For Each item In FormQReport.MenuStrip1.Items
                             For Each key As Object In item.DropDownItems
-                                If key.Name = ASM Then
+                                If key.Name = nombre Then
                                     CType(key, ToolStripMenuItem).Text = Trim(drLeer.GetValue(pCols))
                                 End If
                             Next
@@ -487,12 +487,12 @@ Partial Module Modulo_Opciones_Iconos
 
                 If RTrim(drLeer.GetValue(0)).ToUpper() = "MENUB" And RTrim(drLeer.GetValue(1)) = "FormSetup" Then
                     Try
-                        Dim item As New ToolStripMenuItem
+                        Dim item As ToolStripMenuItem
 
-                        Dim ASM As String = Trim(drLeer.GetValue(2))
+                        Dim nombre As String = Trim(drLeer.GetValue(2))
                         For Each item In FormSetup.MenuStrip1.Items
                             For Each key As Object In item.DropDownItems
-                                If key.Name = ASM Then
+                                If key.Name = nombre Then
                                     CType(key, ToolStripMenuItem).Text = Trim(drLeer.GetValue(pCols))
                                 End If
                             Next
@@ -804,8 +804,8 @@ Partial Module Modulo_Opciones_Iconos
                             msg_addkey = Trim(drLeer.GetValue(pCols).ToString())
 
                         End If
-                    Catch vv As Exception
-                        MsgBox(vv.Message)
+                    Catch ex As Exception
+                        MsgBox(ex.Message)
                     End Try
 
                 End If
