@@ -61,7 +61,7 @@ Partial Public Class FormSetup
     Private Sub ComboBox_Datasource_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Datasource.SelectedIndexChanged
 
         Dim plen1 As Integer
-        Dim SelectCmd80 As OleDbCommand
+        Dim SelectCmd As OleDbCommand
 
 
         Boton_Testcon.Enabled = True
@@ -107,22 +107,22 @@ Partial Public Class FormSetup
         TextBox_Strincon.Focus()
         msgbarra_conf.Text = msg_presstest
         Try
-            Dim plen00 As String
+            Dim pId As String
             ' The first two characters are the record ID in xoledbcon, so "07" selects ID 7. A
             ' non-numeric prefix makes CInt throw and falls to the OLEDB default.
-            plen00 = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
-            plen1 = CInt(plen00)
+            pId = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
+            plen1 = CInt(pId)
             ' Exclusive=NO lets this read run while other users have the menu database open. The
             ' relative path resolves against the current working directory.
-            Using connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
-                SelectCmd80 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen1, connection8)
-                connection8.Open()
-                Dim dr2 As OleDbDataReader = SelectCmd80.ExecuteReader()
-                dr2.Read()
+            Using connection As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+                SelectCmd = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen1, connection)
+                connection.Open()
+                Dim dr As OleDbDataReader = SelectCmd.ExecuteReader()
+                dr.Read()
                 ' Column index 2 holds the connection type that test_conecta reads, so it has to be
                 ' set before that call. With no matching ID, Read returns False and GetValue throws,
                 ' which also lands on the OLEDB default.
-                pTipoConnect = Trim(dr2.GetValue(2))
+                pTipoConnect = Trim(dr.GetValue(2))
                 test_conecta()
             End Using
         Catch ex As Exception
@@ -154,16 +154,16 @@ Partial Public Class FormSetup
         TextBox_Strincon.Focus()
         msgbarra_conf.Text = msg_presstest
         Try
-            Dim plen00 As String
-            Dim SelectCmd8 As OleDbCommand
-            plen00 = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
-            plen = CInt(plen00)
-            Using connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
-                SelectCmd8 = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen, connection8)
-                connection8.Open()
-                Dim dr2 As OleDbDataReader = SelectCmd8.ExecuteReader()
-                dr2.Read()
-                pTipoConnect = Trim(dr2.GetValue(2))
+            Dim pId As String
+            Dim SelectCmd As OleDbCommand
+            pId = ComboBox_Datasource.SelectedItem.ToString.Substring(0, 2)
+            plen = CInt(pId)
+            Using connection As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+                SelectCmd = New OleDbCommand("SELECT * FROM xoledbcon Where ID = " & plen, connection)
+                connection.Open()
+                Dim dr As OleDbDataReader = SelectCmd.ExecuteReader()
+                dr.Read()
+                pTipoConnect = Trim(dr.GetValue(2))
                 msgbarra_conf.Text = msg_presstest
                 test_conecta()
             End Using
@@ -352,47 +352,47 @@ Partial Public Class FormSetup
         ' Nothing is touched unless the user answers Yes.
         If MessageBox.Show(msg_operdel, "Info DBM4", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             pError = 0
-            Dim SelectCmd7, DeleteCmd7, DeleteCmd8 As OleDbCommand
+            Dim SelectCmd, DeleteCmd, PackCmd As OleDbCommand
             Dim scmd As String
-            Dim CommandText_del, CommandText_del1 As String
+            Dim archivoDbf, archivoFpt As String
             Try
                 ' Exclusive=YES makes the open fail while anyone else has BDMENU.dbc open; the
                 ' error is shown and pError = 1 stops the tree reload below.
-                Dim connection7 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=NO")  ' Abre Bases de datos menutree y xoledbcon
+                Dim connection As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=NO")  ' Abre Bases de datos menutree y xoledbcon
                 scmd = "SELECT * FROM menutree Where Text like ?"
-                SelectCmd7 = New OleDbCommand(scmd, connection7)
+                SelectCmd = New OleDbCommand(scmd, connection)
                 ' No wildcard is added, so LIKE matches the node text itself, with any % or _ in
                 ' it still acting as patterns.
-                SelectCmd7.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
-                connection7.Open()
+                SelectCmd.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
+                connection.Open()
                 'obtención del dato
-                Dim dr7 As OleDbDataReader = SelectCmd7.ExecuteReader()
+                Dim dr As OleDbDataReader = SelectCmd.ExecuteReader()
                 ' Column 6 holds the set name that names the table files. When several entries
                 ' match, the last one wins; when none match, vSetConf keeps its earlier value.
-                While dr7.Read()
-                    vSetConf = Trim(dr7.GetValue(6))
+                While dr.Read()
+                    vSetConf = Trim(dr.GetValue(6))
                 End While
-                dr7.Close()
+                dr.Close()
                 ' A FoxPro table is a .dbf file plus an optional .fpt memo file, so both are
                 ' removed. A failed file delete jumps to the Catch and the menutree row stays.
-                CommandText_del = pdirectory & "\DATABASE\" & vSetConf & ".dbf"
-                CommandText_del1 = pdirectory & "\DATABASE\" & vSetConf & ".fpt"
-                If System.IO.File.Exists(CommandText_del) Then
-                    System.IO.File.Delete(CommandText_del)
+                archivoDbf = pdirectory & "\DATABASE\" & vSetConf & ".dbf"
+                archivoFpt = pdirectory & "\DATABASE\" & vSetConf & ".fpt"
+                If System.IO.File.Exists(archivoDbf) Then
+                    System.IO.File.Delete(archivoDbf)
                 End If
-                If System.IO.File.Exists(CommandText_del1) Then
-                    System.IO.File.Delete(CommandText_del1)
+                If System.IO.File.Exists(archivoFpt) Then
+                    System.IO.File.Delete(archivoFpt)
                 End If
-                connection7.Close()
+                connection.Close()
 
                 scmd = "DELETE FROM menutree Where Text like ?"
-                DeleteCmd7 = New OleDbCommand(scmd, connection7)
-                DeleteCmd7.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
-                connection7.Open()
-                DeleteCmd7.ExecuteNonQuery()
-                connection7.Close()
-            Catch ex7 As Exception
-                MsgBox(msg_error & Chr(13) & Chr(13) & ex7.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+                DeleteCmd = New OleDbCommand(scmd, connection)
+                DeleteCmd.Parameters.Add("Text", OleDbType.Char, 40).Value = Trim(TreeView1.SelectedNode.Text)
+                connection.Open()
+                DeleteCmd.ExecuteNonQuery()
+                connection.Close()
+            Catch ex As Exception
+                MsgBox(msg_error & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
                 pError = 1
             End Try
 
@@ -402,17 +402,17 @@ Partial Public Class FormSetup
             End If
 
             Try
-                Dim connection8 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=YES")  ' Abre Bases de datos menutree y xoledbcon
+                Dim connection As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=YES;NULL=YES")  ' Abre Bases de datos menutree y xoledbcon
                 ' In a FoxPro table DELETE only marks rows; PACK, which needs the table opened
                 ' exclusively, rewrites menutree to drop them for good. It runs even when the
                 ' delete above failed, and a failure here forces the program to close through
                 ' Salida.
-                DeleteCmd8 = New OleDbCommand("PACK menutree", connection8)
-                connection8.Open()
-                DeleteCmd8.ExecuteNonQuery()
-                connection8.Close()
+                PackCmd = New OleDbCommand("PACK menutree", connection)
+                connection.Open()
+                PackCmd.ExecuteNonQuery()
+                connection.Close()
                 msgbarra_conf.Text = msg_opergood
-            Catch ex8 As Exception
+            Catch ex As Exception
                 MsgBox(msg_requiereexit, MsgBoxStyle.Exclamation, "Info DBM4")
                 Salida()
                 Exit Sub
@@ -441,8 +441,8 @@ Partial Public Class FormSetup
             ' without it HasChanges below would miss the last edit.
             BSrcConf.EndEdit()
             BSrcConf2.EndEdit()
-        Catch ex1 As Exception
-            MsgBox(msg_error & Chr(13) & Chr(13) & ex1.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+        Catch ex As Exception
+            MsgBox(msg_error & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
             Exit Sub
         End Try
         If dsConf.HasChanges = True Then ' Si hay cambios 
@@ -451,16 +451,16 @@ Partial Public Class FormSetup
             ' The field dictionary tables live in DATABASE\DBFOXPRO.dbc, while the menu lives in
             ' SETDBF\BDMENU.dbc; vSetConf names the table inside the first.
             pString2 = "Provider=vfpoledb;Data Source=DATABASE\DBFOXPRO.dbc;Exclusive=NO;NULL=NO"
-            Dim connection3 As New OleDbConnection(pString2)
-            Dim daConf As New OleDbDataAdapter("SELECT * FROM " & vSetConf, connection3)
+            Dim connection As New OleDbConnection(pString2)
+            Dim daConf As New OleDbDataAdapter("SELECT * FROM " & vSetConf, connection)
             Dim UpdateCmdConf As OleDbCommand
 
-            connection3.Open()
+            connection.Open()
             daConf.MissingSchemaAction = System.Data.MissingSchemaAction.AddWithKey
             daConf.FillSchema(dsConf, SchemaType.Source, vSetConf)
             ' OLE DB binds ? markers by position, not by name, so the Parameters.Add calls below
             ' must follow the SET list in this exact order, with Orden last for the WHERE clause.
-            UpdateCmdConf = New OleDbCommand("UPDATE " & vSetConf & " SET encabezado = ?, utilizar = ?, consultar = ?, mayuscula = ?, acceso_no = ?, tipo = ?, origen = ?, atributos = ?," & "campo = ?, longuitud = ?, formato = ?, decimales = ?, redondear = ?, indicex = ?, archivo = ?, titulo = ?, conname = ?, conorigen = ?, conuser = ?, conpassw = ?, ubicacion = ? WHERE Orden = ?", connection3)
+            UpdateCmdConf = New OleDbCommand("UPDATE " & vSetConf & " SET encabezado = ?, utilizar = ?, consultar = ?, mayuscula = ?, acceso_no = ?, tipo = ?, origen = ?, atributos = ?," & "campo = ?, longuitud = ?, formato = ?, decimales = ?, redondear = ?, indicex = ?, archivo = ?, titulo = ?, conname = ?, conorigen = ?, conuser = ?, conpassw = ?, ubicacion = ? WHERE Orden = ?", connection)
             daConf.UpdateCommand = UpdateCmdConf
 
             daConf.UpdateCommand.Parameters.Add("encabezado", OleDbType.Char, 30, "encabezado")
@@ -510,7 +510,7 @@ Partial Public Class FormSetup
                     End Try
                 End If
             End Try
-            connection3.Close()
+            connection.Close()
             ' Runs whether or not the update succeeded, so a rejected edit is not sent again by
             ' the next save.
             dsConf.AcceptChanges()
@@ -518,15 +518,15 @@ Partial Public Class FormSetup
             msgbarra_conf.Text = msg_noupdate
         End If
         If dsConf3.HasChanges = True Then
-            Dim connection38 As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
-            Dim daConf3 As New OleDbDataAdapter("SELECT * FROM menutree", connection38)
+            Dim connection As New OleDbConnection("Provider=vfpoledb;Data Source=SETDBF\BDMENU.dbc;Exclusive=NO;NULL=NO")
+            Dim daConf3 As New OleDbDataAdapter("SELECT * FROM menutree", connection)
             Dim UpdateCmdConf As OleDbCommand
-            connection38.Open()
+            connection.Open()
             daConf3.MissingSchemaAction = System.Data.MissingSchemaAction.AddWithKey
             daConf3.FillSchema(dsConf3, SchemaType.Source, "menutree")
             ' Each changed row is written to its own entry of the current set, found by the Key and
             ' Parent it was read with.
-            UpdateCmdConf = New OleDbCommand("UPDATE menutree SET Key = ?, Parent = ?, Text = ?  WHERE trim(nameset) = ? AND Key = ? AND Parent = ?", connection38)
+            UpdateCmdConf = New OleDbCommand("UPDATE menutree SET Key = ?, Parent = ?, Text = ?  WHERE trim(nameset) = ? AND Key = ? AND Parent = ?", connection)
             daConf3.UpdateCommand = UpdateCmdConf
             daConf3.UpdateCommand.Parameters.Add("Key", OleDbType.Numeric, 3, "Key")
             daConf3.UpdateCommand.Parameters.Add("parent", OleDbType.Numeric, 3, "Parent")
@@ -551,7 +551,7 @@ Partial Public Class FormSetup
             Catch dbcon As Exception
                 MsgBox(dbcon.Message)
             End Try
-            connection38.Close()
+            connection.Close()
         End If
     End Sub
 
