@@ -32,13 +32,10 @@ namespace SolmeRo
             System.Runtime.InteropServices.ComTypes.IConnectionPoint l_ConnectionPoint =
                 null;
             // Identifies the outgoing event interface whose connection point is requested.
-            System.Guid tmp_guid = new System.Guid(new byte[] { 18, 98, 9, 146,
-                223, 151, 207, 17, 159, 39,
-                2, 96, 140, 75, 243, 181
-            });
+            System.Guid eventsIid = typeof(_DORADCEvents).GUID;
             // A failing HRESULT surfaces as an exception here, leaving both fields unchanged so a
             // later add tries again.
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid,
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventsIid,
                 out l_ConnectionPoint);
             m_ConnectionPoint = l_ConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
