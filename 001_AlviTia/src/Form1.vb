@@ -377,7 +377,7 @@ Partial Public Class Form1
           ds.BeginInit()
           Application.DoEvents()
        Catch exs As Exception
-          MsgBox(msg_error & Chr(13) & Chr(13) & exs.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+          MsgBox(msg_error & vbCr & vbCr & exs.Message, MsgBoxStyle.Exclamation, "Info DBM4")
        End Try
        ' The undo option is disabled even when the block above threw.
        DeshacerCambios.Enabled = False

@@ -392,7 +392,7 @@ Partial Public Class FormSetup
                 DeleteCmd.ExecuteNonQuery()
                 connection.Close()
             Catch ex As Exception
-                MsgBox(msg_error & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+                MsgBox(msg_error & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
                 pError = 1
             End Try
 
@@ -442,7 +442,7 @@ Partial Public Class FormSetup
             BSrcConf.EndEdit()
             BSrcConf2.EndEdit()
         Catch ex As Exception
-            MsgBox(msg_error & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
+            MsgBox(msg_error & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Info DBM4")
             Exit Sub
         End Try
         If dsConf.HasChanges = True Then ' Si hay cambios 
@@ -490,9 +490,9 @@ Partial Public Class FormSetup
                 msgbarra_conf.Text = msg_opergood   ' Operación de actualización perfecta
                 TabControl_Campos.Focus()
             Catch dbcon As Exception
-                MsgBox("Motivo del error: Otro Usuario puede estar trabajando con el mismo registro" & Chr(13) & _
-                        "Verifique e intentelo de nuevo " & Chr(13) & Chr(13) & _
-                        "ADVERTENCIA: Se volverán a cargar los datos con las ultimas actualizaciones y sus cambios se perderán   " & Chr(13) & Chr(13) & _
+                MsgBox("Motivo del error: Otro Usuario puede estar trabajando con el mismo registro" & vbCr & _
+                        "Verifique e intentelo de nuevo " & vbCr & vbCr & _
+                        "ADVERTENCIA: Se volverán a cargar los datos con las ultimas actualizaciones y sus cambios se perderán   " & vbCr & vbCr & _
                         "Recomendaciones: Para evitar este conflicto intente grabar sus cambios antes de pasar a otros registros   ", MsgBoxStyle.Critical, "Error detectado al actualizar los datos !!!")
                 ' Only when rows carry errors is the table reloaded, which discards the user's
                 ' edits as the message warns. The cursor is restored by row index, so it lands on
